@@ -1,0 +1,838 @@
+Imports System.IO
+
+Partial Public Class PelneVel
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' The counters and queues below are Shared, so every instance of the form shares one run
+    ''' state. setStarted resets the counters at the start of each run.
+    ''' </summary>
+    Private flagSupport As Boolean
+
+    Private SettingsFile As Settings
+
+    Private Shared m_CheckedFilesAll As Long
+    Private Shared m_CheckedFiles As Long
+    Private Shared m_NumCopiedFiles As Long
+    Private Shared m_NumCopiedFilesErrors As Long
+    Private Shared m_CheckedDirs As Long
+    Private Shared started_watcher As ArrayList
+    Private Shared _threadRunning As Boolean
+    Private Shared m_LastLabelUpdate As DateTime
+    ''' <summary>
+    ''' This is the queue of changed paths filled by the watcher handlers. Each path appears at most
+    ''' once until a tick processes it.
+    ''' </summary>
+    Private Shared my_files_to_backup As ArrayList
+    ''' <summary>
+    ''' The hash store holds one element per source file, named by convertMD5toXmlSavableString,
+    ''' whose text is the MD5 of the file contents. It must have a document element before any
+    ''' backup runs, and it is written to HashSetup.xml in the backup folder.
+    ''' </summary>
+    Private Shared _xXMLHASHDOC As System.Xml.XmlDocument
+
+#Region "TopControls"
+    Public Sub setStarted()
+        Me.txtLog.Items.Clear()
+        log("Started...")
+        Me.cmsTrayMenu.Items(0).Text = ".Invisible View."
+        Me.cmdBrowse.Enabled = False
+        Me.lblBackupDir.Enabled = False
+        Me.Label2.Enabled = False
+        Me.cmdAddDir.Enabled = False
+        Me.cmdDeleteDir.Enabled = False
+        Me.cmdBrowse2.Enabled = False
+        Me.txtBackupedFiles.Enabled = False
+        Me.txtCheckedFiles.Enabled = False
+        Me.cmdRemoveExcludedDirectory.Enabled = False
+        Me.cmdOpenRoutineBackupDir.Enabled = False
+        m_CheckedDirs = 0
+        m_NumCopiedFilesErrors = 0
+        m_NumCopiedFiles = 0
+        m_CheckedFilesAll = 0
+        m_CheckedFiles = 0
+        Me.lblStatus.Text = "Working..."
+        Me.tmrStatusImage.Enabled = True
+        Me.tmrStatusImage.Start()
+    End Sub
+    Private Sub cmdBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+
+        If My.Computer.FileSystem.DirectoryExists(txtBackupDir.Text) = False Then
+            Exit Sub
+        End If
+
+        ' The same button starts and stops a run. A click during runBackup arrives through
+        ' DoEvents and lands in this branch.
+        If _threadRunning = True Then
+            clearWatcher()
+            setStopped()
+            _threadRunning = False
+        Else
+
+            _threadRunning = True
+            If _threadRunning Then
+                Me.tbcMain.SelectedTab = Me.TabPageLog
+                setStarted()
+
+                runBackup()
+                log("New Backupped Files: " & m_CheckedFilesAll & "/")
+                log("Already copied Files: " & m_NumCopiedFiles & "/")
+                log("Files with errors: " & m_NumCopiedFilesErrors & "/")
+
+
+                Dim daWatched As Boolean
+                daWatched = True
+                daWatched = False
+                If daWatched And Me.cbxRunTaskWatcher.Checked Then
+                    startWatcher()
+                Else
+                    setStopped()
+                    If Me.cbxRunTaskShutdown.Checked Then
+                        m_ShutdownTimer.Interval = 30 * 1000
+                        m_ShutdownTimer.Enabled = True
+                        m_ShutdownTimer.Start()
+                        log("Timer started..")
+                    End If
+                    If Me.cbxRunTaskRepeat.Checked Then
+                        m_TaskTimer.Interval = 30 * 1000
+                        m_TaskTimer.Enabled = True
+                        m_TaskTimer.Start()
+                        log("Shutdown timer started..")
+                    End If
+                End If
+
+            End If
+        End If
+
+    End Sub
+#End Region
+
+#Region "Main Backup Method"
+    Public Sub runBackup()
+        Dim k As Integer
+        For k = 0 To Me.lstBackupDirs.Items.Count - 1
+            ' Sources are backed up one after another, and a stop request ends the run before the
+            ' next source starts.
+            If _threadRunning = False Then Exit Sub
+            doBackup(Me.lstBackupDirs.Items(k).ToString, Me.txtBackupDir.Text)
+        Next
+    End Sub
+
+    Public Sub doBackup(ByVal strFromDirectory As String, ByVal strToDirectory As String)
+        Dim startDirs As New ObjectModel.Collection(Of String)
+        Dim tmpFolder As String
+        If Not (strToDirectory.Substring(strToDirectory.Length - 1) = "\") Then strToDirectory = strToDirectory & "\"
+        If My.Computer.FileSystem.DirectoryExists(strFromDirectory) AndAlso My.Computer.FileSystem.DirectoryExists(strToDirectory) Then
+            startDirs.Add(strFromDirectory)
+            ' startDirs works as a breadth-first queue: the folder at index 0 is scanned, its
+            ' subfolders are appended, and it is removed at the end of the pass. Every path in
+            ' this body must refer to startDirs(0) until that RemoveAt.
+            Do While startDirs.Count > 0
+                If _threadRunning = False Then Exit Sub
+
+                Dim Found As Boolean
+                Found = False
+                For excludeIndex As Integer = 0 To Me.lstExcludedDirectorys.Items.Count - 1
+                    tmpFolder = Me.lstExcludedDirectorys.Items(excludeIndex).ToString & "\"
+
+                    ' Matching is a case-sensitive substring test on the path plus a trailing
+                    ' backslash. Excluding "C:\Temp" therefore also skips "C:\Temp\x" and
+                    ' "D:\Old\C:\Temp\y", but not "C:\Temp2". Subfolders of an excluded folder are
+                    ' never queued, because GetDirectories only runs when nothing matched.
+                    If (startDirs(0) & "\").IndexOf(tmpFolder) >= 0 Then
+                        Found = True
+                        log("Excluding directory: " & startDirs.Item(0))
+                    End If
+
+                Next
+                If Not Found Then
+                    'start backup of files for the directory
+                    Dim dirs As ObjectModel.ReadOnlyCollection(Of String)
+                    Try
+                        dirs = My.Computer.FileSystem.GetDirectories(startDirs.Item(0))
+                        For Each dir As String In dirs
+                            If _threadRunning = False Then Exit Sub
+                            startDirs.Add(dir)
+                        Next
+                    Catch ex As Exception
+                        writelog("Error while copying: " & ex.Message)
+                    Finally
+                        dirs = Nothing
+                    End Try
+                    Dim myFiles As ObjectModel.ReadOnlyCollection(Of String)
+                    Try
+
+
+                        If Me.cbxLogCheckingFiles.Checked Then
+                            log("Scanning files in: " & startDirs.Item(0))
+                        End If
+                        ' This runs on the UI thread, so DoEvents is what lets a second click on
+                        ' the backup button get through. That click sets _threadRunning to False,
+                        ' which the loop checks to stop.
+                        System.Windows.Forms.Application.DoEvents()
+                        m_CheckedDirs = m_CheckedDirs + 1
+                        myFiles = My.Computer.FileSystem.GetFiles(startDirs.Item(0), FileIO.SearchOption.SearchTopLevelOnly)
+                        If myFiles IsNot Nothing Then
+                            ' This adds the file count plus one for each folder, so a folder with
+                            ' 3 files adds 4.
+                            m_CheckedFilesAll = m_CheckedFilesAll + (myFiles.Count + 1)
+                        End If
+                        System.Windows.Forms.Application.DoEvents()
+                        For i As Integer = 0 To myFiles.Count - 1
+                            m_CheckedFiles = m_CheckedFiles + 1
+                            If _threadRunning = False Then Exit Sub
+                            doFileBackup(myFiles.Item(i))
+                            System.Windows.Forms.Application.DoEvents()
+                        Next i
+
+
+                    Catch ex As Exception
+                        writelog("Error scanning files: " & ex.Message)
+                    End Try
+                    myFiles = Nothing
+                End If
+                lngUpdateStatusOutput()
+                startDirs.RemoveAt(0)
+                System.GC.Collect()
+            Loop
+
+        End If
+        ' A cancelled run returns through Exit Sub above and does not reach this save.
+        saveXmlToSetup()
+    End Sub
+
+    Private Sub doFileBackup(ByVal fromFileName As String)
+        Try
+            Dim toFileName As String
+            Dim result As Boolean
+            'get toFileName from fromFileName
+            toFileName = Me.txtBackupDir.Text & "\" & fromFileName.Replace(".", "")
+            Dim windowsroot As Boolean
+            windowsroot = False
+            If toFileName.StartsWith("\\") Then windowsroot = True
+            ' The two passes collapse runs of up to four backslashes into one, for example "\\\\"
+            ' becomes "\\" and then "\". A backup folder on a UNC share would lose its leading
+            ' pair this way, so the pair is restored below.
+            toFileName = toFileName.Replace("\\", "\")
+            toFileName = toFileName.Replace("\\", "\")
+            If windowsroot Then toFileName = "\" & toFileName
+            result = True
+            ' check if file already exists in backup
+            If Me.cbxNoOverwrite.Checked = False Then
+                If My.Computer.FileSystem.FileExists(toFileName) Then
+                    result = False
+                    Dim f_from As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(fromFileName)
+                    Dim f_to As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(toFileName)
+
+                    ' If the target already exists, the file is copied when the sizes differ. It
+                    ' is also copied when the write times differ and the stored hash is missing or
+                    ' differs. Equal size and equal time skip the copy without hashing the file.
+                    If f_from.Length <> f_to.Length Then result = True
+
+                    If f_from.LastWriteTime <> f_to.LastWriteTime Then
+                        Dim strHash As String = getMD5HashOfFile(fromFileName)
+                        ' The hash store is keyed by the plain source path. saveFileHashIntoSetup
+                        ' strips the long-path prefixes so its keys match this lookup.
+                        If _xXMLHASHDOC.DocumentElement.Item(convertMD5toXmlSavableString(fromFileName)) Is Nothing OrElse strHash <> _xXMLHASHDOC.DocumentElement.Item(convertMD5toXmlSavableString(fromFileName)).InnerXml Then
+                            result = True
+                        End If
+                    End If
+                End If
+            End If
+
+            If result = True Then
+                If Me.cbxLogCopyingFiles.Checked Then log("Copying File " & fromFileName)
+                doTheFileCopy(fromFileName, toFileName)
+                If Me.cbxCloning.Checked Then
+                    System.Threading.Thread.Sleep(1)
+                End If
+                m_NumCopiedFiles = m_NumCopiedFiles + 1
+            End If
+            lngUpdateStatusOutput()
+
+            If result = False Then
+                If Me.cbxLogNotCopiedFiles.Checked Then log("File already exists, passing " & fromFileName)
+            End If
+            System.Windows.Forms.Application.DoEvents()
+
+        Catch ex As Exception
+            writelog("Error in copying file: " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub lngUpdateStatusOutput()
+        ' At most one label refresh per 500 ms keeps the UI cost low on large trees, while
+        ' DoEvents still runs on every call. m_LastLabelUpdate starts at DateTime.MinValue, so the
+        ' first call always refreshes.
+        If m_LastLabelUpdate.AddMilliseconds(500) < Now Then
+            Me.lblNewFiles.Text = m_NumCopiedFiles.ToString
+            Me.lblOverallFiles.Text = m_CheckedFilesAll.ToString
+            Me.lblCheckedFiles.Text = m_CheckedFiles.ToString
+            Me.lblFilesWithErrors.Text = m_NumCopiedFilesErrors.ToString
+            Me.lblNumDirs.Text = m_CheckedDirs.ToString
+            m_LastLabelUpdate = Now
+        End If
+        System.Windows.Forms.Application.DoEvents()
+    End Sub
+
+#End Region
+
+#Region "Options"
+    Private Sub cbxLogCheckingFiles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        SettingsFile.setKeyValueBoolean("LogCheckedFiles", Me.cbxLogCheckingFiles.Checked)
+    End Sub
+
+    Private Sub cbxLogCopyingFiles_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        SettingsFile.setKeyValueBoolean("LogCopyingFiles", Me.cbxLogCopyingFiles.Checked)
+    End Sub
+
+    Private Sub cbxLogNotCopiedFiles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        SettingsFile.setKeyValueBoolean("LogAlreadyCopiedFiles", Me.cbxLogNotCopiedFiles.Checked)
+    End Sub
+
+    Private Sub cbxLogErrors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        SettingsFile.setKeyValueBoolean("LogErrors", Me.cbxLogErrors.Checked)
+    End Sub
+
+    Private Sub cbxLogExtended_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        SettingsFile.setKeyValueBoolean("LogExtended", Me.cbxLogExtended.Checked)
+    End Sub
+
+    Private Sub cbxCopingUsleep_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        SettingsFile.setKeyValueBoolean("EnableCloning", Me.cbxCloning.Checked)
+    End Sub
+
+    Private Sub setRountineBackupDir(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Form1.ShowDialog(Me)
+        ' GetSetting reads the Visual Basic per-user application settings in the registry, not
+        ' SettingsFile.
+        Dim rootdir As String = GetSetting("PelneVel", "Settings", "RoutineBackupDir", String.Empty)
+        flagSupport = False
+        Me.cmdSetBackupServer.Text = "Server"
+        Me.cmdOpenRoutineBackupDir.Enabled = False
+
+        If rootdir <> String.Empty Then
+            Dim prefix As String
+            ' Substring(0, 2) needs a stored value of at least two characters. A one-character
+            ' value throws here.
+            prefix = rootdir.Substring(0, 2)
+            If prefix = "U:" Then
+                Me.cmdSetBackupServer.Text = "Client (running)"
+                flagSupport = True
+            ElseIf prefix = "W:" Then
+                Me.cmdSetBackupServer.Text = "Client (running)"
+                flagSupport = True
+            End If
+        End If
+        Me.cmdSetBackupServer.Text = " (Click to change)"
+    End Sub
+
+
+    Private Sub cmdOpenRoutineBackupDir_LinkClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        If flagSupport = False Then
+            System.Diagnostics.Process.Start("W:")
+        Else
+            System.Diagnostics.Process.Start("U:")
+        End If
+    End Sub
+
+#End Region
+
+#Region "Logging"
+    Public Sub writelog(ByVal stringtowrite As String)
+        Try
+            ' Appends with ASCII encoding, so non-ASCII characters in paths are written as "?".
+            ' Any failure is swallowed so that logging never stops a backup.
+            My.Computer.FileSystem.WriteAllText(getAppdataDir() & "\logfile.log", stringtowrite & vbNewLine, True, System.Text.Encoding.ASCII)
+        Catch ex As Exception
+        End Try
+    End Sub
+#End Region
+
+#Region "Watcher functions"
+    Public Sub clearWatcher()
+        ' Raising events is switched off before the list is cleared, so no detached watcher keeps
+        ' queuing paths.
+        If started_watcher.Count > 0 Then
+            Dim k As Integer
+            For k = 0 To started_watcher.Count - 1
+                Dim ctk As FileSystemWatcher = started_watcher(k)
+                ctk.EnableRaisingEvents = False
+                ctk = Nothing
+            Next
+        End If
+
+        GC.Collect()
+        started_watcher.Clear()
+        System.GC.Collect()
+    End Sub
+
+
+    Public Sub startWatcher()
+        'Stop If started already
+        If SettingsFile.currentlyBackupping() Then Exit Sub
+        clearWatcher()
+        'Exit if no task
+        If cbxRunTaskWatcher.Checked = False Then Exit Sub
+        If My.Computer.FileSystem.DirectoryExists(Me.txtBackupDir.Text) = False Then Exit Sub
+
+        Dim i As Integer
+        For i = 0 To Me.lstBackupDirs.Items.Count - 1
+            Dim fsw As New FileSystemWatcher
+            fsw.Path = Me.lstBackupDirs.Items(i).ToString
+            ' An empty filter makes FileSystemWatcher report all files. Excluded folders are not
+            ' filtered here, so changes under them are queued too.
+            fsw.Filter = String.Empty
+            fsw.IncludeSubdirectories = True
+            AddHandler fsw.Changed, AddressOf Changeds
+            AddHandler fsw.Created, AddressOf Createads
+            AddHandler fsw.Renamed, AddressOf Renameds
+            fsw.EnableRaisingEvents = True
+            started_watcher.Add(fsw)
+        Next i
+        log("Watch-Task started")
+        tmrWatcherStart.Enabled = True
+        If SettingsFile.getKeyValueString("StartRunningTask") = "Minutes" Then
+            ' nudIntervall is read as minutes or seconds, so 5 minutes gives 300000 ms and 5
+            ' seconds gives 5000 ms.
+            tmrWatcherStart.Interval = 60000 * Convert.ToInt32(Me.nudIntervall.Value)
+        Else
+            tmrWatcherStart.Interval = 1000 * Convert.ToInt32(Me.nudIntervall.Value)
+        End If
+        tmrWatcherStart.Start()
+    End Sub
+
+    Private Sub log(ByVal e As String)
+        ' Watcher events arrive on worker threads, so the call is marshalled to the UI thread. The
+        ' IsDisposed check avoids an Invoke on a closed form.
+        If Me.txtLog.InvokeRequired Then
+            Dim log_del As New log_d(AddressOf Me.log)
+            If Me.IsDisposed Then Exit Sub
+            Me.Invoke(log_del, e)
+        Else
+            Me.txtLog.Items.Add(e)
+            Me.txtLog.SelectedIndex = Me.txtLog.Items.Count - 1
+            writelog(e)
+        End If
+    End Sub
+
+    Private Sub Changeds(ByVal sender As Object, ByVal e As FileSystemEventArgs)
+        ' Changed also fires for folders, and the file check keeps those out of the queue.
+        If My.Computer.FileSystem.FileExists(e.FullPath) Then
+            If my_files_to_backup.IndexOf(e.FullPath) < 0 Then
+                log("Edited File: " & e.FullPath)
+                my_files_to_backup.Add(e.FullPath)
+            End If
+        End If
+    End Sub
+
+
+    Private Sub Createads(ByVal sender As Object, ByVal e As FileSystemEventArgs)
+        If my_files_to_backup.IndexOf(e.FullPath) < 0 Then
+            my_files_to_backup.Add(e.FullPath)
+            log("New File: " & e.FullPath)
+        End If
+    End Sub
+
+    Private Sub Renameds(ByVal sender As Object, ByVal e As RenamedEventArgs)
+        ' Only the new name is queued, and the old path is left alone.
+        If my_files_to_backup.IndexOf(e.FullPath) < 0 Then
+            my_files_to_backup.Add(e.FullPath)
+            log("Renamed File: " & e.FullPath)
+        End If
+    End Sub
+
+    Private Sub cbxRunTaskWatcher_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        SettingsFile.setKeyValueBoolean("StartRunningTask_Watcher", Me.cbxRunTaskWatcher.Checked)
+        doTaskButtons()
+    End Sub
+    Private Sub cbxRunTaskTimer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        SettingsFile.setKeyValueBoolean("StartRunningTask_Timer", Me.cbxRunTaskTimer.Checked)
+    End Sub
+
+    Private Sub cbxRunTaskShutdown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Me.m_ShutdownTimer.Enabled = False
+        Me.m_ShutdownTimer.Stop()
+        ' Shutdown and repeat are mutually exclusive in the UI. Checking shutdown disables repeat
+        ' and stops any pending shutdown timer.
+        If Me.cbxRunTaskShutdown.Checked Then
+            Me.cbxRunTaskRepeat.Enabled = False
+        Else
+            Me.cbxRunTaskRepeat.Enabled = True
+        End If
+        SettingsFile.setKeyValueBoolean("StartRunningTask_Shutdown", Me.cbxRunTaskShutdown.Checked)
+    End Sub
+#End Region
+
+#Region "Start Watcher functions"
+    Private Sub tmrWatcherStartTick(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' The timer is stopped while the queue is drained, because doFileBackup pumps messages and
+        ' a tick could otherwise re-enter. It is restarted at the end.
+        Me.tmrWatcherStart.Stop()
+        If my_files_to_backup.Count > 0 Then
+            If My.Computer.FileSystem.DirectoryExists(Me.txtBackupDir.Text) = True Then
+                Me.tmrStatusImage.Enabled = True
+                Me.tmrStatusImage.Start()
+                Dim i As Integer
+                ' The upper bound is read once, so only paths queued before the loop are handled.
+                ' Each pass takes index 0 and removes it. Paths added during the loop wait for the
+                ' next tick.
+                For i = 0 To my_files_to_backup.Count - 1
+                    ' Created and Renamed events queue paths without checking them, so missing
+                    ' files are dropped here without a copy.
+                    If My.Computer.FileSystem.FileExists(my_files_to_backup(0).ToString) Then doFileBackup(my_files_to_backup(0).ToString)
+                    my_files_to_backup.RemoveAt(0)
+                Next
+                Me.tmrStatusImage.Enabled = False
+                Me.tmrStatusImage.Stop()
+                Me.nfiTray.Icon = My.Resources.sellavex02
+            End If
+        End If
+        saveXmlToSetup()
+        Me.tmrWatcherStart.Start()
+    End Sub
+
+#End Region
+
+#Region "Timer Functions"
+
+    Private Sub tmrMainTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ' The interval is persisted on every tick, not only when it changes.
+        SettingsFile.setKeyValueInteger("minTimer", Convert.ToInt32(Me.nudIntervall.Value))
+    End Sub
+    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.Close()
+    End Sub
+    Private Sub pctStatus_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        writeShortLogStatistics()
+    End Sub
+
+#End Region
+
+#Region "TextBox AddressBar"
+    Private Sub lblInfo_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        System.Diagnostics.Process.Start("http://forum.example")
+    End Sub
+    Private Sub tbAddressBar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        System.Diagnostics.Process.Start("http://forum.example")
+    End Sub
+
+
+    Private Sub cmdHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim my_new_help As New Help
+        my_new_help.addFileToMessage(SettingsFile.getXmlFileName())
+        my_new_help.addFileToMessage(getAppdataDir() & "\logfile.log")
+
+        my_new_help.strVersion = My.Application.Info.Version.ToString
+        my_new_help.ShowDialog()
+        my_new_help.Dispose()
+
+    End Sub
+
+#End Region
+
+#Region "Home Tab"
+
+#Region "Home Tab Functions"
+
+    ''' <summary>
+    ''' Fallback order is the given folder, My Documents, Desktop, then "C:". The first existing
+    ''' folder is returned, and "C:" is returned without a further check.
+    ''' </summary>
+    Private Function CheckRoutineBackupDir(ByVal strRoutineBackupDir As String) As String
+        Dim result As String = strRoutineBackupDir
+        Try
+            If result = String.Empty Then
+                result = My.Computer.FileSystem.SpecialDirectories.MyDocuments
+            End If
+        Catch ex As Exception
+        End Try
+        Try
+            If Not (My.Computer.FileSystem.DirectoryExists(result)) Then
+                result = My.Computer.FileSystem.SpecialDirectories.MyDocuments
+            Else
+                Return result
+            End If
+        Catch ex As Exception
+        End Try
+
+        Try
+            If Not (My.Computer.FileSystem.DirectoryExists(result)) Then
+                result = My.Computer.FileSystem.SpecialDirectories.Desktop
+            Else
+                Return result
+            End If
+        Catch ex As Exception
+
+        End Try
+
+        Try
+            If Not (My.Computer.FileSystem.DirectoryExists(result)) Then
+                result = "C:"
+            End If
+        Catch ex As Exception
+
+        End Try
+        Return result
+    End Function
+
+    Public Function getHKEYValueString(ByVal stringKey As String) As String
+        ' Registry.GetValue returns Nothing when the key is missing and the default when only the
+        ' value is missing, and both cases give String.Empty.
+        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\PelneVel", stringKey, String.Empty) Is Nothing Then
+            Return String.Empty
+        Else
+            Return My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\PelneVel", stringKey, String.Empty).ToString
+        End If
+    End Function
+
+    Public Sub setHKEYValueString(ByVal stringKey As String, ByVal stringValue As String)
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\PelneVel", stringKey, stringValue, Microsoft.Win32.RegistryValueKind.String)
+    End Sub
+
+    Public Function getAppdataDir() As String
+        ' UserAppDataPath ends in a version folder, and cutting at the last backslash drops it.
+        ' For example, "...\App\<version>" becomes "...\App", so the log file stays in the same
+        ' place across versions.
+        Return Application.UserAppDataPath.Substring(0, Application.UserAppDataPath.LastIndexOf("\"))
+    End Function
+
+#End Region
+
+#Region "Save from Directories to backup"
+    Private Sub cmdAddDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        parseSpecForAddBackDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.ApplicationData))
+        parseSpecForAddBackDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonApplicationData))
+        parseSpecForAddBackDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop))
+        parseSpecForAddBackDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.DesktopDirectory))
+        parseSpecForAddBackDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Favorites))
+        parseSpecForAddBackDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData))
+        parseSpecForAddBackDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Personal))
+        parseSpecForAddBackDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.MyMusic))
+        parseSpecForAddBackDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.MyPictures))
+        ' Personal is listed twice, and the duplicate check makes the second call do nothing.
+        parseSpecForAddBackDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Personal))
+        SaveFromDirectoriesToSetup()
+        checkAddRemoveButtonStatus()
+        doTaskButtons()
+    End Sub
+    Private Sub parseSpecForAddBackDirectory(ByVal specs As String)
+        Dim i As Integer
+        For i = 0 To Me.lstBackupDirs.Items.Count - 1
+            ' The duplicate test is an exact, case-sensitive string comparison.
+            If Me.lstBackupDirs.Items(i).ToString = specs Then
+                Exit Sub
+            End If
+        Next
+        Me.lstBackupDirs.Items.Add(specs)
+    End Sub
+
+#End Region
+
+#Region "Excluded Directories"
+    Private Sub parseSpecForExcludedDirectory(ByVal specs As String)
+        Dim i As Integer
+        For i = 0 To Me.lstExcludedDirectorys.Items.Count - 1
+            If Me.lstExcludedDirectorys.Items(i).ToString = specs Then
+                Exit Sub
+            End If
+        Next
+        Me.lstExcludedDirectorys.Items.Add(specs)
+    End Sub
+
+    Private Sub cmsAddExcludes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        parseSpecForExcludedDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.History))
+        parseSpecForExcludedDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.InternetCache))
+        parseSpecForExcludedDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.ProgramFiles))
+        parseSpecForExcludedDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.System))
+        parseSpecForExcludedDirectory(My.Computer.FileSystem.SpecialDirectories.Temp)
+
+        SaveExcludedDirectoriesToSetup()
+
+    End Sub
+
+#End Region
+
+#End Region
+
+#Region "cmddirectory add/delete functions"
+    Private Sub cmdBrowse2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If Me.txtExcludedDirectory.Enabled Then Exit Sub
+        Dim bfolder As System.Windows.Forms.DialogResult
+        Dim myDirDialog As New SelectDirectory
+        myDirDialog.strSelectedDirectory = "C:\Windows"
+        bfolder = myDirDialog.ShowDialog(Me)
+
+        If bfolder = System.Windows.Forms.DialogResult.OK AndAlso My.Computer.FileSystem.DirectoryExists(myDirDialog.strSelectedDirectory) = True Then
+            parseSpecForExcludedDirectory(myDirDialog.strSelectedDirectory)
+        End If
+        ' The exclude list is saved even when the dialog is cancelled.
+        SaveExcludedDirectoriesToSetup()
+        checkAddRemoveButtonStatus()
+        doTaskButtons()
+    End Sub
+
+    Private Sub cmdDeleteDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' A selection is required, because RemoveAt(-1) throws.
+        Me.lstExcludedDirectorys.Items.RemoveAt(Me.lstExcludedDirectorys.SelectedIndex)
+        SaveExcludedDirectoriesToSetup()
+        checkAddRemoveButtonStatus()
+        doTaskButtons()
+    End Sub
+
+    Private Sub lstExcludedDirectorys_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        checkAddRemoveButtonStatus()
+    End Sub
+#End Region
+
+    ''' <summary>
+    ''' Examples: "C:\a\b.txt" becomes "\\?\C:\a\b.txt", and "\\srv\share\b.txt" becomes
+    ''' "UNC\srv\share\b.txt". getMD5HashOfFile and saveFileHashIntoSetup undo both forms.
+    ''' </summary>
+    Private Function fixFilePath(ByVal fileNamePath As String) As String
+        Dim fixedFileNamePath As String
+
+        'First, try to convert fileNamePath if invalid
+        If fileNamePath.StartsWith("\\") Then
+            fixedFileNamePath = "UNC\" & fileNamePath.Substring(2, fileNamePath.Length - 2)
+        Else
+            fixedFileNamePath = "\\?\" & fileNamePath
+        End If
+        Return fixedFileNamePath
+    End Function
+
+    Public Function doTheFileCopy(ByVal fromFileName As String, ByVal toFileName As String) As Boolean
+        'create directory if not exist
+        My.Computer.FileSystem.CreateDirectory(toFileName.Substring(0, toFileName.LastIndexOf("\")))
+        'set CurrentDirectory - so relative paths without the above prefix could be used
+        My.Computer.FileSystem.CurrentDirectory = toFileName.Substring(0, toFileName.LastIndexOf("\"))
+        Dim result As Boolean = True
+        Dim errtext As String
+        Try
+            fromFileName = fixFilePath(fromFileName)
+            toFileName = fixFilePath(toFileName)
+
+            Dim tempResult As Boolean = False
+            If (CopyFile(fromFileName, toFileName, False)) = False Then
+                fromFileName = fromFileName
+            End If
+
+            ' Only a nonzero code is handled. Code 80 falls back to a managed copy that
+            ' overwrites. Any other code throws and is counted by the handler below as a copy
+            ' error.
+            errtext = CStr(Err.LastDllError)
+            If errtext = "0" Then
+            Else
+                Select Case errtext
+                    Case "80"
+                        tempResult = True
+                    Case "2" : Throw New ArgumentException("Cannot find the file specified. (0x" & errtext & ")")
+                    Case "3" : Throw New ArgumentException("Cannot find the path specified. (0x" & errtext & ")")
+                    Case "183" : Throw New ArgumentException("This file cannot be created because it already exists. (0x" & errtext & ")")
+                    Case "5" : Throw New ArgumentException("Access to the file was denied. (0x" & errtext & ")")
+                    Case "32" : Throw New ArgumentException("Another Application accesses the file. (0x" & errtext & ")")
+                    Case Else : Throw New ArgumentException("API Error while copying: error number 0x" & errtext)
+                End Select
+            End If
+
+            If tempResult = True Then
+                My.Computer.FileSystem.CopyFile(fromFileName, toFileName, True)
+                tempResult = False
+
+            End If
+
+        Catch ex As Exception
+            m_NumCopiedFilesErrors = m_NumCopiedFilesErrors + 1
+            If cbxLogErrors.Checked Then
+                log(DateTime.Now.ToShortDateString & " insert serial: " & fromFileName & " to " & toFileName)
+                log(DateTime.Now.ToShortDateString & " Error in copying file: " & ex.Message)
+            End If
+            result = False
+        End Try
+        ' This runs after both success and failure. If hashing throws here, the exception reaches
+        ' doFileBackup's handler and is written to the log file, not counted as a copy error.
+        saveFileHashIntoSetup(fromFileName)
+
+        Return result
+    End Function
+
+
+    Public Shared Function DateRound(ByVal indate As DateTime, ByVal span As TimeSpan) As DateTime
+        Dim pkrnd As Long
+        pkrnd = Math.Round((indate.Ticks + (span.Ticks / 2) + 1) / span.Ticks)
+        Dim pvl As New DateTime(pkrnd * span.Ticks)
+        Return pvl
+    End Function
+
+#Region "Add file's MD5 hashes to the Xml Setup"
+    Private Sub saveXmlToSetup()
+        If My.Computer.FileSystem.DirectoryExists(txtBackupDir.Text) Then
+            ' The store is not saved when the backup folder does not exist, so hashes gathered in
+            ' that state stay only in memory.
+            _xXMLHASHDOC.Save(txtBackupDir.Text & "\HashSetup.xml")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' XML element names cannot contain backslashes or colons, so the path is hashed instead. The
+    ''' key is "Dir" plus 32 uppercase hex digits of the MD5 of the path's UTF-16 bytes. Paths that
+    ''' differ only in letter case get different keys.
+    ''' </summary>
+    Private Function convertMD5toXmlSavableString(ByRef strFilename As String) As String
+        Dim input_byteArray() As Byte
+        Dim result_byteArray() As Byte
+        Dim MD5Generator As System.Security.Cryptography.MD5 = System.Security.Cryptography.MD5.Create()
+        Dim unicodeTextEncoder As New System.Text.UnicodeEncoding
+
+        input_byteArray = unicodeTextEncoder.GetBytes(strFilename)
+        result_byteArray = MD5Generator.ComputeHash(input_byteArray)
+        Return "Dir" & BitConverter.ToString(result_byteArray).Replace("-", String.Empty)
+    End Function
+
+    ''' <summary>
+    ''' Returns 32 uppercase hex digits, so the result can be compared directly with stored
+    ''' InnerXml.
+    ''' </summary>
+    Private Function getMD5HashOfFile(ByRef filename As String) As String
+        Dim inputstring As String = filename
+        Dim inputArray() As Byte
+        inputstring = inputstring.Replace("UNC\", "\\")
+        inputstring = inputstring.Replace("\\?\", String.Empty)
+        Dim fs_filestream As IO.FileStream = System.IO.File.OpenRead(inputstring)
+        Dim MD5Generator As System.Security.Cryptography.MD5 = System.Security.Cryptography.MD5.Create()
+        inputArray = MD5Generator.ComputeHash(fs_filestream)
+        fs_filestream.Close()
+        Return BitConverter.ToString(inputArray).Replace("-", String.Empty)
+    End Function
+
+    Private Sub saveFileHashIntoSetup(ByRef filename As String)
+        Dim xmlFilename As String
+        xmlFilename = filename
+        xmlFilename = xmlFilename.Replace("UNC\", "\\")
+        xmlFilename = xmlFilename.Replace("\\?\", String.Empty)
+        If _xXMLHASHDOC.DocumentElement.Item(convertMD5toXmlSavableString(xmlFilename)) Is Nothing Then
+            Dim el_tmp As System.Xml.XmlNode = _xXMLHASHDOC.CreateElement(convertMD5toXmlSavableString(xmlFilename))
+            el_tmp.InnerXml = getMD5HashOfFile(xmlFilename)
+            _xXMLHASHDOC.DocumentElement.AppendChild(el_tmp)
+        Else
+            _xXMLHASHDOC.DocumentElement.Item(convertMD5toXmlSavableString(xmlFilename)).InnerXml = getMD5HashOfFile(xmlFilename)
+        End If
+
+    End Sub
+#End Region
+
+#Region "CloneNTFSMetadata"
+
+    Private Sub cbxCloneNTFSMetadata_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        SettingsFile.setKeyValueBoolean("StartRunningTask", Me.cbxCloneNTFSMetadata.Checked)
+    End Sub
+
+#End Region
+
+End Class
