@@ -23,19 +23,28 @@ Partial Public Class PelneVel
     Friend WithEvents menuAutoBackupSettings As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents nfSystemTrayStatus As System.Windows.Forms.NotifyIcon
 
-    Private Sub btnOptions_click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private rm As System.Resources.ResourceManager = My.Resources.ResourceManager
+    Private opXML As backupXML
+    Private curbackupthread As Thread
+    Private backupThreadsList As ArrayList
+    Private isBusyLoading As Boolean
+    Private blnAutorunCheckforSetup As Boolean
+    Private xdStartupForRestore As New Xml.XmlDocument
+    Delegate Sub SafeCallDelegate()
+
+    Private Sub btnOptions_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsToolStripMenuItem.Click
         My.Forms.Options.ShowDialog()
     End Sub
 
-    Private Sub btnOpenSetupXML_click(ByVal sender As Object, ByVal e As System.EventArgs)
-        dlgOpen.Filter = rm.GetString("DIALOG_SELECT_XML")
-        dlgOpen.InitialDirectory = GetDirectoryRoot(getHKEYValueString(rm.GetString("REGKEY_XML_SETUP_LAST_LOCATION")))
+    Private Sub btnOpenSetupXML_click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
+        SaveFileDialog1.Filter = rm.GetString("DIALOG_SELECT_XML")
+        SaveFileDialog1.InitialDirectory = CheckRoutineBackupDir(getHKEYValueString(rm.GetString("REGKEY_XML_SETUP_LAST_LOCATION")))
 
-        Dim dlgDialogResult As DialogResult = dlgOpen.ShowDialog()
-        If dlgDialogResult = DialogResult.OK AndAlso dlgOpen.FileName <> String.Empty Then
-            opXML.strXMLFile = dlgOpen.FileName
+        Dim dlgDialogResult As DialogResult = SaveFileDialog1.ShowDialog()
+        If dlgDialogResult = DialogResult.OK AndAlso SaveFileDialog1.FileName <> String.Empty Then
+            opXML.strXMLFile = SaveFileDialog1.FileName
             refreshSetupFileName()
-            setHKEYValueString(rm.GetString("REGKEY_XML_SETUP_LAST_LOCATION"), dlgOpen.FileName.Substring(0, dlgOpen.FileName.LastIndexOf("\")))
+            setHKEYValueString(rm.GetString("REGKEY_XML_SETUP_LAST_LOCATION"), SaveFileDialog1.FileName.Substring(0, SaveFileDialog1.FileName.LastIndexOf("\")))
         End If
     End Sub
     Private Sub btnCLOSE_click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -97,12 +106,12 @@ Partial Public Class PelneVel
 
         loadSetup()
 
-        ' This needs txtFileDest, which loadSetup fills. The tag is set to 1 only when the
+        ' This needs TextBox_DestinationDirectory, which loadSetup fills. The tag is set to 1 only when the
         ' destination exists, so the message returns at every start until a valid destination is
         ' saved.
         If opXML.strFileGetValueFromXML(rm.GetString("OPTION_AUTORUN_BACKUP_CHECKED_XML_TAG"), 0) < 1 Then
             MessageBox.Show(rm.GetString("AUTORUN_CHECK_MESSAGE_BOX"))
-            If My.Computer.FileSystem.DirectoryExists(txtFileDest.Text) Then
+            If My.Computer.FileSystem.DirectoryExists(TextBox_DestinationDirectory.Text) Then
                 opXML.strFilePutValueInXML(rm.GetString("OPTION_AUTORUN_BACKUP_CHECKED_XML_TAG"), 1)
                 opXML.SaveFile()
             End If
@@ -112,7 +121,7 @@ Partial Public Class PelneVel
 
         blnAutorunCheckforSetup = False
 
-        lblSetupStatus.Text = rm.GetString("SETUP_STATUS_NO_BACKUP_IN_PROGRESS")
+        lblStatus.Text = rm.GetString("SETUP_STATUS_NO_BACKUP_IN_PROGRESS")
 
         btnStop.Enabled = False
         If StrSetting <> String.Empty Then
@@ -120,24 +129,24 @@ Partial Public Class PelneVel
             ' two characters long.
             Select Case StrSetting.Substring(0, 2)
                 Case rm.GetString("LASTRUN_BACKUP_YES")
-                    lblSetupStatus.Text = rm.GetString("LAST_BACKUP_FILES_DATA_BACKUP_COMPLETE_STARTUP")
+                    lblStatus.Text = rm.GetString("LAST_BACKUP_FILES_DATA_BACKUP_COMPLETE_STARTUP")
                     blnAutorunCheckforSetup = True
 
                 Case rm.GetString("LASTRUN_SPECIAL_TESTRUN_YES")
-                    lblSetupStatus.Text = rm.GetString("LAST_BACKUP_FILES_DATA_BACKUP_COMPLETE_STARTUP")
+                    lblStatus.Text = rm.GetString("LAST_BACKUP_FILES_DATA_BACKUP_COMPLETE_STARTUP")
                     blnAutorunCheckforSetup = True
             End Select
         End If
 
-        lblSetupStatus.Text = rm.GetString("NO_ACTIVITY")
+        lblStatus.Text = rm.GetString("NO_ACTIVITY")
 
         backupThreadsList = New ArrayList
         ' Adding the icon to components means it is disposed with the form.
-        nfSystemTrayStatus = New NotifyIcon(components)
-        nfSystemTrayStatus.Icon = GetPelneVelWindowsIconWarning()
-        nfSystemTrayStatus.Text = rm.GetString("SYSTEM_TRAY_TOOLTIP_TEXT") & String.Format(rm.GetString("VERSION_DISPLAY_VERSION"), My.Application.Info.Version.ToString)
-        nfSystemTrayStatus.Visible = True
-        nfSystemTrayStatus.ContextMenuStrip = menuAutoBackupTask
+        TSRnotifyIcon = New NotifyIcon(components)
+        TSRnotifyIcon.Icon = GetPelneVelWindowsIconWarning()
+        TSRnotifyIcon.Text = rm.GetString("SYSTEM_TRAY_TOOLTIP_TEXT") & String.Format(rm.GetString("VERSION_DISPLAY_VERSION"), My.Application.Info.Version.ToString)
+        TSRnotifyIcon.Visible = True
+        TSRnotifyIcon.ContextMenuStrip = ContextMenuStrip_TrayIcon
 
         ' The timer starts only if loadSetup checked chkMasterRunEnable from the setup file.
         If chkMasterRunEnable.Checked = True Then
@@ -152,7 +161,7 @@ Partial Public Class PelneVel
         ' "C:\a;;C:\b" adds two directories.
         For Each strDir As String In strDirectories.Split(";")
             If strDir <> String.Empty Then
-                addDirectory(strDir)
+                parseSpecForAddBackDirectory(strDir)
             End If
         Next ' directoriies
 
@@ -160,13 +169,13 @@ Partial Public Class PelneVel
         Dim strExcludedDirectories As String = opXML.strFileGetValueFromXML(rm.GetString("EXCLUDED_DIRECTORIES_FILE_NAME"))
         For Each strEXdir As String In strExcludedDirectories.Split(";")
             If strEXdir <> String.Empty Then
-                addExcludedDirectory(strEXdir)
+                parseSpecForExcludedDirectory(strEXdir)
             End If
         Next ' directoriies
 
 
 
-        txtFileDest.Text = opXML.strFileGetValueFromXML(rm.GetString("BACKUP_DESINATION_DIRECTORY"))
+        TextBox_DestinationDirectory.Text = opXML.strFileGetValueFromXML(rm.GetString("BACKUP_DESINATION_DIRECTORY"))
 
         If opXML.strFileGetValueFromXML(rm.GetString("OPTION_EXCLUDE_WMP_MEDIA")) = rm.GetString("STRING_YES") Then
             optExcludeWMP.Checked = True
@@ -269,8 +278,8 @@ Partial Public Class PelneVel
         Try
             ' The restore log is read from the backup destination. A missing, unreadable or
             ' malformed file falls back to the empty document from resources.
-            If My.Computer.FileSystem.FileExists(txtFileDest.Text & rm.GetString("PELNEVEL_LOG_XML")) = True Then
-                xdStartupForRestore.Load(txtFileDest.Text & rm.GetString("PELNEVEL_LOG_XML"))
+            If My.Computer.FileSystem.FileExists(TextBox_DestinationDirectory.Text & rm.GetString("PELNEVEL_LOG_XML")) = True Then
+                xdStartupForRestore.Load(TextBox_DestinationDirectory.Text & rm.GetString("PELNEVEL_LOG_XML"))
             Else
                 xdStartupForRestore.LoadXml(rm.GetString("EMPTY_XML_STARTUP_RESTORE"))
             End If
@@ -348,39 +357,39 @@ Partial Public Class PelneVel
         optRegistry = Nothing
     End Sub
 
-    Private Sub btnClearCurrent_click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnClearCurrent_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
         opXML.SaveFile()
         refreshSetupFileName()
     End Sub
-    Private Sub btnLoadSetupXML_click(ByVal sender As Object, ByVal e As System.EventArgs)
-        dlgOpenSetup.Filter = rm.GetString("DIALOG_SELECT_XML")
-        dlgOpenSetup.InitialDirectory = GetDirectoryRoot(getHKEYValueString(rm.GetString("REGKEY_XML_SETUP_LAST_LOCATION")))
+    Private Sub btnLoadSetupXML_click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
+        OpenFileDialog.Filter = rm.GetString("DIALOG_SELECT_XML")
+        OpenFileDialog.InitialDirectory = CheckRoutineBackupDir(getHKEYValueString(rm.GetString("REGKEY_XML_SETUP_LAST_LOCATION")))
 
-        Dim dlgDialogResult As DialogResult = dlgOpenSetup.ShowDialog()
-        If dlgDialogResult = DialogResult.OK AndAlso dlgOpenSetup.FileName <> String.Empty Then
-            ' The lists are cleared first because addDirectory and addExcludedDirectory append to
+        Dim dlgDialogResult As DialogResult = OpenFileDialog.ShowDialog()
+        If dlgDialogResult = DialogResult.OK AndAlso OpenFileDialog.FileName <> String.Empty Then
+            ' The lists are cleared first because parseSpecForAddBackDirectory and parseSpecForExcludedDirectory append to
             ' them.
-            lstDirectory.Items.Clear()
-            lstExcludeList.Items.Clear()
+            ListBox_DirectoriesToBackup.Items.Clear()
+            ListBox_ExcludedDirs.Items.Clear()
             ' Only the folder part is remembered. For example, "C:\Setups\home.xml" gives
             ' "C:\Setups".
-            setHKEYValueString(rm.GetString("REGKEY_XML_SETUP_LAST_LOCATION"), dlgOpenSetup.FileName.Substring(0, dlgOpenSetup.FileName.LastIndexOf("\")))
-            opXML.LoadFile(dlgOpenSetup.FileName)
+            setHKEYValueString(rm.GetString("REGKEY_XML_SETUP_LAST_LOCATION"), OpenFileDialog.FileName.Substring(0, OpenFileDialog.FileName.LastIndexOf("\")))
+            opXML.LoadFile(OpenFileDialog.FileName)
             ' The setup is marked modified so that it is saved when the form closes.
             opXML.isModified = True
             loadSetup()
         End If
     End Sub
-    Private Sub btnNewSetup_click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        lstDirectory.Items.Clear()
-        lstExcludeList.Items.Clear()
+    Private Sub btnNewSetup_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
+        ListBox_DirectoriesToBackup.Items.Clear()
+        ListBox_ExcludedDirs.Items.Clear()
 
 
         opXML = New backupXML()
         opXML.isModified = False
         refreshSetupDirectories()
     End Sub
-    Private Sub btnAddDirectory_click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAddDirectory_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_AddDir.Click
         ' The directory list cannot change while the scan timer runs.
         If tmrScanAndask.Enabled = True Then
             Exit Sub
@@ -399,7 +408,7 @@ Partial Public Class PelneVel
             strDir = frmMyFolder.strSelectedDirectory
             '
             If My.Computer.FileSystem.DirectoryExists(strDir) = True Then
-                addDirectory(strDir)
+                parseSpecForAddBackDirectory(strDir)
             End If
         End If
         ' The list is saved and checked even when the dialog was cancelled, so the button states
@@ -409,16 +418,16 @@ Partial Public Class PelneVel
         refreshSetupDirectories()
     End Sub
 
-    Private Sub btnRemoveDirectory_click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRemoveDirectory_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Remove.Click
         ' A selection is required. With SelectedIndex -1, RemoveAt throws.
         ' checkAddRemoveButtonStatus enables this button only while an entry is selected.
-        lstDirectory.Items.RemoveAt(lstDirectory.SelectedIndex)
+        ListBox_DirectoriesToBackup.Items.RemoveAt(ListBox_DirectoriesToBackup.SelectedIndex)
         SaveFromDirectoriesToSetup()
         checkAddRemoveButtonStatus()
         refreshSetupDirectories()
     End Sub
 
-    Private Sub lstDirectory_onSelectChange(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lstDirectory_onSelectChange(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox_DirectoriesToBackup.SelectedIndexChanged
         checkAddRemoveButtonStatus()
     End Sub
 
@@ -427,15 +436,15 @@ Partial Public Class PelneVel
         If isBusyLoading = True Then
             Exit Sub
         End If
-        If lstDirectory.SelectedIndex >= 0 Then
-            btnJobRemove.Enabled = True
+        If ListBox_DirectoriesToBackup.SelectedIndex >= 0 Then
+            Button_Remove.Enabled = True
         Else
-            btnJobRemove.Enabled = False
+            Button_Remove.Enabled = False
         End If
-        If lstExcludeList.SelectedIndex >= 0 Then
-            btnExcludeRemove.Enabled = True
+        If ListBox_ExcludedDirs.SelectedIndex >= 0 Then
+            Button_RemoveExcluded.Enabled = True
         Else
-            btnExcludeRemove.Enabled = False
+            Button_RemoveExcluded.Enabled = False
         End If
     End Sub
 
@@ -444,11 +453,11 @@ Partial Public Class PelneVel
         Dim strTemp As String = String.Empty
         ' The join must match the ";" split in loadSetup. A path that contains ";" would come back
         ' as two entries.
-        For ipos = 0 To lstExcludeList.Items.Count - 1
+        For ipos = 0 To ListBox_ExcludedDirs.Items.Count - 1
             If strTemp <> String.Empty Then
                 strTemp = strTemp & ";"
             End If
-            strTemp = strTemp & lstExcludeList.Items.Item(ipos).ToString()
+            strTemp = strTemp & ListBox_ExcludedDirs.Items.Item(ipos).ToString()
         Next
         opXML.strFilePutValueInXML(rm.GetString("EXCLUDED_DIRECTORIES_FILE_NAME"), strTemp)
     End Sub
@@ -456,16 +465,16 @@ Partial Public Class PelneVel
 
     Public Sub SaveFromDirectoriesToSetup()
         Dim strTemp As String = String.Empty
-        For ipos = 0 To lstDirectory.Items.Count - 1
+        For ipos = 0 To ListBox_DirectoriesToBackup.Items.Count - 1
             If strTemp <> String.Empty Then
                 strTemp = strTemp & ";"
             End If
-            strTemp = strTemp & lstDirectory.Items.Item(ipos).ToString()
+            strTemp = strTemp & ListBox_DirectoriesToBackup.Items.Item(ipos).ToString()
         Next
         opXML.strFilePutValueInXML(rm.GetString("BACKUP_DIRECTORIES_FILE_NAME"), strTemp)
     End Sub
 
-    Private Sub btnBrowseDest_click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnBrowseDest_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_ChangeDestination.Click
         If tmrScanAndask.Enabled = True Then
             Exit Sub
         End If
@@ -474,8 +483,8 @@ Partial Public Class PelneVel
         Dim dlgDialogResult As DialogResult
         Dim frmMyFolder As New SelectDirectory
         '
-        If txtFileDest.Text <> String.Empty Then
-            frmMyFolder.strSelectedDirectory = txtFileDest.Text
+        If TextBox_DestinationDirectory.Text <> String.Empty Then
+            frmMyFolder.strSelectedDirectory = TextBox_DestinationDirectory.Text
         End If
 
         dlgDialogResult = frmMyFolder.ShowDialog(Me)
@@ -484,19 +493,31 @@ Partial Public Class PelneVel
             strDir = frmMyFolder.strSelectedDirectory
             '
             If My.Computer.FileSystem.DirectoryExists(strDir) = True Then
-                txtFileDest.Text = strDir
+                TextBox_DestinationDirectory.Text = strDir
             End If
         End If
 
 
         ' After a cancelled dialog, the previous destination is written back unchanged.
-        opXML.strFilePutValueInXML(rm.GetString("BACKUP_DESINATION_DIRECTORY"), txtFileDest.Text)
+        opXML.strFilePutValueInXML(rm.GetString("BACKUP_DESINATION_DIRECTORY"), TextBox_DestinationDirectory.Text)
         refreshSetupDirectories()
     End Sub
 
-    Private Sub optExcludeWMP_Checked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub optExcludeWMP_Checked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optExcludeWMP.CheckedChanged
         opXML.strFilePutValueInXML(rm.GetString("OPTION_EXCLUDE_WMP_MEDIA"), optExcludeWMP.Checked)
     End Sub
+    Private Sub refreshSetupFileName()
+        Label_Description.Text = opXML.strXMLFile
+    End Sub
+
+    Private Function GetPelneVelWindowsIconWarning() As Icon
+        Return SystemIcons.Warning
+    End Function
+
+    Private Sub convertSettingsToLanguage(ByVal text As String)
+        btnStop.Text = text
+    End Sub
+
     Private Sub refreshSetupDirectories()
         ' The threshold and the two progress options exclude each other: when one side is enabled,
         ' the other is disabled.
@@ -512,9 +533,9 @@ Partial Public Class PelneVel
             chkIncludeNoSelectedDirectoriesToIncrementalArchive.Enabled = True
         End If
         If checkSetupStartTimerButton() = True Then
-            btnAutorunBackup.Enabled = True
+            Button_StartBackup.Enabled = True
         Else
-            btnAutorunBackup.Enabled = False
+            Button_StartBackup.Enabled = False
         End If
     End Sub
     ''' <summary>
@@ -522,17 +543,17 @@ Partial Public Class PelneVel
     ''' with at least one directory and an existing destination folder.
     ''' </summary>
     Private Function checkSetupStartTimerButton() As Boolean
-        lblAutorunError.Text = String.Empty
-        If lstDirectory.Items.Count = 0 Then
-            lblAutorunError.Text = rm.GetString("START_TIMER_BUTTON_USER_MESSAGE_1")
+        Label_ErrorDesc.Text = String.Empty
+        If ListBox_DirectoriesToBackup.Items.Count = 0 Then
+            Label_ErrorDesc.Text = rm.GetString("START_TIMER_BUTTON_USER_MESSAGE_1")
             Return False
         End If
-        If txtFileDest.Text = String.Empty Then
-            lblAutorunError.Text = rm.GetString("START_TIMER_BUTTON_USER_MESSAGE_2")
+        If TextBox_DestinationDirectory.Text = String.Empty Then
+            Label_ErrorDesc.Text = rm.GetString("START_TIMER_BUTTON_USER_MESSAGE_2")
             Return False
         End If
-        If My.Computer.FileSystem.DirectoryExists(txtFileDest.Text) = False Then
-            lblAutorunError.Text = rm.GetString("START_TIMER_BUTTON_USER_MESSAGE_3")
+        If My.Computer.FileSystem.DirectoryExists(TextBox_DestinationDirectory.Text) = False Then
+            Label_ErrorDesc.Text = rm.GetString("START_TIMER_BUTTON_USER_MESSAGE_3")
             Return False
         End If
         Return True
@@ -542,31 +563,31 @@ Partial Public Class PelneVel
         tmrPauseQuit.Enabled = False
         tmrPauseQuit.Stop()
         ' The tray icon goes back to the warning icon when a backup stops.
-        nfSystemTrayStatus.Icon = GetPelneVelWindowsIconWarning()
-        pbCompression.Stop()
-        pbCompression.Enabled = False
+        TSRnotifyIcon.Icon = GetPelneVelWindowsIconWarning()
+        Animation_Timer.Stop()
+        Animation_Timer.Enabled = False
 
-        btnOpenSetup.Enabled = True
-        btnJobAdd.Enabled = True
+        OpenToolStripMenuItem.Enabled = True
+        Button_AddDir.Enabled = True
 
         ' These enables are unconditional. The refreshSetupDirectories and
         ' checkAddRemoveButtonStatus calls at the end then recompute the autorun and remove
         ' buttons, so they must stay last.
-        btnJobRemove.Enabled = True
-        btnAutorunBackup.Enabled = True
+        Button_Remove.Enabled = True
+        Button_StartBackup.Enabled = True
 
-        btnExcludeAdd.Enabled = True
-        btnExcludeRemove.Enabled = True
-        btnFileDest.Enabled = True
-        btnFileSource.Enabled = True
+        Button_AddExcluded.Enabled = True
+        Button_RemoveExcluded.Enabled = True
+        Button_ChangeDestination.Enabled = True
+        Button_AddWindowsDefaultDirs.Enabled = True
         optFileEnable.Enabled = True
         grpFileBackupSelection.Enabled = True
 
 
-        lblSetupStatus.Text = rm.GetString("NO_ACTIVITY")
+        lblStatus.Text = rm.GetString("NO_ACTIVITY")
         convertSettingsToLanguage(rm.GetString("BUTTON_STOP_SHOW_HISTORY"))
-        btnAutorunBackup.Text = rm.GetString("BUTTON_SETUP_IDLE")
-        menuAutoBackupTask.Items.Item(0).Text = rm.GetString("CONTEXT_MENU_AUTOBACKUP_TASK")
+        Button_StartBackup.Text = rm.GetString("BUTTON_SETUP_IDLE")
+        ContextMenuStrip_TrayIcon.Items.Item(0).Text = rm.GetString("CONTEXT_MENU_AUTOBACKUP_TASK")
         refreshSetupDirectories()
         checkAddRemoveButtonStatus()
     End Sub

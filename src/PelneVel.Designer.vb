@@ -11,10 +11,10 @@ Partial Class PelneVel
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator
+        Me.toolStripSeparator = New System.Windows.Forms.ToolStripSeparator
         Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SaveAsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripSeparator
+        Me.toolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.BToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -23,7 +23,7 @@ Partial Class PelneVel
         Me.mn_logo = New System.Windows.Forms.ToolStripMenuItem
         Me.mn_site = New System.Windows.Forms.ToolStripMenuItem
         Me.OpenFileDialog = New System.Windows.Forms.OpenFileDialog
-        Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog
+        Me.FolderBrowserDialoga = New System.Windows.Forms.FolderBrowserDialog
         Me.GroupBox4 = New System.Windows.Forms.GroupBox
         Me.bt_backup = New System.Windows.Forms.Button
         Me.bt_restore = New System.Windows.Forms.Button
@@ -53,7 +53,7 @@ Partial Class PelneVel
         Me.ckb_terminate = New System.Windows.Forms.CheckBox
         Me.ckb_abort = New System.Windows.Forms.CheckBox
         Me.ls_smali = New System.Windows.Forms.ListBox
-        Me.TabControl1 = New System.Windows.Forms.TabControl
+        Me.Main_TabControl = New System.Windows.Forms.TabControl
         Me.Page_1 = New System.Windows.Forms.TabPage
         Me.Page_2 = New System.Windows.Forms.TabPage
         Me.GroupBox8 = New System.Windows.Forms.GroupBox
@@ -103,12 +103,102 @@ Partial Class PelneVel
         Me.ContextMenuStrip3 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.CopyPathToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CopyPathToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.Backup_TabPage = New System.Windows.Forms.TabPage
+        Me.GroupBox_SourceDir = New System.Windows.Forms.GroupBox
+        Me.ListBox_DirectoriesToBackup = New System.Windows.Forms.ListBox
+        Me.Button_AddDir = New System.Windows.Forms.Button
+        Me.Button_Remove = New System.Windows.Forms.Button
+        Me.Button_AddWindowsDefaultDirs = New System.Windows.Forms.Button
+        Me.Label_ExcludedDirs = New System.Windows.Forms.Label
+        Me.ListBox_ExcludedDirs = New System.Windows.Forms.ListBox
+        Me.Button_AddExcluded = New System.Windows.Forms.Button
+        Me.Button_RemoveExcluded = New System.Windows.Forms.Button
+        Me.Button_AutoAddExcludedWindowsDirs = New System.Windows.Forms.Button
+        Me.lblBackupDir = New System.Windows.Forms.Label
+        Me.TextBox_DestinationDirectory = New System.Windows.Forms.TextBox
+        Me.Button_ChangeDestination = New System.Windows.Forms.Button
+        Me.Button_StartBackup = New System.Windows.Forms.Button
+        Me.Label_ErrorDesc = New System.Windows.Forms.Label
+        Me.lblStatus = New System.Windows.Forms.Label
+        Me.Label_Description = New System.Windows.Forms.Label
+        Me.pctStatus = New System.Windows.Forms.PictureBox
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.FilesLocated_Label = New System.Windows.Forms.Label
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.FilesScanned_Label = New System.Windows.Forms.Label
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.FilesCopied_Label = New System.Windows.Forms.Label
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.FilesErrors_Label = New System.Windows.Forms.Label
+        Me.Label12 = New System.Windows.Forms.Label
+        Me.DirectoriesScanned_Label = New System.Windows.Forms.Label
+        Me.cmdSetBackupServer = New System.Windows.Forms.Button
+        Me.cmdOpenRoutineBackupDir = New System.Windows.Forms.LinkLabel
+        Me.lblInfo = New System.Windows.Forms.LinkLabel
+        Me.Options_TabPage = New System.Windows.Forms.TabPage
+        Me.GroupBox_Log = New System.Windows.Forms.GroupBox
+        Me.LogScanned_CheckBox = New System.Windows.Forms.CheckBox
+        Me.LogCopied_CheckBox = New System.Windows.Forms.CheckBox
+        Me.LogSkipped_CheckBox = New System.Windows.Forms.CheckBox
+        Me.LogErrors_CheckBox = New System.Windows.Forms.CheckBox
+        Me.LogToFile_CheckBox = New System.Windows.Forms.CheckBox
+        Me.GroupBox_ContinueslyBackup = New System.Windows.Forms.GroupBox
+        Me.CheckBox_ContinuouslyBackup = New System.Windows.Forms.CheckBox
+        Me.Label_CopyChangedFilesEvery = New System.Windows.Forms.Label
+        Me.NumericUpDown_RunEveryMinutes = New System.Windows.Forms.NumericUpDown
+        Me.RadioButton_Second = New System.Windows.Forms.RadioButton
+        Me.RadioButton_Minutes = New System.Windows.Forms.RadioButton
+        Me.GroupBox_StartupShutDown = New System.Windows.Forms.GroupBox
+        Me.CheckBox_Shutdown = New System.Windows.Forms.CheckBox
+        Me.CheckBox_ExitWhenDone = New System.Windows.Forms.CheckBox
+        Me.CheckBox_RunAtStartup = New System.Windows.Forms.CheckBox
+        Me.GroupBox_Options = New System.Windows.Forms.GroupBox
+        Me.CheckBox_BackupEvenIfCompared = New System.Windows.Forms.CheckBox
+        Me.LowPriority_CheckBox = New System.Windows.Forms.CheckBox
+        Me.optExcludeWMP = New System.Windows.Forms.CheckBox
+        Me.optExcludeITunes = New System.Windows.Forms.CheckBox
+        Me.opExcludeFiles = New System.Windows.Forms.CheckBox
+        Me.optExcludeEmailFiles = New System.Windows.Forms.CheckBox
+        Me.optExcludeHiddenFiles = New System.Windows.Forms.CheckBox
+        Me.optExcludeSystemFiles = New System.Windows.Forms.CheckBox
+        Me.chkExcludeTemporaryFiles = New System.Windows.Forms.CheckBox
+        Me.chkEncryption = New System.Windows.Forms.CheckBox
+        Me.chkMasterRunEnable = New System.Windows.Forms.CheckBox
+        Me.chkOverRideProgress = New System.Windows.Forms.CheckBox
+        Me.chkCompress = New System.Windows.Forms.CheckBox
+        Me.chkAutomaticDeleteOldArchives = New System.Windows.Forms.CheckBox
+        Me.chkIncludeNoSelectedDirectoriesToIncrementalArchive = New System.Windows.Forms.CheckBox
+        Me.numDeleteOldArchivesWhenDiskThreshold = New System.Windows.Forms.NumericUpDown
+        Me.grpFileBackupSelection = New System.Windows.Forms.GroupBox
+        Me.optFileEnable = New System.Windows.Forms.RadioButton
+        Me.optFileIncremental = New System.Windows.Forms.RadioButton
+        Me.optFileDisable = New System.Windows.Forms.RadioButton
+        Me.Log_TabPage = New System.Windows.Forms.TabPage
+        Me.ListBox_Log = New System.Windows.Forms.ListBox
+        Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.RegisterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.EmailSupportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ContextMenuStrip_TrayIcon = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.ToolStripMenuItem_StartStop = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripMenuItem_ExitProgram = New System.Windows.Forms.ToolStripMenuItem
+        Me.btnStop = New System.Windows.Forms.Button
+        Me.btnShowStartup = New System.Windows.Forms.Button
+        Me.btnStartupFilesBackupAndClean = New System.Windows.Forms.Button
+        Me.btnStartupFilesUndo = New System.Windows.Forms.Button
+        Me.pnlVIEWSTARTUPLOG = New System.Windows.Forms.Panel
+        Me.Animation_Timer = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer_WatchCopy = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer_ShutDown = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer_Exit = New System.Windows.Forms.Timer(Me.components)
+        Me.tmrPauseQuit = New System.Windows.Forms.Timer(Me.components)
+        Me.tmrScanAndask = New System.Windows.Forms.Timer(Me.components)
         Me.MenuStrip1.SuspendLayout()
         Me.GroupBox4.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
         Me.gb_codes.SuspendLayout()
-        Me.TabControl1.SuspendLayout()
+        Me.Main_TabControl.SuspendLayout()
         Me.Page_1.SuspendLayout()
         Me.Page_2.SuspendLayout()
         Me.GroupBox8.SuspendLayout()
@@ -119,11 +209,23 @@ Partial Class PelneVel
         Me.Panel1.SuspendLayout()
         Me.GroupBox6.SuspendLayout()
         Me.ContextMenuStrip3.SuspendLayout()
+        Me.Backup_TabPage.SuspendLayout()
+        Me.GroupBox_SourceDir.SuspendLayout()
+        Me.Options_TabPage.SuspendLayout()
+        Me.GroupBox_Log.SuspendLayout()
+        Me.GroupBox_ContinueslyBackup.SuspendLayout()
+        Me.GroupBox_StartupShutDown.SuspendLayout()
+        Me.GroupBox_Options.SuspendLayout()
+        Me.grpFileBackupSelection.SuspendLayout()
+        Me.Log_TabPage.SuspendLayout()
+        CType(Me.NumericUpDown_RunEveryMinutes, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.numDeleteOldArchivesWhenDiskThreshold, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.ContextMenuStrip_TrayIcon.SuspendLayout()
         Me.SuspendLayout()
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.AToolStripMenuItem, Me.BToolStripMenuItem, Me.lb_status, Me.la_version})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.OptionsToolStripMenuItem, Me.HelpToolStripMenuItem, Me.AToolStripMenuItem, Me.BToolStripMenuItem, Me.lb_status, Me.la_version})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(712, 24)
@@ -132,7 +234,7 @@ Partial Class PelneVel
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem, Me.OpenToolStripMenuItem, Me.ToolStripMenuItem1, Me.SaveToolStripMenuItem, Me.SaveAsToolStripMenuItem, Me.ToolStripMenuItem2, Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem, Me.OpenToolStripMenuItem, Me.toolStripSeparator, Me.SaveToolStripMenuItem, Me.SaveAsToolStripMenuItem, Me.toolStripSeparator2, Me.ExitToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.FileToolStripMenuItem.Text = "File"
@@ -155,10 +257,10 @@ Partial Class PelneVel
         Me.OpenToolStripMenuItem.Size = New System.Drawing.Size(146, 22)
         Me.OpenToolStripMenuItem.Text = "Open..."
         '
-        'ToolStripMenuItem1
+        'toolStripSeparator
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(143, 6)
+        Me.toolStripSeparator.Name = "toolStripSeparator"
+        Me.toolStripSeparator.Size = New System.Drawing.Size(143, 6)
         '
         'SaveToolStripMenuItem
         '
@@ -175,10 +277,10 @@ Partial Class PelneVel
         Me.SaveAsToolStripMenuItem.Size = New System.Drawing.Size(146, 22)
         Me.SaveAsToolStripMenuItem.Text = "Save As..."
         '
-        'ToolStripMenuItem2
+        'toolStripSeparator2
         '
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(143, 6)
+        Me.toolStripSeparator2.Name = "toolStripSeparator2"
+        Me.toolStripSeparator2.Size = New System.Drawing.Size(143, 6)
         '
         'ExitToolStripMenuItem
         '
@@ -563,19 +665,22 @@ Partial Class PelneVel
         Me.ls_smali.Size = New System.Drawing.Size(654, 307)
         Me.ls_smali.TabIndex = 20
         '
-        'TabControl1
+        'Main_TabControl
         '
-        Me.TabControl1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.Main_TabControl.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.TabControl1.Controls.Add(Me.Page_1)
-        Me.TabControl1.Controls.Add(Me.Page_2)
-        Me.TabControl1.Controls.Add(Me.TabPage3)
-        Me.TabControl1.Location = New System.Drawing.Point(12, 27)
-        Me.TabControl1.Name = "TabControl1"
-        Me.TabControl1.SelectedIndex = 0
-        Me.TabControl1.Size = New System.Drawing.Size(688, 482)
-        Me.TabControl1.TabIndex = 21
+        Me.Main_TabControl.Controls.Add(Me.Backup_TabPage)
+        Me.Main_TabControl.Controls.Add(Me.Options_TabPage)
+        Me.Main_TabControl.Controls.Add(Me.Log_TabPage)
+        Me.Main_TabControl.Controls.Add(Me.Page_1)
+        Me.Main_TabControl.Controls.Add(Me.Page_2)
+        Me.Main_TabControl.Controls.Add(Me.TabPage3)
+        Me.Main_TabControl.Location = New System.Drawing.Point(12, 27)
+        Me.Main_TabControl.Name = "Main_TabControl"
+        Me.Main_TabControl.SelectedIndex = 0
+        Me.Main_TabControl.Size = New System.Drawing.Size(688, 482)
+        Me.Main_TabControl.TabIndex = 21
         '
         'Page_1
         '
@@ -1035,6 +1140,7 @@ Partial Class PelneVel
         'Timer1
         '
         Me.Timer1.Interval = 1000
+        Me.Timer1.Enabled = True
         '
         'timer_read
         '
@@ -1058,13 +1164,793 @@ Partial Class PelneVel
         Me.CopyPathToolStripMenuItem1.Size = New System.Drawing.Size(140, 22)
         Me.CopyPathToolStripMenuItem1.Text = "Copy Path"
         '
+        'Backup_TabPage
+        '
+        Me.Backup_TabPage.Controls.Add(Me.GroupBox_SourceDir)
+        Me.Backup_TabPage.Controls.Add(Me.lblBackupDir)
+        Me.Backup_TabPage.Controls.Add(Me.TextBox_DestinationDirectory)
+        Me.Backup_TabPage.Controls.Add(Me.Button_ChangeDestination)
+        Me.Backup_TabPage.Controls.Add(Me.Button_StartBackup)
+        Me.Backup_TabPage.Controls.Add(Me.Label_ErrorDesc)
+        Me.Backup_TabPage.Controls.Add(Me.lblStatus)
+        Me.Backup_TabPage.Controls.Add(Me.Label_Description)
+        Me.Backup_TabPage.Controls.Add(Me.pctStatus)
+        Me.Backup_TabPage.Controls.Add(Me.Label1)
+        Me.Backup_TabPage.Controls.Add(Me.FilesLocated_Label)
+        Me.Backup_TabPage.Controls.Add(Me.Label2)
+        Me.Backup_TabPage.Controls.Add(Me.FilesScanned_Label)
+        Me.Backup_TabPage.Controls.Add(Me.Label3)
+        Me.Backup_TabPage.Controls.Add(Me.FilesCopied_Label)
+        Me.Backup_TabPage.Controls.Add(Me.Label4)
+        Me.Backup_TabPage.Controls.Add(Me.FilesErrors_Label)
+        Me.Backup_TabPage.Controls.Add(Me.Label12)
+        Me.Backup_TabPage.Controls.Add(Me.DirectoriesScanned_Label)
+        Me.Backup_TabPage.Controls.Add(Me.cmdSetBackupServer)
+        Me.Backup_TabPage.Controls.Add(Me.cmdOpenRoutineBackupDir)
+        Me.Backup_TabPage.Controls.Add(Me.lblInfo)
+        Me.Backup_TabPage.Location = New System.Drawing.Point(4, 22)
+        Me.Backup_TabPage.Name = "Backup_TabPage"
+        Me.Backup_TabPage.Size = New System.Drawing.Size(680, 456)
+        Me.Backup_TabPage.TabIndex = 0
+        Me.Backup_TabPage.Text = "Backup"
+        Me.Backup_TabPage.Padding = New System.Windows.Forms.Padding(3)
+        Me.Backup_TabPage.UseVisualStyleBackColor = True
+        '
+        'GroupBox_SourceDir
+        '
+        Me.GroupBox_SourceDir.Controls.Add(Me.ListBox_DirectoriesToBackup)
+        Me.GroupBox_SourceDir.Controls.Add(Me.Button_AddDir)
+        Me.GroupBox_SourceDir.Controls.Add(Me.Button_Remove)
+        Me.GroupBox_SourceDir.Controls.Add(Me.Button_AddWindowsDefaultDirs)
+        Me.GroupBox_SourceDir.Controls.Add(Me.Label_ExcludedDirs)
+        Me.GroupBox_SourceDir.Controls.Add(Me.ListBox_ExcludedDirs)
+        Me.GroupBox_SourceDir.Controls.Add(Me.Button_AddExcluded)
+        Me.GroupBox_SourceDir.Controls.Add(Me.Button_RemoveExcluded)
+        Me.GroupBox_SourceDir.Controls.Add(Me.Button_AutoAddExcludedWindowsDirs)
+        Me.GroupBox_SourceDir.Location = New System.Drawing.Point(6, 6)
+        Me.GroupBox_SourceDir.Name = "GroupBox_SourceDir"
+        Me.GroupBox_SourceDir.Size = New System.Drawing.Size(668, 250)
+        Me.GroupBox_SourceDir.TabIndex = 0
+        Me.GroupBox_SourceDir.Text = "Folders to back up"
+        Me.GroupBox_SourceDir.TabStop = False
+        '
+        'ListBox_DirectoriesToBackup
+        '
+        Me.ListBox_DirectoriesToBackup.Location = New System.Drawing.Point(6, 19)
+        Me.ListBox_DirectoriesToBackup.Name = "ListBox_DirectoriesToBackup"
+        Me.ListBox_DirectoriesToBackup.Size = New System.Drawing.Size(520, 95)
+        Me.ListBox_DirectoriesToBackup.TabIndex = 0
+        Me.ListBox_DirectoriesToBackup.FormattingEnabled = True
+        Me.ListBox_DirectoriesToBackup.HorizontalScrollbar = True
+        Me.ListBox_DirectoriesToBackup.IntegralHeight = False
+        '
+        'Button_AddDir
+        '
+        Me.Button_AddDir.Location = New System.Drawing.Point(532, 19)
+        Me.Button_AddDir.Name = "Button_AddDir"
+        Me.Button_AddDir.Size = New System.Drawing.Size(130, 23)
+        Me.Button_AddDir.TabIndex = 1
+        Me.Button_AddDir.Text = "Add folder..."
+        Me.Button_AddDir.UseVisualStyleBackColor = True
+        '
+        'Button_Remove
+        '
+        Me.Button_Remove.Location = New System.Drawing.Point(532, 48)
+        Me.Button_Remove.Name = "Button_Remove"
+        Me.Button_Remove.Size = New System.Drawing.Size(130, 23)
+        Me.Button_Remove.TabIndex = 2
+        Me.Button_Remove.Text = "Remove"
+        Me.Button_Remove.Enabled = False
+        Me.Button_Remove.UseVisualStyleBackColor = True
+        '
+        'Button_AddWindowsDefaultDirs
+        '
+        Me.Button_AddWindowsDefaultDirs.Location = New System.Drawing.Point(532, 77)
+        Me.Button_AddWindowsDefaultDirs.Name = "Button_AddWindowsDefaultDirs"
+        Me.Button_AddWindowsDefaultDirs.Size = New System.Drawing.Size(130, 23)
+        Me.Button_AddWindowsDefaultDirs.TabIndex = 3
+        Me.Button_AddWindowsDefaultDirs.Text = "Add default folders"
+        Me.Button_AddWindowsDefaultDirs.UseVisualStyleBackColor = True
+        '
+        'Label_ExcludedDirs
+        '
+        Me.Label_ExcludedDirs.Location = New System.Drawing.Point(6, 120)
+        Me.Label_ExcludedDirs.Name = "Label_ExcludedDirs"
+        Me.Label_ExcludedDirs.Size = New System.Drawing.Size(200, 13)
+        Me.Label_ExcludedDirs.TabIndex = 4
+        Me.Label_ExcludedDirs.Text = "Excluded folders:"
+        Me.Label_ExcludedDirs.AutoSize = True
+        '
+        'ListBox_ExcludedDirs
+        '
+        Me.ListBox_ExcludedDirs.Location = New System.Drawing.Point(6, 136)
+        Me.ListBox_ExcludedDirs.Name = "ListBox_ExcludedDirs"
+        Me.ListBox_ExcludedDirs.Size = New System.Drawing.Size(520, 95)
+        Me.ListBox_ExcludedDirs.TabIndex = 5
+        Me.ListBox_ExcludedDirs.FormattingEnabled = True
+        Me.ListBox_ExcludedDirs.HorizontalScrollbar = True
+        Me.ListBox_ExcludedDirs.IntegralHeight = False
+        '
+        'Button_AddExcluded
+        '
+        Me.Button_AddExcluded.Location = New System.Drawing.Point(532, 136)
+        Me.Button_AddExcluded.Name = "Button_AddExcluded"
+        Me.Button_AddExcluded.Size = New System.Drawing.Size(130, 23)
+        Me.Button_AddExcluded.TabIndex = 6
+        Me.Button_AddExcluded.Text = "Add excluded..."
+        Me.Button_AddExcluded.UseVisualStyleBackColor = True
+        '
+        'Button_RemoveExcluded
+        '
+        Me.Button_RemoveExcluded.Location = New System.Drawing.Point(532, 165)
+        Me.Button_RemoveExcluded.Name = "Button_RemoveExcluded"
+        Me.Button_RemoveExcluded.Size = New System.Drawing.Size(130, 23)
+        Me.Button_RemoveExcluded.TabIndex = 7
+        Me.Button_RemoveExcluded.Text = "Remove excluded"
+        Me.Button_RemoveExcluded.Enabled = False
+        Me.Button_RemoveExcluded.UseVisualStyleBackColor = True
+        '
+        'Button_AutoAddExcludedWindowsDirs
+        '
+        Me.Button_AutoAddExcludedWindowsDirs.Location = New System.Drawing.Point(532, 194)
+        Me.Button_AutoAddExcludedWindowsDirs.Name = "Button_AutoAddExcludedWindowsDirs"
+        Me.Button_AutoAddExcludedWindowsDirs.Size = New System.Drawing.Size(130, 23)
+        Me.Button_AutoAddExcludedWindowsDirs.TabIndex = 8
+        Me.Button_AutoAddExcludedWindowsDirs.Text = "Exclude system folders"
+        Me.Button_AutoAddExcludedWindowsDirs.UseVisualStyleBackColor = True
+        '
+        'lblBackupDir
+        '
+        Me.lblBackupDir.Location = New System.Drawing.Point(6, 268)
+        Me.lblBackupDir.Name = "lblBackupDir"
+        Me.lblBackupDir.Size = New System.Drawing.Size(98, 13)
+        Me.lblBackupDir.TabIndex = 1
+        Me.lblBackupDir.Text = "Destination folder:"
+        Me.lblBackupDir.AutoSize = True
+        '
+        'TextBox_DestinationDirectory
+        '
+        Me.TextBox_DestinationDirectory.Location = New System.Drawing.Point(110, 265)
+        Me.TextBox_DestinationDirectory.Name = "TextBox_DestinationDirectory"
+        Me.TextBox_DestinationDirectory.Size = New System.Drawing.Size(416, 20)
+        Me.TextBox_DestinationDirectory.TabIndex = 2
+        '
+        'Button_ChangeDestination
+        '
+        Me.Button_ChangeDestination.Location = New System.Drawing.Point(538, 263)
+        Me.Button_ChangeDestination.Name = "Button_ChangeDestination"
+        Me.Button_ChangeDestination.Size = New System.Drawing.Size(130, 23)
+        Me.Button_ChangeDestination.TabIndex = 3
+        Me.Button_ChangeDestination.Text = "Change..."
+        Me.Button_ChangeDestination.UseVisualStyleBackColor = True
+        '
+        'Button_StartBackup
+        '
+        Me.Button_StartBackup.Location = New System.Drawing.Point(6, 296)
+        Me.Button_StartBackup.Name = "Button_StartBackup"
+        Me.Button_StartBackup.Size = New System.Drawing.Size(130, 30)
+        Me.Button_StartBackup.TabIndex = 4
+        Me.Button_StartBackup.Text = "Start"
+        Me.Button_StartBackup.UseVisualStyleBackColor = True
+        '
+        'Label_ErrorDesc
+        '
+        Me.Label_ErrorDesc.Location = New System.Drawing.Point(142, 296)
+        Me.Label_ErrorDesc.Name = "Label_ErrorDesc"
+        Me.Label_ErrorDesc.Size = New System.Drawing.Size(384, 15)
+        Me.Label_ErrorDesc.TabIndex = 5
+        Me.Label_ErrorDesc.ForeColor = System.Drawing.Color.Red
+        '
+        'lblStatus
+        '
+        Me.lblStatus.Location = New System.Drawing.Point(142, 313)
+        Me.lblStatus.Name = "lblStatus"
+        Me.lblStatus.Size = New System.Drawing.Size(384, 15)
+        Me.lblStatus.TabIndex = 6
+        '
+        'Label_Description
+        '
+        Me.Label_Description.Location = New System.Drawing.Point(6, 334)
+        Me.Label_Description.Name = "Label_Description"
+        Me.Label_Description.Size = New System.Drawing.Size(520, 15)
+        Me.Label_Description.TabIndex = 7
+        '
+        'pctStatus
+        '
+        Me.pctStatus.Location = New System.Drawing.Point(538, 296)
+        Me.pctStatus.Name = "pctStatus"
+        Me.pctStatus.Size = New System.Drawing.Size(32, 32)
+        Me.pctStatus.TabIndex = 8
+        Me.pctStatus.TabStop = False
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(6, 360)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(110, 13)
+        Me.Label1.TabIndex = 9
+        Me.Label1.Text = "Files located:"
+        '
+        'FilesLocated_Label
+        '
+        Me.FilesLocated_Label.Location = New System.Drawing.Point(120, 360)
+        Me.FilesLocated_Label.Name = "FilesLocated_Label"
+        Me.FilesLocated_Label.Size = New System.Drawing.Size(80, 13)
+        Me.FilesLocated_Label.TabIndex = 10
+        Me.FilesLocated_Label.Text = "0"
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(6, 378)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(110, 13)
+        Me.Label2.TabIndex = 11
+        Me.Label2.Text = "Files scanned:"
+        '
+        'FilesScanned_Label
+        '
+        Me.FilesScanned_Label.Location = New System.Drawing.Point(120, 378)
+        Me.FilesScanned_Label.Name = "FilesScanned_Label"
+        Me.FilesScanned_Label.Size = New System.Drawing.Size(80, 13)
+        Me.FilesScanned_Label.TabIndex = 12
+        Me.FilesScanned_Label.Text = "0"
+        '
+        'Label3
+        '
+        Me.Label3.Location = New System.Drawing.Point(6, 396)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(110, 13)
+        Me.Label3.TabIndex = 13
+        Me.Label3.Text = "Files copied:"
+        '
+        'FilesCopied_Label
+        '
+        Me.FilesCopied_Label.Location = New System.Drawing.Point(120, 396)
+        Me.FilesCopied_Label.Name = "FilesCopied_Label"
+        Me.FilesCopied_Label.Size = New System.Drawing.Size(80, 13)
+        Me.FilesCopied_Label.TabIndex = 14
+        Me.FilesCopied_Label.Text = "0"
+        '
+        'Label4
+        '
+        Me.Label4.Location = New System.Drawing.Point(220, 360)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(110, 13)
+        Me.Label4.TabIndex = 15
+        Me.Label4.Text = "Files with errors:"
+        '
+        'FilesErrors_Label
+        '
+        Me.FilesErrors_Label.Location = New System.Drawing.Point(334, 360)
+        Me.FilesErrors_Label.Name = "FilesErrors_Label"
+        Me.FilesErrors_Label.Size = New System.Drawing.Size(80, 13)
+        Me.FilesErrors_Label.TabIndex = 16
+        Me.FilesErrors_Label.Text = "0"
+        '
+        'Label12
+        '
+        Me.Label12.Location = New System.Drawing.Point(220, 378)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(110, 13)
+        Me.Label12.TabIndex = 17
+        Me.Label12.Text = "Folders scanned:"
+        '
+        'DirectoriesScanned_Label
+        '
+        Me.DirectoriesScanned_Label.Location = New System.Drawing.Point(334, 378)
+        Me.DirectoriesScanned_Label.Name = "DirectoriesScanned_Label"
+        Me.DirectoriesScanned_Label.Size = New System.Drawing.Size(80, 13)
+        Me.DirectoriesScanned_Label.TabIndex = 18
+        Me.DirectoriesScanned_Label.Text = "0"
+        '
+        'cmdSetBackupServer
+        '
+        Me.cmdSetBackupServer.Location = New System.Drawing.Point(474, 355)
+        Me.cmdSetBackupServer.Name = "cmdSetBackupServer"
+        Me.cmdSetBackupServer.Size = New System.Drawing.Size(194, 23)
+        Me.cmdSetBackupServer.TabIndex = 19
+        Me.cmdSetBackupServer.Text = "Routine backup folder (Click to change)"
+        Me.cmdSetBackupServer.UseVisualStyleBackColor = True
+        '
+        'cmdOpenRoutineBackupDir
+        '
+        Me.cmdOpenRoutineBackupDir.Location = New System.Drawing.Point(474, 384)
+        Me.cmdOpenRoutineBackupDir.Name = "cmdOpenRoutineBackupDir"
+        Me.cmdOpenRoutineBackupDir.Size = New System.Drawing.Size(194, 13)
+        Me.cmdOpenRoutineBackupDir.TabIndex = 20
+        Me.cmdOpenRoutineBackupDir.Text = "Open routine backup folder"
+        Me.cmdOpenRoutineBackupDir.TabStop = True
+        '
+        'lblInfo
+        '
+        Me.lblInfo.Location = New System.Drawing.Point(474, 402)
+        Me.lblInfo.Name = "lblInfo"
+        Me.lblInfo.Size = New System.Drawing.Size(194, 13)
+        Me.lblInfo.TabIndex = 21
+        Me.lblInfo.Text = "Forum"
+        Me.lblInfo.TabStop = True
+        '
+        'Options_TabPage
+        '
+        Me.Options_TabPage.Controls.Add(Me.GroupBox_Log)
+        Me.Options_TabPage.Controls.Add(Me.GroupBox_ContinueslyBackup)
+        Me.Options_TabPage.Controls.Add(Me.GroupBox_StartupShutDown)
+        Me.Options_TabPage.Controls.Add(Me.GroupBox_Options)
+        Me.Options_TabPage.Location = New System.Drawing.Point(4, 22)
+        Me.Options_TabPage.Name = "Options_TabPage"
+        Me.Options_TabPage.Size = New System.Drawing.Size(680, 456)
+        Me.Options_TabPage.TabIndex = 1
+        Me.Options_TabPage.Text = "Settings"
+        Me.Options_TabPage.Padding = New System.Windows.Forms.Padding(3)
+        Me.Options_TabPage.UseVisualStyleBackColor = True
+        '
+        'GroupBox_Log
+        '
+        Me.GroupBox_Log.Controls.Add(Me.LogScanned_CheckBox)
+        Me.GroupBox_Log.Controls.Add(Me.LogCopied_CheckBox)
+        Me.GroupBox_Log.Controls.Add(Me.LogSkipped_CheckBox)
+        Me.GroupBox_Log.Controls.Add(Me.LogErrors_CheckBox)
+        Me.GroupBox_Log.Controls.Add(Me.LogToFile_CheckBox)
+        Me.GroupBox_Log.Location = New System.Drawing.Point(6, 6)
+        Me.GroupBox_Log.Name = "GroupBox_Log"
+        Me.GroupBox_Log.Size = New System.Drawing.Size(330, 140)
+        Me.GroupBox_Log.TabIndex = 0
+        Me.GroupBox_Log.Text = "Log"
+        Me.GroupBox_Log.TabStop = False
+        '
+        'LogScanned_CheckBox
+        '
+        Me.LogScanned_CheckBox.Location = New System.Drawing.Point(6, 19)
+        Me.LogScanned_CheckBox.Name = "LogScanned_CheckBox"
+        Me.LogScanned_CheckBox.Size = New System.Drawing.Size(300, 17)
+        Me.LogScanned_CheckBox.TabIndex = 0
+        Me.LogScanned_CheckBox.Text = "Log scanned folders"
+        Me.LogScanned_CheckBox.UseVisualStyleBackColor = True
+        '
+        'LogCopied_CheckBox
+        '
+        Me.LogCopied_CheckBox.Location = New System.Drawing.Point(6, 42)
+        Me.LogCopied_CheckBox.Name = "LogCopied_CheckBox"
+        Me.LogCopied_CheckBox.Size = New System.Drawing.Size(300, 17)
+        Me.LogCopied_CheckBox.TabIndex = 1
+        Me.LogCopied_CheckBox.Text = "Log copied files"
+        Me.LogCopied_CheckBox.UseVisualStyleBackColor = True
+        '
+        'LogSkipped_CheckBox
+        '
+        Me.LogSkipped_CheckBox.Location = New System.Drawing.Point(6, 65)
+        Me.LogSkipped_CheckBox.Name = "LogSkipped_CheckBox"
+        Me.LogSkipped_CheckBox.Size = New System.Drawing.Size(300, 17)
+        Me.LogSkipped_CheckBox.TabIndex = 2
+        Me.LogSkipped_CheckBox.Text = "Log skipped files"
+        Me.LogSkipped_CheckBox.UseVisualStyleBackColor = True
+        '
+        'LogErrors_CheckBox
+        '
+        Me.LogErrors_CheckBox.Location = New System.Drawing.Point(6, 88)
+        Me.LogErrors_CheckBox.Name = "LogErrors_CheckBox"
+        Me.LogErrors_CheckBox.Size = New System.Drawing.Size(300, 17)
+        Me.LogErrors_CheckBox.TabIndex = 3
+        Me.LogErrors_CheckBox.Text = "Log errors"
+        Me.LogErrors_CheckBox.UseVisualStyleBackColor = True
+        '
+        'LogToFile_CheckBox
+        '
+        Me.LogToFile_CheckBox.Location = New System.Drawing.Point(6, 111)
+        Me.LogToFile_CheckBox.Name = "LogToFile_CheckBox"
+        Me.LogToFile_CheckBox.Size = New System.Drawing.Size(300, 17)
+        Me.LogToFile_CheckBox.TabIndex = 4
+        Me.LogToFile_CheckBox.Text = "Extended log"
+        Me.LogToFile_CheckBox.UseVisualStyleBackColor = True
+        '
+        'GroupBox_ContinueslyBackup
+        '
+        Me.GroupBox_ContinueslyBackup.Controls.Add(Me.CheckBox_ContinuouslyBackup)
+        Me.GroupBox_ContinueslyBackup.Controls.Add(Me.Label_CopyChangedFilesEvery)
+        Me.GroupBox_ContinueslyBackup.Controls.Add(Me.NumericUpDown_RunEveryMinutes)
+        Me.GroupBox_ContinueslyBackup.Controls.Add(Me.RadioButton_Second)
+        Me.GroupBox_ContinueslyBackup.Controls.Add(Me.RadioButton_Minutes)
+        Me.GroupBox_ContinueslyBackup.Location = New System.Drawing.Point(342, 6)
+        Me.GroupBox_ContinueslyBackup.Name = "GroupBox_ContinueslyBackup"
+        Me.GroupBox_ContinueslyBackup.Size = New System.Drawing.Size(332, 140)
+        Me.GroupBox_ContinueslyBackup.TabIndex = 1
+        Me.GroupBox_ContinueslyBackup.Text = "Continuous backup"
+        Me.GroupBox_ContinueslyBackup.TabStop = False
+        '
+        'CheckBox_ContinuouslyBackup
+        '
+        Me.CheckBox_ContinuouslyBackup.Location = New System.Drawing.Point(6, 19)
+        Me.CheckBox_ContinuouslyBackup.Name = "CheckBox_ContinuouslyBackup"
+        Me.CheckBox_ContinuouslyBackup.Size = New System.Drawing.Size(300, 17)
+        Me.CheckBox_ContinuouslyBackup.TabIndex = 0
+        Me.CheckBox_ContinuouslyBackup.Text = "Continuously back up changed files"
+        Me.CheckBox_ContinuouslyBackup.UseVisualStyleBackColor = True
+        '
+        'Label_CopyChangedFilesEvery
+        '
+        Me.Label_CopyChangedFilesEvery.Location = New System.Drawing.Point(6, 47)
+        Me.Label_CopyChangedFilesEvery.Name = "Label_CopyChangedFilesEvery"
+        Me.Label_CopyChangedFilesEvery.Size = New System.Drawing.Size(130, 13)
+        Me.Label_CopyChangedFilesEvery.TabIndex = 1
+        Me.Label_CopyChangedFilesEvery.Text = "Copy changed files every"
+        '
+        'NumericUpDown_RunEveryMinutes
+        '
+        Me.NumericUpDown_RunEveryMinutes.Location = New System.Drawing.Point(140, 45)
+        Me.NumericUpDown_RunEveryMinutes.Name = "NumericUpDown_RunEveryMinutes"
+        Me.NumericUpDown_RunEveryMinutes.Size = New System.Drawing.Size(50, 20)
+        Me.NumericUpDown_RunEveryMinutes.TabIndex = 2
+        Me.NumericUpDown_RunEveryMinutes.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
+        Me.NumericUpDown_RunEveryMinutes.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.NumericUpDown_RunEveryMinutes.Value = New Decimal(New Integer() {5, 0, 0, 0})
+        '
+        'RadioButton_Second
+        '
+        Me.RadioButton_Second.Location = New System.Drawing.Point(200, 45)
+        Me.RadioButton_Second.Name = "RadioButton_Second"
+        Me.RadioButton_Second.Size = New System.Drawing.Size(80, 17)
+        Me.RadioButton_Second.TabIndex = 3
+        Me.RadioButton_Second.Text = "seconds"
+        Me.RadioButton_Second.Checked = True
+        Me.RadioButton_Second.TabStop = True
+        Me.RadioButton_Second.UseVisualStyleBackColor = True
+        '
+        'RadioButton_Minutes
+        '
+        Me.RadioButton_Minutes.Location = New System.Drawing.Point(200, 68)
+        Me.RadioButton_Minutes.Name = "RadioButton_Minutes"
+        Me.RadioButton_Minutes.Size = New System.Drawing.Size(80, 17)
+        Me.RadioButton_Minutes.TabIndex = 4
+        Me.RadioButton_Minutes.Text = "minutes"
+        Me.RadioButton_Minutes.UseVisualStyleBackColor = True
+        '
+        'GroupBox_StartupShutDown
+        '
+        Me.GroupBox_StartupShutDown.Controls.Add(Me.CheckBox_Shutdown)
+        Me.GroupBox_StartupShutDown.Controls.Add(Me.CheckBox_ExitWhenDone)
+        Me.GroupBox_StartupShutDown.Controls.Add(Me.CheckBox_RunAtStartup)
+        Me.GroupBox_StartupShutDown.Location = New System.Drawing.Point(6, 152)
+        Me.GroupBox_StartupShutDown.Name = "GroupBox_StartupShutDown"
+        Me.GroupBox_StartupShutDown.Size = New System.Drawing.Size(330, 95)
+        Me.GroupBox_StartupShutDown.TabIndex = 2
+        Me.GroupBox_StartupShutDown.Text = "When the backup is done"
+        Me.GroupBox_StartupShutDown.TabStop = False
+        '
+        'CheckBox_Shutdown
+        '
+        Me.CheckBox_Shutdown.Location = New System.Drawing.Point(6, 19)
+        Me.CheckBox_Shutdown.Name = "CheckBox_Shutdown"
+        Me.CheckBox_Shutdown.Size = New System.Drawing.Size(300, 17)
+        Me.CheckBox_Shutdown.TabIndex = 0
+        Me.CheckBox_Shutdown.Text = "Shut down the computer"
+        Me.CheckBox_Shutdown.UseVisualStyleBackColor = True
+        '
+        'CheckBox_ExitWhenDone
+        '
+        Me.CheckBox_ExitWhenDone.Location = New System.Drawing.Point(6, 42)
+        Me.CheckBox_ExitWhenDone.Name = "CheckBox_ExitWhenDone"
+        Me.CheckBox_ExitWhenDone.Size = New System.Drawing.Size(300, 17)
+        Me.CheckBox_ExitWhenDone.TabIndex = 1
+        Me.CheckBox_ExitWhenDone.Text = "Exit the program"
+        Me.CheckBox_ExitWhenDone.UseVisualStyleBackColor = True
+        '
+        'CheckBox_RunAtStartup
+        '
+        Me.CheckBox_RunAtStartup.Location = New System.Drawing.Point(6, 65)
+        Me.CheckBox_RunAtStartup.Name = "CheckBox_RunAtStartup"
+        Me.CheckBox_RunAtStartup.Size = New System.Drawing.Size(300, 17)
+        Me.CheckBox_RunAtStartup.TabIndex = 2
+        Me.CheckBox_RunAtStartup.Text = "Run at startup"
+        Me.CheckBox_RunAtStartup.UseVisualStyleBackColor = True
+        '
+        'GroupBox_Options
+        '
+        Me.GroupBox_Options.Controls.Add(Me.CheckBox_BackupEvenIfCompared)
+        Me.GroupBox_Options.Controls.Add(Me.LowPriority_CheckBox)
+        Me.GroupBox_Options.Controls.Add(Me.optExcludeWMP)
+        Me.GroupBox_Options.Controls.Add(Me.optExcludeITunes)
+        Me.GroupBox_Options.Controls.Add(Me.opExcludeFiles)
+        Me.GroupBox_Options.Controls.Add(Me.optExcludeEmailFiles)
+        Me.GroupBox_Options.Controls.Add(Me.optExcludeHiddenFiles)
+        Me.GroupBox_Options.Controls.Add(Me.optExcludeSystemFiles)
+        Me.GroupBox_Options.Controls.Add(Me.chkExcludeTemporaryFiles)
+        Me.GroupBox_Options.Controls.Add(Me.chkEncryption)
+        Me.GroupBox_Options.Controls.Add(Me.chkMasterRunEnable)
+        Me.GroupBox_Options.Controls.Add(Me.chkOverRideProgress)
+        Me.GroupBox_Options.Controls.Add(Me.chkCompress)
+        Me.GroupBox_Options.Controls.Add(Me.chkAutomaticDeleteOldArchives)
+        Me.GroupBox_Options.Controls.Add(Me.chkIncludeNoSelectedDirectoriesToIncrementalArchive)
+        Me.GroupBox_Options.Controls.Add(Me.numDeleteOldArchivesWhenDiskThreshold)
+        Me.GroupBox_Options.Controls.Add(Me.grpFileBackupSelection)
+        Me.GroupBox_Options.Location = New System.Drawing.Point(342, 152)
+        Me.GroupBox_Options.Name = "GroupBox_Options"
+        Me.GroupBox_Options.Size = New System.Drawing.Size(332, 298)
+        Me.GroupBox_Options.TabIndex = 3
+        Me.GroupBox_Options.Text = "Options"
+        Me.GroupBox_Options.TabStop = False
+        '
+        'CheckBox_BackupEvenIfCompared
+        '
+        Me.CheckBox_BackupEvenIfCompared.Location = New System.Drawing.Point(6, 19)
+        Me.CheckBox_BackupEvenIfCompared.Name = "CheckBox_BackupEvenIfCompared"
+        Me.CheckBox_BackupEvenIfCompared.Size = New System.Drawing.Size(320, 17)
+        Me.CheckBox_BackupEvenIfCompared.TabIndex = 0
+        Me.CheckBox_BackupEvenIfCompared.Text = "Copy every file, even when unchanged"
+        Me.CheckBox_BackupEvenIfCompared.UseVisualStyleBackColor = True
+        '
+        'LowPriority_CheckBox
+        '
+        Me.LowPriority_CheckBox.Location = New System.Drawing.Point(6, 38)
+        Me.LowPriority_CheckBox.Name = "LowPriority_CheckBox"
+        Me.LowPriority_CheckBox.Size = New System.Drawing.Size(320, 17)
+        Me.LowPriority_CheckBox.TabIndex = 1
+        Me.LowPriority_CheckBox.Text = "Low priority"
+        Me.LowPriority_CheckBox.UseVisualStyleBackColor = True
+        '
+        'optExcludeWMP
+        '
+        Me.optExcludeWMP.Location = New System.Drawing.Point(6, 57)
+        Me.optExcludeWMP.Name = "optExcludeWMP"
+        Me.optExcludeWMP.Size = New System.Drawing.Size(155, 17)
+        Me.optExcludeWMP.TabIndex = 2
+        Me.optExcludeWMP.Text = "Exclude WMP media"
+        Me.optExcludeWMP.UseVisualStyleBackColor = True
+        '
+        'optExcludeITunes
+        '
+        Me.optExcludeITunes.Location = New System.Drawing.Point(167, 57)
+        Me.optExcludeITunes.Name = "optExcludeITunes"
+        Me.optExcludeITunes.Size = New System.Drawing.Size(155, 17)
+        Me.optExcludeITunes.TabIndex = 3
+        Me.optExcludeITunes.Text = "Exclude iTunes media"
+        Me.optExcludeITunes.UseVisualStyleBackColor = True
+        '
+        'opExcludeFiles
+        '
+        Me.opExcludeFiles.Location = New System.Drawing.Point(6, 76)
+        Me.opExcludeFiles.Name = "opExcludeFiles"
+        Me.opExcludeFiles.Size = New System.Drawing.Size(155, 17)
+        Me.opExcludeFiles.TabIndex = 4
+        Me.opExcludeFiles.Text = "Exclude media files"
+        Me.opExcludeFiles.UseVisualStyleBackColor = True
+        '
+        'optExcludeEmailFiles
+        '
+        Me.optExcludeEmailFiles.Location = New System.Drawing.Point(167, 76)
+        Me.optExcludeEmailFiles.Name = "optExcludeEmailFiles"
+        Me.optExcludeEmailFiles.Size = New System.Drawing.Size(155, 17)
+        Me.optExcludeEmailFiles.TabIndex = 5
+        Me.optExcludeEmailFiles.Text = "Exclude email files"
+        Me.optExcludeEmailFiles.UseVisualStyleBackColor = True
+        '
+        'optExcludeHiddenFiles
+        '
+        Me.optExcludeHiddenFiles.Location = New System.Drawing.Point(6, 95)
+        Me.optExcludeHiddenFiles.Name = "optExcludeHiddenFiles"
+        Me.optExcludeHiddenFiles.Size = New System.Drawing.Size(155, 17)
+        Me.optExcludeHiddenFiles.TabIndex = 6
+        Me.optExcludeHiddenFiles.Text = "Exclude hidden files"
+        Me.optExcludeHiddenFiles.UseVisualStyleBackColor = True
+        '
+        'optExcludeSystemFiles
+        '
+        Me.optExcludeSystemFiles.Location = New System.Drawing.Point(167, 95)
+        Me.optExcludeSystemFiles.Name = "optExcludeSystemFiles"
+        Me.optExcludeSystemFiles.Size = New System.Drawing.Size(155, 17)
+        Me.optExcludeSystemFiles.TabIndex = 7
+        Me.optExcludeSystemFiles.Text = "Exclude system files"
+        Me.optExcludeSystemFiles.UseVisualStyleBackColor = True
+        '
+        'chkExcludeTemporaryFiles
+        '
+        Me.chkExcludeTemporaryFiles.Location = New System.Drawing.Point(6, 114)
+        Me.chkExcludeTemporaryFiles.Name = "chkExcludeTemporaryFiles"
+        Me.chkExcludeTemporaryFiles.Size = New System.Drawing.Size(155, 17)
+        Me.chkExcludeTemporaryFiles.TabIndex = 8
+        Me.chkExcludeTemporaryFiles.Text = "Exclude temporary files"
+        Me.chkExcludeTemporaryFiles.UseVisualStyleBackColor = True
+        '
+        'chkEncryption
+        '
+        Me.chkEncryption.Location = New System.Drawing.Point(167, 114)
+        Me.chkEncryption.Name = "chkEncryption"
+        Me.chkEncryption.Size = New System.Drawing.Size(155, 17)
+        Me.chkEncryption.TabIndex = 9
+        Me.chkEncryption.Text = "Encryption"
+        Me.chkEncryption.UseVisualStyleBackColor = True
+        '
+        'chkMasterRunEnable
+        '
+        Me.chkMasterRunEnable.Location = New System.Drawing.Point(6, 133)
+        Me.chkMasterRunEnable.Name = "chkMasterRunEnable"
+        Me.chkMasterRunEnable.Size = New System.Drawing.Size(155, 17)
+        Me.chkMasterRunEnable.TabIndex = 10
+        Me.chkMasterRunEnable.Text = "Scan and ask"
+        Me.chkMasterRunEnable.UseVisualStyleBackColor = True
+        '
+        'chkOverRideProgress
+        '
+        Me.chkOverRideProgress.Location = New System.Drawing.Point(167, 133)
+        Me.chkOverRideProgress.Name = "chkOverRideProgress"
+        Me.chkOverRideProgress.Size = New System.Drawing.Size(155, 17)
+        Me.chkOverRideProgress.TabIndex = 11
+        Me.chkOverRideProgress.Text = "Override progress"
+        Me.chkOverRideProgress.UseVisualStyleBackColor = True
+        '
+        'chkCompress
+        '
+        Me.chkCompress.Location = New System.Drawing.Point(6, 152)
+        Me.chkCompress.Name = "chkCompress"
+        Me.chkCompress.Size = New System.Drawing.Size(155, 17)
+        Me.chkCompress.TabIndex = 12
+        Me.chkCompress.Text = "Compress"
+        Me.chkCompress.UseVisualStyleBackColor = True
+        '
+        'chkAutomaticDeleteOldArchives
+        '
+        Me.chkAutomaticDeleteOldArchives.Location = New System.Drawing.Point(167, 152)
+        Me.chkAutomaticDeleteOldArchives.Name = "chkAutomaticDeleteOldArchives"
+        Me.chkAutomaticDeleteOldArchives.Size = New System.Drawing.Size(155, 17)
+        Me.chkAutomaticDeleteOldArchives.TabIndex = 13
+        Me.chkAutomaticDeleteOldArchives.Text = "Delete old archives"
+        Me.chkAutomaticDeleteOldArchives.UseVisualStyleBackColor = True
+        '
+        'chkIncludeNoSelectedDirectoriesToIncrementalArchive
+        '
+        Me.chkIncludeNoSelectedDirectoriesToIncrementalArchive.Location = New System.Drawing.Point(6, 171)
+        Me.chkIncludeNoSelectedDirectoriesToIncrementalArchive.Name = "chkIncludeNoSelectedDirectoriesToIncrementalArchive"
+        Me.chkIncludeNoSelectedDirectoriesToIncrementalArchive.Size = New System.Drawing.Size(320, 17)
+        Me.chkIncludeNoSelectedDirectoriesToIncrementalArchive.TabIndex = 14
+        Me.chkIncludeNoSelectedDirectoriesToIncrementalArchive.Text = "Include folders not selected in the incremental archive"
+        Me.chkIncludeNoSelectedDirectoriesToIncrementalArchive.UseVisualStyleBackColor = True
+        '
+        'numDeleteOldArchivesWhenDiskThreshold
+        '
+        Me.numDeleteOldArchivesWhenDiskThreshold.Location = New System.Drawing.Point(6, 192)
+        Me.numDeleteOldArchivesWhenDiskThreshold.Name = "numDeleteOldArchivesWhenDiskThreshold"
+        Me.numDeleteOldArchivesWhenDiskThreshold.Size = New System.Drawing.Size(50, 20)
+        Me.numDeleteOldArchivesWhenDiskThreshold.TabIndex = 15
+        '
+        'grpFileBackupSelection
+        '
+        Me.grpFileBackupSelection.Controls.Add(Me.optFileEnable)
+        Me.grpFileBackupSelection.Controls.Add(Me.optFileIncremental)
+        Me.grpFileBackupSelection.Controls.Add(Me.optFileDisable)
+        Me.grpFileBackupSelection.Location = New System.Drawing.Point(6, 218)
+        Me.grpFileBackupSelection.Name = "grpFileBackupSelection"
+        Me.grpFileBackupSelection.Size = New System.Drawing.Size(320, 70)
+        Me.grpFileBackupSelection.TabIndex = 16
+        Me.grpFileBackupSelection.Text = "File backup"
+        Me.grpFileBackupSelection.TabStop = False
+        '
+        'optFileEnable
+        '
+        Me.optFileEnable.Location = New System.Drawing.Point(6, 19)
+        Me.optFileEnable.Name = "optFileEnable"
+        Me.optFileEnable.Size = New System.Drawing.Size(100, 17)
+        Me.optFileEnable.TabIndex = 0
+        Me.optFileEnable.Text = "Full"
+        Me.optFileEnable.UseVisualStyleBackColor = True
+        '
+        'optFileIncremental
+        '
+        Me.optFileIncremental.Location = New System.Drawing.Point(112, 19)
+        Me.optFileIncremental.Name = "optFileIncremental"
+        Me.optFileIncremental.Size = New System.Drawing.Size(100, 17)
+        Me.optFileIncremental.TabIndex = 1
+        Me.optFileIncremental.Text = "Incremental"
+        Me.optFileIncremental.UseVisualStyleBackColor = True
+        '
+        'optFileDisable
+        '
+        Me.optFileDisable.Location = New System.Drawing.Point(218, 19)
+        Me.optFileDisable.Name = "optFileDisable"
+        Me.optFileDisable.Size = New System.Drawing.Size(96, 17)
+        Me.optFileDisable.TabIndex = 2
+        Me.optFileDisable.Text = "Normal"
+        Me.optFileDisable.UseVisualStyleBackColor = True
+        '
+        'Log_TabPage
+        '
+        Me.Log_TabPage.Controls.Add(Me.ListBox_Log)
+        Me.Log_TabPage.Location = New System.Drawing.Point(4, 22)
+        Me.Log_TabPage.Name = "Log_TabPage"
+        Me.Log_TabPage.Size = New System.Drawing.Size(680, 456)
+        Me.Log_TabPage.TabIndex = 2
+        Me.Log_TabPage.Text = "Log"
+        Me.Log_TabPage.Padding = New System.Windows.Forms.Padding(3)
+        Me.Log_TabPage.UseVisualStyleBackColor = True
+        '
+        'ListBox_Log
+        '
+        Me.ListBox_Log.Location = New System.Drawing.Point(3, 3)
+        Me.ListBox_Log.Name = "ListBox_Log"
+        Me.ListBox_Log.Size = New System.Drawing.Size(674, 450)
+        Me.ListBox_Log.TabIndex = 0
+        Me.ListBox_Log.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ListBox_Log.FormattingEnabled = True
+        Me.ListBox_Log.HorizontalScrollbar = True
+        Me.ListBox_Log.IntegralHeight = False
+        '
+        'OptionsToolStripMenuItem
+        '
+        Me.OptionsToolStripMenuItem.Name = "OptionsToolStripMenuItem"
+        Me.OptionsToolStripMenuItem.Size = New System.Drawing.Size(66, 20)
+        Me.OptionsToolStripMenuItem.Text = "Options..."
+        '
+        'HelpToolStripMenuItem
+        '
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RegisterToolStripMenuItem, Me.EmailSupportToolStripMenuItem})
+        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
+        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.HelpToolStripMenuItem.Text = "Help"
+        '
+        'RegisterToolStripMenuItem
+        '
+        Me.RegisterToolStripMenuItem.Name = "RegisterToolStripMenuItem"
+        Me.RegisterToolStripMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me.RegisterToolStripMenuItem.Text = "Register..."
+        '
+        'EmailSupportToolStripMenuItem
+        '
+        Me.EmailSupportToolStripMenuItem.Name = "EmailSupportToolStripMenuItem"
+        Me.EmailSupportToolStripMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me.EmailSupportToolStripMenuItem.Text = "Email support..."
+        '
+        'ContextMenuStrip_TrayIcon
+        '
+        Me.ContextMenuStrip_TrayIcon.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem_StartStop, Me.ToolStripMenuItem_ExitProgram})
+        Me.ContextMenuStrip_TrayIcon.Name = "ContextMenuStrip_TrayIcon"
+        Me.ContextMenuStrip_TrayIcon.Size = New System.Drawing.Size(141, 48)
+        '
+        'ToolStripMenuItem_StartStop
+        '
+        Me.ToolStripMenuItem_StartStop.Name = "ToolStripMenuItem_StartStop"
+        Me.ToolStripMenuItem_StartStop.Size = New System.Drawing.Size(140, 22)
+        Me.ToolStripMenuItem_StartStop.Text = "Start backup"
+        '
+        'ToolStripMenuItem_ExitProgram
+        '
+        Me.ToolStripMenuItem_ExitProgram.Name = "ToolStripMenuItem_ExitProgram"
+        Me.ToolStripMenuItem_ExitProgram.Size = New System.Drawing.Size(140, 22)
+        Me.ToolStripMenuItem_ExitProgram.Text = "Exit"
+        '
+        'btnStop
+        '
+        Me.btnStop.Name = "btnStop"
+        Me.btnStop.Size = New System.Drawing.Size(75, 23)
+        Me.btnStop.Text = "Stop"
+        '
+        'btnShowStartup
+        '
+        Me.btnShowStartup.Name = "btnShowStartup"
+        Me.btnShowStartup.Size = New System.Drawing.Size(75, 23)
+        Me.btnShowStartup.Text = "Show startup"
+        '
+        'btnStartupFilesBackupAndClean
+        '
+        Me.btnStartupFilesBackupAndClean.Name = "btnStartupFilesBackupAndClean"
+        Me.btnStartupFilesBackupAndClean.Size = New System.Drawing.Size(75, 23)
+        Me.btnStartupFilesBackupAndClean.Text = "Back up and clean"
+        '
+        'btnStartupFilesUndo
+        '
+        Me.btnStartupFilesUndo.Name = "btnStartupFilesUndo"
+        Me.btnStartupFilesUndo.Size = New System.Drawing.Size(75, 23)
+        Me.btnStartupFilesUndo.Text = "Undo"
+        '
+        'pnlVIEWSTARTUPLOG
+        '
+        Me.pnlVIEWSTARTUPLOG.Name = "pnlVIEWSTARTUPLOG"
+        Me.pnlVIEWSTARTUPLOG.Size = New System.Drawing.Size(200, 100)
+        '
         'PelneVel
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(712, 562)
         Me.Controls.Add(Me.Panel1)
-        Me.Controls.Add(Me.TabControl1)
+        Me.Controls.Add(Me.Main_TabControl)
         Me.Controls.Add(Me.MenuStrip1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MinimumSize = New System.Drawing.Size(728, 600)
@@ -1080,7 +1966,7 @@ Partial Class PelneVel
         Me.GroupBox1.PerformLayout()
         Me.gb_codes.ResumeLayout(False)
         Me.gb_codes.PerformLayout()
-        Me.TabControl1.ResumeLayout(False)
+        Me.Main_TabControl.ResumeLayout(False)
         Me.Page_1.ResumeLayout(False)
         Me.Page_2.ResumeLayout(False)
         Me.GroupBox8.ResumeLayout(False)
@@ -1096,11 +1982,131 @@ Partial Class PelneVel
         Me.GroupBox6.ResumeLayout(False)
         Me.GroupBox6.PerformLayout()
         Me.ContextMenuStrip3.ResumeLayout(False)
+        Me.Backup_TabPage.ResumeLayout(False)
+        Me.GroupBox_SourceDir.ResumeLayout(False)
+        Me.GroupBox_SourceDir.PerformLayout()
+        Me.Options_TabPage.ResumeLayout(False)
+        Me.GroupBox_Log.ResumeLayout(False)
+        Me.GroupBox_Log.PerformLayout()
+        Me.GroupBox_ContinueslyBackup.ResumeLayout(False)
+        Me.GroupBox_ContinueslyBackup.PerformLayout()
+        Me.GroupBox_StartupShutDown.ResumeLayout(False)
+        Me.GroupBox_StartupShutDown.PerformLayout()
+        Me.GroupBox_Options.ResumeLayout(False)
+        Me.GroupBox_Options.PerformLayout()
+        Me.grpFileBackupSelection.ResumeLayout(False)
+        Me.grpFileBackupSelection.PerformLayout()
+        Me.Log_TabPage.ResumeLayout(False)
+        CType(Me.NumericUpDown_RunEveryMinutes, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.numDeleteOldArchivesWhenDiskThreshold, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ContextMenuStrip_TrayIcon.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
 
 #End Region
+
+    Friend WithEvents AToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lb_status As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents la_version As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mn_logo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mn_site As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents bt_backup As System.Windows.Forms.Button
+    Friend WithEvents bt_restore As System.Windows.Forms.Button
+    Friend WithEvents lb_backup As System.Windows.Forms.Label
+    Friend WithEvents bt_deselect As System.Windows.Forms.Button
+    Friend WithEvents bt_selectall As System.Windows.Forms.Button
+    Friend WithEvents ls_lib_nocheck As System.Windows.Forms.ListBox
+    Friend WithEvents bt_browse As System.Windows.Forms.Button
+    Friend WithEvents bt_delete As System.Windows.Forms.Button
+    Friend WithEvents ls_logic As System.Windows.Forms.ListBox
+    Friend WithEvents lb_logic As System.Windows.Forms.Label
+    Friend WithEvents bt_nav_l As System.Windows.Forms.Button
+    Friend WithEvents tb_logic As System.Windows.Forms.TextBox
+    Friend WithEvents ckb_fullscreen As System.Windows.Forms.CheckBox
+    Friend WithEvents ckb_clawin7 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckb_cwm As System.Windows.Forms.CheckBox
+    Friend WithEvents ckb_bypass As System.Windows.Forms.CheckBox
+    Friend WithEvents ckb_perms As System.Windows.Forms.CheckBox
+    Friend WithEvents ckb_emmc As System.Windows.Forms.CheckBox
+    Friend WithEvents bt_filecreate As System.Windows.Forms.Button
+    Friend WithEvents ckb_scp As System.Windows.Forms.CheckBox
+    Friend WithEvents ckb_devmount As System.Windows.Forms.CheckBox
+    Friend WithEvents gb_codes As System.Windows.Forms.GroupBox
+    Friend WithEvents cb_pulled As System.Windows.Forms.CheckBox
+    Friend WithEvents ckb_terminate As System.Windows.Forms.CheckBox
+    Friend WithEvents ckb_abort As System.Windows.Forms.CheckBox
+    Friend WithEvents ls_smali As System.Windows.Forms.ListBox
+    Friend WithEvents Page_1 As System.Windows.Forms.TabPage
+    Friend WithEvents Page_2 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents ckb_adv As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox2b As System.Windows.Forms.GroupBox
+    Friend WithEvents r_encrypt As System.Windows.Forms.RadioButton
+    Friend WithEvents r_store As System.Windows.Forms.RadioButton
+    Friend WithEvents lb_gen As System.Windows.Forms.Label
+    Friend WithEvents lb_cores As System.Windows.Forms.Label
+    Friend WithEvents num_threads As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ckb_compress As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents ls_adb As System.Windows.Forms.Label
+    Friend WithEvents lb_dev As System.Windows.Forms.Label
+    Friend WithEvents lb_managed As System.Windows.Forms.Label
+    Friend WithEvents lb_help As System.Windows.Forms.Label
+    Friend WithEvents lb_support As System.Windows.Forms.Label
+    Friend WithEvents lb_trans As System.Windows.Forms.Label
+    Friend WithEvents lb_donate As System.Windows.Forms.Label
+    Friend WithEvents lb_created As System.Windows.Forms.Label
+    Friend WithEvents lb_title As System.Windows.Forms.Label
+    Friend WithEvents lb_tsrteam As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents ckb_autosynname As System.Windows.Forms.CheckBox
+    Friend WithEvents ckb_autoserip As System.Windows.Forms.CheckBox
+    Friend WithEvents cb_paths As System.Windows.Forms.CheckBox
+    Friend WithEvents ckb_scpmode As System.Windows.Forms.CheckBox
+    Friend WithEvents ls_read As System.Windows.Forms.ListBox
+    Friend WithEvents ckb_daemon As System.Windows.Forms.CheckBox
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents timer_read As System.Windows.Forms.Timer
+    Friend WithEvents timer_state As System.Windows.Forms.Timer
+    Friend WithEvents timer_write As System.Windows.Forms.Timer
+    Friend WithEvents Timer5 As System.Windows.Forms.Timer
+    Friend WithEvents ContextMenuStrip3 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CopyPathToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyPathToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblBackupDir As System.Windows.Forms.Label
+    Friend WithEvents lblStatus As System.Windows.Forms.Label
+    Friend WithEvents pctStatus As System.Windows.Forms.PictureBox
+    Friend WithEvents cmdSetBackupServer As System.Windows.Forms.Button
+    Friend WithEvents cmdOpenRoutineBackupDir As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblInfo As System.Windows.Forms.LinkLabel
+    Friend WithEvents optExcludeWMP As System.Windows.Forms.CheckBox
+    Friend WithEvents optExcludeITunes As System.Windows.Forms.CheckBox
+    Friend WithEvents opExcludeFiles As System.Windows.Forms.CheckBox
+    Friend WithEvents optExcludeEmailFiles As System.Windows.Forms.CheckBox
+    Friend WithEvents optExcludeHiddenFiles As System.Windows.Forms.CheckBox
+    Friend WithEvents optExcludeSystemFiles As System.Windows.Forms.CheckBox
+    Friend WithEvents chkExcludeTemporaryFiles As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEncryption As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMasterRunEnable As System.Windows.Forms.CheckBox
+    Friend WithEvents chkOverRideProgress As System.Windows.Forms.CheckBox
+    Friend WithEvents numDeleteOldArchivesWhenDiskThreshold As System.Windows.Forms.NumericUpDown
+    Friend WithEvents optFileEnable As System.Windows.Forms.RadioButton
+    Friend WithEvents btnStop As System.Windows.Forms.Button
+    Friend WithEvents btnShowStartup As System.Windows.Forms.Button
+    Friend WithEvents btnStartupFilesBackupAndClean As System.Windows.Forms.Button
+    Friend WithEvents btnStartupFilesUndo As System.Windows.Forms.Button
+    Friend WithEvents pnlVIEWSTARTUPLOG As System.Windows.Forms.Panel
 
 End Class

@@ -163,6 +163,7 @@ Partial Public Class PelneVel
 
         ' This call is required by the designer.
         InitializeComponent()
+        SettingsFile = New Settings(getAppdataDir() & "\Settings.xml")
 
     End Sub
 #End Region

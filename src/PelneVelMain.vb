@@ -33,18 +33,18 @@ Partial Public Class PelneVel
 
 #Region "TopControls"
     Public Sub setStarted()
-        Me.txtLog.Items.Clear()
+        Me.ListBox_Log.Items.Clear()
         log("Started...")
-        Me.cmsTrayMenu.Items(0).Text = ".Invisible View."
-        Me.cmdBrowse.Enabled = False
+        Me.ContextMenuStrip_TrayIcon.Items(0).Text = ".Invisible View."
+        Me.Button_ChangeDestination.Enabled = False
         Me.lblBackupDir.Enabled = False
         Me.Label2.Enabled = False
-        Me.cmdAddDir.Enabled = False
-        Me.cmdDeleteDir.Enabled = False
-        Me.cmdBrowse2.Enabled = False
-        Me.txtBackupedFiles.Enabled = False
-        Me.txtCheckedFiles.Enabled = False
-        Me.cmdRemoveExcludedDirectory.Enabled = False
+        Me.Button_AddWindowsDefaultDirs.Enabled = False
+        Me.Button_RemoveExcluded.Enabled = False
+        Me.Button_AddExcluded.Enabled = False
+        Me.ListBox_DirectoriesToBackup.Enabled = False
+        Me.ListBox_ExcludedDirs.Enabled = False
+        Me.Button_AutoAddExcludedWindowsDirs.Enabled = False
         Me.cmdOpenRoutineBackupDir.Enabled = False
         m_CheckedDirs = 0
         m_NumCopiedFilesErrors = 0
@@ -52,13 +52,13 @@ Partial Public Class PelneVel
         m_CheckedFilesAll = 0
         m_CheckedFiles = 0
         Me.lblStatus.Text = "Working..."
-        Me.tmrStatusImage.Enabled = True
-        Me.tmrStatusImage.Start()
+        Me.Animation_Timer.Enabled = True
+        Me.Animation_Timer.Start()
     End Sub
-    Private Sub cmdBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_StartBackup.Click, ToolStripMenuItem_StartStop.Click
 
 
-        If My.Computer.FileSystem.DirectoryExists(txtBackupDir.Text) = False Then
+        If My.Computer.FileSystem.DirectoryExists(TextBox_DestinationDirectory.Text) = False Then
             Exit Sub
         End If
 
@@ -72,32 +72,30 @@ Partial Public Class PelneVel
 
             _threadRunning = True
             If _threadRunning Then
-                Me.tbcMain.SelectedTab = Me.TabPageLog
+                Me.Main_TabControl.SelectedTab = Me.Log_TabPage
                 setStarted()
 
                 runBackup()
-                log("New Backupped Files: " & m_CheckedFilesAll & "/")
-                log("Already copied Files: " & m_NumCopiedFiles & "/")
-                log("Files with errors: " & m_NumCopiedFilesErrors & "/")
+                writeShortLogStatistics()
 
 
                 Dim daWatched As Boolean
                 daWatched = True
                 daWatched = False
-                If daWatched And Me.cbxRunTaskWatcher.Checked Then
+                If daWatched And Me.CheckBox_ContinuouslyBackup.Checked Then
                     startWatcher()
                 Else
                     setStopped()
-                    If Me.cbxRunTaskShutdown.Checked Then
-                        m_ShutdownTimer.Interval = 30 * 1000
-                        m_ShutdownTimer.Enabled = True
-                        m_ShutdownTimer.Start()
+                    If Me.CheckBox_Shutdown.Checked Then
+                        Timer_ShutDown.Interval = 30 * 1000
+                        Timer_ShutDown.Enabled = True
+                        Timer_ShutDown.Start()
                         log("Timer started..")
                     End If
-                    If Me.cbxRunTaskRepeat.Checked Then
-                        m_TaskTimer.Interval = 30 * 1000
-                        m_TaskTimer.Enabled = True
-                        m_TaskTimer.Start()
+                    If Me.CheckBox_ExitWhenDone.Checked Then
+                        Timer_Exit.Interval = 30 * 1000
+                        Timer_Exit.Enabled = True
+                        Timer_Exit.Start()
                         log("Shutdown timer started..")
                     End If
                 End If
@@ -111,11 +109,11 @@ Partial Public Class PelneVel
 #Region "Main Backup Method"
     Public Sub runBackup()
         Dim k As Integer
-        For k = 0 To Me.lstBackupDirs.Items.Count - 1
+        For k = 0 To Me.ListBox_DirectoriesToBackup.Items.Count - 1
             ' Sources are backed up one after another, and a stop request ends the run before the
             ' next source starts.
             If _threadRunning = False Then Exit Sub
-            doBackup(Me.lstBackupDirs.Items(k).ToString, Me.txtBackupDir.Text)
+            doBackup(Me.ListBox_DirectoriesToBackup.Items(k).ToString, Me.TextBox_DestinationDirectory.Text)
         Next
     End Sub
 
@@ -133,8 +131,8 @@ Partial Public Class PelneVel
 
                 Dim Found As Boolean
                 Found = False
-                For excludeIndex As Integer = 0 To Me.lstExcludedDirectorys.Items.Count - 1
-                    tmpFolder = Me.lstExcludedDirectorys.Items(excludeIndex).ToString & "\"
+                For excludeIndex As Integer = 0 To Me.ListBox_ExcludedDirs.Items.Count - 1
+                    tmpFolder = Me.ListBox_ExcludedDirs.Items(excludeIndex).ToString & "\"
 
                     ' Matching is a case-sensitive substring test on the path plus a trailing
                     ' backslash. Excluding "C:\Temp" therefore also skips "C:\Temp\x" and
@@ -164,7 +162,7 @@ Partial Public Class PelneVel
                     Try
 
 
-                        If Me.cbxLogCheckingFiles.Checked Then
+                        If Me.LogScanned_CheckBox.Checked Then
                             log("Scanning files in: " & startDirs.Item(0))
                         End If
                         ' This runs on the UI thread, so DoEvents is what lets a second click on
@@ -207,7 +205,7 @@ Partial Public Class PelneVel
             Dim toFileName As String
             Dim result As Boolean
             'get toFileName from fromFileName
-            toFileName = Me.txtBackupDir.Text & "\" & fromFileName.Replace(".", "")
+            toFileName = Me.TextBox_DestinationDirectory.Text & "\" & fromFileName.Replace(".", "")
             Dim windowsroot As Boolean
             windowsroot = False
             If toFileName.StartsWith("\\") Then windowsroot = True
@@ -219,7 +217,7 @@ Partial Public Class PelneVel
             If windowsroot Then toFileName = "\" & toFileName
             result = True
             ' check if file already exists in backup
-            If Me.cbxNoOverwrite.Checked = False Then
+            If Me.CheckBox_BackupEvenIfCompared.Checked = False Then
                 If My.Computer.FileSystem.FileExists(toFileName) Then
                     result = False
                     Dim f_from As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(fromFileName)
@@ -242,9 +240,9 @@ Partial Public Class PelneVel
             End If
 
             If result = True Then
-                If Me.cbxLogCopyingFiles.Checked Then log("Copying File " & fromFileName)
+                If Me.LogCopied_CheckBox.Checked Then log("Copying File " & fromFileName)
                 doTheFileCopy(fromFileName, toFileName)
-                If Me.cbxCloning.Checked Then
+                If Me.LowPriority_CheckBox.Checked Then
                     System.Threading.Thread.Sleep(1)
                 End If
                 m_NumCopiedFiles = m_NumCopiedFiles + 1
@@ -252,7 +250,7 @@ Partial Public Class PelneVel
             lngUpdateStatusOutput()
 
             If result = False Then
-                If Me.cbxLogNotCopiedFiles.Checked Then log("File already exists, passing " & fromFileName)
+                If Me.LogSkipped_CheckBox.Checked Then log("File already exists, passing " & fromFileName)
             End If
             System.Windows.Forms.Application.DoEvents()
 
@@ -266,11 +264,11 @@ Partial Public Class PelneVel
         ' DoEvents still runs on every call. m_LastLabelUpdate starts at DateTime.MinValue, so the
         ' first call always refreshes.
         If m_LastLabelUpdate.AddMilliseconds(500) < Now Then
-            Me.lblNewFiles.Text = m_NumCopiedFiles.ToString
-            Me.lblOverallFiles.Text = m_CheckedFilesAll.ToString
-            Me.lblCheckedFiles.Text = m_CheckedFiles.ToString
-            Me.lblFilesWithErrors.Text = m_NumCopiedFilesErrors.ToString
-            Me.lblNumDirs.Text = m_CheckedDirs.ToString
+            Me.FilesCopied_Label.Text = m_NumCopiedFiles.ToString
+            Me.FilesLocated_Label.Text = m_CheckedFilesAll.ToString
+            Me.FilesScanned_Label.Text = m_CheckedFiles.ToString
+            Me.FilesErrors_Label.Text = m_NumCopiedFilesErrors.ToString
+            Me.DirectoriesScanned_Label.Text = m_CheckedDirs.ToString
             m_LastLabelUpdate = Now
         End If
         System.Windows.Forms.Application.DoEvents()
@@ -279,33 +277,33 @@ Partial Public Class PelneVel
 #End Region
 
 #Region "Options"
-    Private Sub cbxLogCheckingFiles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        SettingsFile.setKeyValueBoolean("LogCheckedFiles", Me.cbxLogCheckingFiles.Checked)
+    Private Sub cbxLogCheckingFiles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogScanned_CheckBox.Click
+        SettingsFile.setKeyValueBoolean("LogCheckedFiles", Me.LogScanned_CheckBox.Checked)
     End Sub
 
-    Private Sub cbxLogCopyingFiles_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        SettingsFile.setKeyValueBoolean("LogCopyingFiles", Me.cbxLogCopyingFiles.Checked)
+    Private Sub cbxLogCopyingFiles_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LogCopied_CheckBox.Click
+        SettingsFile.setKeyValueBoolean("LogCopyingFiles", Me.LogCopied_CheckBox.Checked)
     End Sub
 
-    Private Sub cbxLogNotCopiedFiles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        SettingsFile.setKeyValueBoolean("LogAlreadyCopiedFiles", Me.cbxLogNotCopiedFiles.Checked)
+    Private Sub cbxLogNotCopiedFiles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogSkipped_CheckBox.Click
+        SettingsFile.setKeyValueBoolean("LogAlreadyCopiedFiles", Me.LogSkipped_CheckBox.Checked)
     End Sub
 
-    Private Sub cbxLogErrors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        SettingsFile.setKeyValueBoolean("LogErrors", Me.cbxLogErrors.Checked)
+    Private Sub cbxLogErrors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogErrors_CheckBox.Click
+        SettingsFile.setKeyValueBoolean("LogErrors", Me.LogErrors_CheckBox.Checked)
     End Sub
 
-    Private Sub cbxLogExtended_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        SettingsFile.setKeyValueBoolean("LogExtended", Me.cbxLogExtended.Checked)
+    Private Sub cbxLogExtended_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogToFile_CheckBox.Click
+        SettingsFile.setKeyValueBoolean("LogExtended", Me.LogToFile_CheckBox.Checked)
     End Sub
 
-    Private Sub cbxCopingUsleep_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        SettingsFile.setKeyValueBoolean("EnableCloning", Me.cbxCloning.Checked)
+    Private Sub cbxCopingUsleep_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LowPriority_CheckBox.Click
+        SettingsFile.setKeyValueBoolean("EnableCloning", Me.LowPriority_CheckBox.Checked)
     End Sub
 
-    Private Sub setRountineBackupDir(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub setRountineBackupDir(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSetBackupServer.Click
 
-        Form1.ShowDialog(Me)
+        Options.ShowDialog(Me)
         ' GetSetting reads the Visual Basic per-user application settings in the registry, not
         ' SettingsFile.
         Dim rootdir As String = GetSetting("PelneVel", "Settings", "RoutineBackupDir", String.Empty)
@@ -330,7 +328,7 @@ Partial Public Class PelneVel
     End Sub
 
 
-    Private Sub cmdOpenRoutineBackupDir_LinkClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub cmdOpenRoutineBackupDir_LinkClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles cmdOpenRoutineBackupDir.LinkClicked
         If flagSupport = False Then
             System.Diagnostics.Process.Start("W:")
         Else
@@ -375,13 +373,13 @@ Partial Public Class PelneVel
         If SettingsFile.currentlyBackupping() Then Exit Sub
         clearWatcher()
         'Exit if no task
-        If cbxRunTaskWatcher.Checked = False Then Exit Sub
-        If My.Computer.FileSystem.DirectoryExists(Me.txtBackupDir.Text) = False Then Exit Sub
+        If CheckBox_ContinuouslyBackup.Checked = False Then Exit Sub
+        If My.Computer.FileSystem.DirectoryExists(Me.TextBox_DestinationDirectory.Text) = False Then Exit Sub
 
         Dim i As Integer
-        For i = 0 To Me.lstBackupDirs.Items.Count - 1
+        For i = 0 To Me.ListBox_DirectoriesToBackup.Items.Count - 1
             Dim fsw As New FileSystemWatcher
-            fsw.Path = Me.lstBackupDirs.Items(i).ToString
+            fsw.Path = Me.ListBox_DirectoriesToBackup.Items(i).ToString
             ' An empty filter makes FileSystemWatcher report all files. Excluded folders are not
             ' filtered here, so changes under them are queued too.
             fsw.Filter = String.Empty
@@ -393,27 +391,35 @@ Partial Public Class PelneVel
             started_watcher.Add(fsw)
         Next i
         log("Watch-Task started")
-        tmrWatcherStart.Enabled = True
+        Timer_WatchCopy.Enabled = True
         If SettingsFile.getKeyValueString("StartRunningTask") = "Minutes" Then
-            ' nudIntervall is read as minutes or seconds, so 5 minutes gives 300000 ms and 5
+            ' NumericUpDown_RunEveryMinutes is read as minutes or seconds, so 5 minutes gives 300000 ms and 5
             ' seconds gives 5000 ms.
-            tmrWatcherStart.Interval = 60000 * Convert.ToInt32(Me.nudIntervall.Value)
+            Timer_WatchCopy.Interval = 60000 * Convert.ToInt32(Me.NumericUpDown_RunEveryMinutes.Value)
         Else
-            tmrWatcherStart.Interval = 1000 * Convert.ToInt32(Me.nudIntervall.Value)
+            Timer_WatchCopy.Interval = 1000 * Convert.ToInt32(Me.NumericUpDown_RunEveryMinutes.Value)
         End If
-        tmrWatcherStart.Start()
+        Timer_WatchCopy.Start()
+    End Sub
+
+    Delegate Sub log_d(ByVal e As String)
+
+    Private Sub writeShortLogStatistics()
+        log("New Backupped Files: " & m_CheckedFilesAll & "/")
+        log("Already copied Files: " & m_NumCopiedFiles & "/")
+        log("Files with errors: " & m_NumCopiedFilesErrors & "/")
     End Sub
 
     Private Sub log(ByVal e As String)
         ' Watcher events arrive on worker threads, so the call is marshalled to the UI thread. The
         ' IsDisposed check avoids an Invoke on a closed form.
-        If Me.txtLog.InvokeRequired Then
+        If Me.ListBox_Log.InvokeRequired Then
             Dim log_del As New log_d(AddressOf Me.log)
             If Me.IsDisposed Then Exit Sub
             Me.Invoke(log_del, e)
         Else
-            Me.txtLog.Items.Add(e)
-            Me.txtLog.SelectedIndex = Me.txtLog.Items.Count - 1
+            Me.ListBox_Log.Items.Add(e)
+            Me.ListBox_Log.SelectedIndex = Me.ListBox_Log.Items.Count - 1
             writelog(e)
         End If
     End Sub
@@ -444,38 +450,38 @@ Partial Public Class PelneVel
         End If
     End Sub
 
-    Private Sub cbxRunTaskWatcher_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        SettingsFile.setKeyValueBoolean("StartRunningTask_Watcher", Me.cbxRunTaskWatcher.Checked)
-        doTaskButtons()
+    Private Sub cbxRunTaskWatcher_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_ContinuouslyBackup.Click
+        SettingsFile.setKeyValueBoolean("StartRunningTask_Watcher", Me.CheckBox_ContinuouslyBackup.Checked)
+        refreshSetupDirectories()
     End Sub
-    Private Sub cbxRunTaskTimer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        SettingsFile.setKeyValueBoolean("StartRunningTask_Timer", Me.cbxRunTaskTimer.Checked)
+    Private Sub cbxRunTaskTimer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_RunAtStartup.Click
+        SettingsFile.setKeyValueBoolean("StartRunningTask_Timer", Me.CheckBox_RunAtStartup.Checked)
     End Sub
 
-    Private Sub cbxRunTaskShutdown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbxRunTaskShutdown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_Shutdown.Click
 
-        Me.m_ShutdownTimer.Enabled = False
-        Me.m_ShutdownTimer.Stop()
+        Me.Timer_ShutDown.Enabled = False
+        Me.Timer_ShutDown.Stop()
         ' Shutdown and repeat are mutually exclusive in the UI. Checking shutdown disables repeat
         ' and stops any pending shutdown timer.
-        If Me.cbxRunTaskShutdown.Checked Then
-            Me.cbxRunTaskRepeat.Enabled = False
+        If Me.CheckBox_Shutdown.Checked Then
+            Me.CheckBox_ExitWhenDone.Enabled = False
         Else
-            Me.cbxRunTaskRepeat.Enabled = True
+            Me.CheckBox_ExitWhenDone.Enabled = True
         End If
-        SettingsFile.setKeyValueBoolean("StartRunningTask_Shutdown", Me.cbxRunTaskShutdown.Checked)
+        SettingsFile.setKeyValueBoolean("StartRunningTask_Shutdown", Me.CheckBox_Shutdown.Checked)
     End Sub
 #End Region
 
 #Region "Start Watcher functions"
-    Private Sub tmrWatcherStartTick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tmrWatcherStartTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer_WatchCopy.Tick
         ' The timer is stopped while the queue is drained, because doFileBackup pumps messages and
         ' a tick could otherwise re-enter. It is restarted at the end.
-        Me.tmrWatcherStart.Stop()
+        Me.Timer_WatchCopy.Stop()
         If my_files_to_backup.Count > 0 Then
-            If My.Computer.FileSystem.DirectoryExists(Me.txtBackupDir.Text) = True Then
-                Me.tmrStatusImage.Enabled = True
-                Me.tmrStatusImage.Start()
+            If My.Computer.FileSystem.DirectoryExists(Me.TextBox_DestinationDirectory.Text) = True Then
+                Me.Animation_Timer.Enabled = True
+                Me.Animation_Timer.Start()
                 Dim i As Integer
                 ' The upper bound is read once, so only paths queued before the loop are handled.
                 ' Each pass takes index 0 and removes it. Paths added during the loop wait for the
@@ -486,43 +492,43 @@ Partial Public Class PelneVel
                     If My.Computer.FileSystem.FileExists(my_files_to_backup(0).ToString) Then doFileBackup(my_files_to_backup(0).ToString)
                     my_files_to_backup.RemoveAt(0)
                 Next
-                Me.tmrStatusImage.Enabled = False
-                Me.tmrStatusImage.Stop()
-                Me.nfiTray.Icon = My.Resources.sellavex02
+                Me.Animation_Timer.Enabled = False
+                Me.Animation_Timer.Stop()
+                Me.TSRnotifyIcon.Icon = My.Resources.sellavex02
             End If
         End If
         saveXmlToSetup()
-        Me.tmrWatcherStart.Start()
+        Me.Timer_WatchCopy.Start()
     End Sub
 
 #End Region
 
 #Region "Timer Functions"
 
-    Private Sub tmrMainTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tmrMainTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
         ' The interval is persisted on every tick, not only when it changes.
-        SettingsFile.setKeyValueInteger("minTimer", Convert.ToInt32(Me.nudIntervall.Value))
+        SettingsFile.setKeyValueInteger("minTimer", Convert.ToInt32(Me.NumericUpDown_RunEveryMinutes.Value))
     End Sub
-    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click, ToolStripMenuItem_ExitProgram.Click
         Me.Close()
     End Sub
-    Private Sub pctStatus_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pctStatus_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctStatus.Click
         writeShortLogStatistics()
     End Sub
 
 #End Region
 
 #Region "TextBox AddressBar"
-    Private Sub lblInfo_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub lblInfo_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblInfo.LinkClicked
         System.Diagnostics.Process.Start("http://forum.example")
     End Sub
-    Private Sub tbAddressBar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tbAddressBar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn_logo.Click
         System.Diagnostics.Process.Start("http://forum.example")
     End Sub
 
 
-    Private Sub cmdHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EmailSupportToolStripMenuItem.Click
         Dim my_new_help As New Help
         my_new_help.addFileToMessage(SettingsFile.getXmlFileName())
         my_new_help.addFileToMessage(getAppdataDir() & "\logfile.log")
@@ -594,17 +600,17 @@ Partial Public Class PelneVel
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\PelneVel", stringKey, stringValue, Microsoft.Win32.RegistryValueKind.String)
     End Sub
 
-    Public Function getAppdataDir() As String
-        ' UserAppDataPath ends in a version folder, and cutting at the last backslash drops it.
+    Public Shared Function getAppdataDir() As String
+        ' UserAppDataPath ends in a version folder, and cutting at its folder part drops it.
         ' For example, "...\App\<version>" becomes "...\App", so the log file stays in the same
         ' place across versions.
-        Return Application.UserAppDataPath.Substring(0, Application.UserAppDataPath.LastIndexOf("\"))
+        Return IO.Path.GetDirectoryName(Application.UserAppDataPath)
     End Function
 
 #End Region
 
 #Region "Save from Directories to backup"
-    Private Sub cmdAddDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdAddDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_AddWindowsDefaultDirs.Click
 
         parseSpecForAddBackDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.ApplicationData))
         parseSpecForAddBackDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonApplicationData))
@@ -619,17 +625,17 @@ Partial Public Class PelneVel
         parseSpecForAddBackDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Personal))
         SaveFromDirectoriesToSetup()
         checkAddRemoveButtonStatus()
-        doTaskButtons()
+        refreshSetupDirectories()
     End Sub
     Private Sub parseSpecForAddBackDirectory(ByVal specs As String)
         Dim i As Integer
-        For i = 0 To Me.lstBackupDirs.Items.Count - 1
+        For i = 0 To Me.ListBox_DirectoriesToBackup.Items.Count - 1
             ' The duplicate test is an exact, case-sensitive string comparison.
-            If Me.lstBackupDirs.Items(i).ToString = specs Then
+            If Me.ListBox_DirectoriesToBackup.Items(i).ToString = specs Then
                 Exit Sub
             End If
         Next
-        Me.lstBackupDirs.Items.Add(specs)
+        Me.ListBox_DirectoriesToBackup.Items.Add(specs)
     End Sub
 
 #End Region
@@ -637,15 +643,15 @@ Partial Public Class PelneVel
 #Region "Excluded Directories"
     Private Sub parseSpecForExcludedDirectory(ByVal specs As String)
         Dim i As Integer
-        For i = 0 To Me.lstExcludedDirectorys.Items.Count - 1
-            If Me.lstExcludedDirectorys.Items(i).ToString = specs Then
+        For i = 0 To Me.ListBox_ExcludedDirs.Items.Count - 1
+            If Me.ListBox_ExcludedDirs.Items(i).ToString = specs Then
                 Exit Sub
             End If
         Next
-        Me.lstExcludedDirectorys.Items.Add(specs)
+        Me.ListBox_ExcludedDirs.Items.Add(specs)
     End Sub
 
-    Private Sub cmsAddExcludes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmsAddExcludes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_AutoAddExcludedWindowsDirs.Click
 
         parseSpecForExcludedDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.History))
         parseSpecForExcludedDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.InternetCache))
@@ -662,8 +668,8 @@ Partial Public Class PelneVel
 #End Region
 
 #Region "cmddirectory add/delete functions"
-    Private Sub cmdBrowse2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If Me.txtExcludedDirectory.Enabled Then Exit Sub
+    Private Sub cmdBrowse2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_AddExcluded.Click
+        If Me.Animation_Timer.Enabled Then Exit Sub
         Dim bfolder As System.Windows.Forms.DialogResult
         Dim myDirDialog As New SelectDirectory
         myDirDialog.strSelectedDirectory = "C:\Windows"
@@ -675,18 +681,18 @@ Partial Public Class PelneVel
         ' The exclude list is saved even when the dialog is cancelled.
         SaveExcludedDirectoriesToSetup()
         checkAddRemoveButtonStatus()
-        doTaskButtons()
+        refreshSetupDirectories()
     End Sub
 
-    Private Sub cmdDeleteDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdDeleteDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_RemoveExcluded.Click
         ' A selection is required, because RemoveAt(-1) throws.
-        Me.lstExcludedDirectorys.Items.RemoveAt(Me.lstExcludedDirectorys.SelectedIndex)
+        Me.ListBox_ExcludedDirs.Items.RemoveAt(Me.ListBox_ExcludedDirs.SelectedIndex)
         SaveExcludedDirectoriesToSetup()
         checkAddRemoveButtonStatus()
-        doTaskButtons()
+        refreshSetupDirectories()
     End Sub
 
-    Private Sub lstExcludedDirectorys_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lstExcludedDirectorys_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox_ExcludedDirs.SelectedIndexChanged
         checkAddRemoveButtonStatus()
     End Sub
 #End Region
@@ -749,7 +755,7 @@ Partial Public Class PelneVel
 
         Catch ex As Exception
             m_NumCopiedFilesErrors = m_NumCopiedFilesErrors + 1
-            If cbxLogErrors.Checked Then
+            If LogErrors_CheckBox.Checked Then
                 log(DateTime.Now.ToShortDateString & " insert serial: " & fromFileName & " to " & toFileName)
                 log(DateTime.Now.ToShortDateString & " Error in copying file: " & ex.Message)
             End If
@@ -772,10 +778,10 @@ Partial Public Class PelneVel
 
 #Region "Add file's MD5 hashes to the Xml Setup"
     Private Sub saveXmlToSetup()
-        If My.Computer.FileSystem.DirectoryExists(txtBackupDir.Text) Then
+        If My.Computer.FileSystem.DirectoryExists(TextBox_DestinationDirectory.Text) Then
             ' The store is not saved when the backup folder does not exist, so hashes gathered in
             ' that state stay only in memory.
-            _xXMLHASHDOC.Save(txtBackupDir.Text & "\HashSetup.xml")
+            _xXMLHASHDOC.Save(TextBox_DestinationDirectory.Text & "\HashSetup.xml")
         End If
     End Sub
 
@@ -829,8 +835,8 @@ Partial Public Class PelneVel
 
 #Region "CloneNTFSMetadata"
 
-    Private Sub cbxCloneNTFSMetadata_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        SettingsFile.setKeyValueBoolean("StartRunningTask", Me.cbxCloneNTFSMetadata.Checked)
+    Private Sub cbxCloneNTFSMetadata_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Minutes.CheckedChanged
+        SettingsFile.setKeyValueBoolean("StartRunningTask", Me.RadioButton_Minutes.Checked)
     End Sub
 
 #End Region

@@ -43,5 +43,30 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("PelneVel")> _
+        Public ReadOnly Property ApplicationName() As String
+            Get
+                Return CType(Me("ApplicationName"), String)
+            End Get
+        End Property
     End Class
+End Namespace
+
+Namespace My
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()> _
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
+        Friend ReadOnly Property Settings() As Global.PelneVel.My.MySettings
+            Get
+                Return Global.PelneVel.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace

@@ -1,0 +1,49 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' What the tests share: new folders, a setup saved as the last one, and the main form created
+''' and loaded the way the program starts it, with its private handlers reached by reflection.
+''' </summary>
+Public Module FormHelper
+    Public Function NewDir() As String
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "pelnevel-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Return dir
+    End Function
+
+    Public Function Invoke(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
+        Dim method = target.GetType().GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
+        Return method.Invoke(target, args)
+    End Function
+
+    ''' <summary>Runs a handler that takes (sender, EventArgs).</summary>
+    Public Sub Click(ByVal form As Object, ByVal handler As String)
+        Invoke(form, handler, form, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Saves a setup and makes it the one the next start reopens.</summary>
+    Public Function SaveSetup(ByVal dirs() As String, ByVal excluded() As String, ByVal dest As String) As String
+        Dim file As String = Path.Combine(NewDir(), "setup.xml")
+        Dim setup As New backupXML(file)
+        setup.strFilePutValueInXML("BackupDirectories", String.Join(";", dirs))
+        setup.strFilePutValueInXML("ExcludedDirectories", String.Join(";", excluded))
+        setup.strFilePutValueInXML("BackupDestinationDirectory", dest)
+        setup.strFilePutValueInXML("OptionAutorunBackupChecked", 1)
+        setup.SaveFile()
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\PelneVel", "LastSetupFile", file)
+        Return file
+    End Function
+
+    ''' <summary>A new main form after its Load handler, with the update question answered No.</summary>
+    Public Function LoadedForm() As PelneVel.PelneVel
+        Dim registrySettings As String = PelneVel.PelneVel.getAppdataDir() & "\RegistrySettings.xml"
+        If Not File.Exists(registrySettings) Then
+            Dim answer As New backupXML(registrySettings)
+            answer.strFilePutValueInXML("StartWithCheckUpdate", False)
+            answer.SaveFile()
+        End If
+        Dim form As New PelneVel.PelneVel
+        Invoke(form, "formSetup_load", form, EventArgs.Empty)
+        Return form
+    End Function
+End Module
