@@ -44,7 +44,7 @@ Partial Public Class PelneVel
         If dlgDialogResult = DialogResult.OK AndAlso SaveFileDialog1.FileName <> String.Empty Then
             opXML.strXMLFile = SaveFileDialog1.FileName
             refreshSetupFileName()
-            setHKEYValueString(rm.GetString("REGKEY_XML_SETUP_LAST_LOCATION"), SaveFileDialog1.FileName.Substring(0, SaveFileDialog1.FileName.LastIndexOf("\")))
+            setHKEYValueString(rm.GetString("REGKEY_XML_SETUP_LAST_LOCATION"), IO.Path.GetDirectoryName(SaveFileDialog1.FileName))
         End If
     End Sub
     Private Sub btnCLOSE_click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -373,7 +373,7 @@ Partial Public Class PelneVel
             ListBox_ExcludedDirs.Items.Clear()
             ' Only the folder part is remembered. For example, "C:\Setups\home.xml" gives
             ' "C:\Setups".
-            setHKEYValueString(rm.GetString("REGKEY_XML_SETUP_LAST_LOCATION"), OpenFileDialog.FileName.Substring(0, OpenFileDialog.FileName.LastIndexOf("\")))
+            setHKEYValueString(rm.GetString("REGKEY_XML_SETUP_LAST_LOCATION"), IO.Path.GetDirectoryName(OpenFileDialog.FileName))
             opXML.LoadFile(OpenFileDialog.FileName)
             ' The setup is marked modified so that it is saved when the form closes.
             opXML.isModified = True
@@ -575,6 +575,11 @@ Partial Public Class PelneVel
         ' buttons, so they must stay last.
         Button_Remove.Enabled = True
         Button_StartBackup.Enabled = True
+        ListBox_DirectoriesToBackup.Enabled = True
+        ListBox_ExcludedDirs.Enabled = True
+        Button_AutoAddExcludedWindowsDirs.Enabled = True
+        lblBackupDir.Enabled = True
+        Label2.Enabled = True
 
         Button_AddExcluded.Enabled = True
         Button_RemoveExcluded.Enabled = True

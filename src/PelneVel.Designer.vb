@@ -3,7 +3,7 @@ Partial Class PelneVel
 
 #Region " Windows Form Designer generated code "
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent() Handles Me.FormClosing
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(PelneVel))
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog

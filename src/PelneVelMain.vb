@@ -16,14 +16,14 @@ Partial Public Class PelneVel
     Private Shared m_NumCopiedFiles As Long
     Private Shared m_NumCopiedFilesErrors As Long
     Private Shared m_CheckedDirs As Long
-    Private Shared started_watcher As ArrayList
+    Private Shared started_watcher As New ArrayList
     Private Shared _threadRunning As Boolean
     Private Shared m_LastLabelUpdate As DateTime
     ''' <summary>
     ''' This is the queue of changed paths filled by the watcher handlers. Each path appears at most
     ''' once until a tick processes it.
     ''' </summary>
-    Private Shared my_files_to_backup As ArrayList
+    Private Shared my_files_to_backup As New ArrayList
     ''' <summary>
     ''' The hash store holds one element per source file, named by convertMD5toXmlSavableString,
     ''' whose text is the MD5 of the file contents. It must have a document element before any
@@ -81,11 +81,11 @@ Partial Public Class PelneVel
 
                 Dim daWatched As Boolean
                 daWatched = True
-                daWatched = False
                 If daWatched And Me.CheckBox_ContinuouslyBackup.Checked Then
                     startWatcher()
                 Else
                     setStopped()
+                    _threadRunning = False
                     If Me.CheckBox_Shutdown.Checked Then
                         Timer_ShutDown.Interval = 30 * 1000
                         Timer_ShutDown.Enabled = True
@@ -109,12 +109,16 @@ Partial Public Class PelneVel
 #Region "Main Backup Method"
     Public Sub runBackup()
         Dim k As Integer
+        loadXmlFromSetup()
         For k = 0 To Me.ListBox_DirectoriesToBackup.Items.Count - 1
             ' Sources are backed up one after another, and a stop request ends the run before the
             ' next source starts.
             If _threadRunning = False Then Exit Sub
             doBackup(Me.ListBox_DirectoriesToBackup.Items(k).ToString, Me.TextBox_DestinationDirectory.Text)
         Next
+        ' The counters show the run's final totals, whatever the last refresh was.
+        m_LastLabelUpdate = DateTime.MinValue
+        lngUpdateStatusOutput()
     End Sub
 
     Public Sub doBackup(ByVal strFromDirectory As String, ByVal strToDirectory As String)
@@ -205,7 +209,7 @@ Partial Public Class PelneVel
             Dim toFileName As String
             Dim result As Boolean
             'get toFileName from fromFileName
-            toFileName = Me.TextBox_DestinationDirectory.Text & "\" & fromFileName.Replace(".", "")
+            toFileName = Me.TextBox_DestinationDirectory.Text & "\" & fromFileName.Replace(":", "")
             Dim windowsroot As Boolean
             windowsroot = False
             If toFileName.StartsWith("\\") Then windowsroot = True
@@ -392,7 +396,7 @@ Partial Public Class PelneVel
         Next i
         log("Watch-Task started")
         Timer_WatchCopy.Enabled = True
-        If SettingsFile.getKeyValueString("StartRunningTask") = "Minutes" Then
+        If SettingsFile.getKeyValueString("StartRunningTask") = Boolean.TrueString Then
             ' NumericUpDown_RunEveryMinutes is read as minutes or seconds, so 5 minutes gives 300000 ms and 5
             ' seconds gives 5000 ms.
             Timer_WatchCopy.Interval = 60000 * Convert.ToInt32(Me.NumericUpDown_RunEveryMinutes.Value)
@@ -511,6 +515,14 @@ Partial Public Class PelneVel
         SettingsFile.setKeyValueInteger("minTimer", Convert.ToInt32(Me.NumericUpDown_RunEveryMinutes.Value))
     End Sub
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click, ToolStripMenuItem_ExitProgram.Click
+        Me.Close()
+    End Sub
+    Private Sub Timer_ShutDown_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_ShutDown.Tick
+        Timer_ShutDown.Stop()
+        System.Diagnostics.Process.Start("shutdown.exe", "/s /t 0")
+    End Sub
+    Private Sub Timer_Exit_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Exit.Tick
+        Timer_Exit.Stop()
         Me.Close()
     End Sub
     Private Sub pctStatus_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctStatus.Click
@@ -715,9 +727,9 @@ Partial Public Class PelneVel
 
     Public Function doTheFileCopy(ByVal fromFileName As String, ByVal toFileName As String) As Boolean
         'create directory if not exist
-        My.Computer.FileSystem.CreateDirectory(toFileName.Substring(0, toFileName.LastIndexOf("\")))
+        My.Computer.FileSystem.CreateDirectory(IO.Path.GetDirectoryName(toFileName))
         'set CurrentDirectory - so relative paths without the above prefix could be used
-        My.Computer.FileSystem.CurrentDirectory = toFileName.Substring(0, toFileName.LastIndexOf("\"))
+        My.Computer.FileSystem.CurrentDirectory = IO.Path.GetDirectoryName(toFileName)
         Dim result As Boolean = True
         Dim errtext As String
         Try
@@ -777,6 +789,15 @@ Partial Public Class PelneVel
     End Function
 
 #Region "Add file's MD5 hashes to the Xml Setup"
+    Private Sub loadXmlFromSetup()
+        _xXMLHASHDOC = New System.Xml.XmlDocument
+        If My.Computer.FileSystem.FileExists(TextBox_DestinationDirectory.Text & "\HashSetup.xml") Then
+            _xXMLHASHDOC.Load(TextBox_DestinationDirectory.Text & "\HashSetup.xml")
+        Else
+            _xXMLHASHDOC.LoadXml("<HashSetup/>")
+        End If
+    End Sub
+
     Private Sub saveXmlToSetup()
         If My.Computer.FileSystem.DirectoryExists(TextBox_DestinationDirectory.Text) Then
             ' The store is not saved when the backup folder does not exist, so hashes gathered in

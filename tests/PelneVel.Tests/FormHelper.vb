@@ -5,6 +5,11 @@
 ''' and loaded the way the program starts it, with its private handlers reached by reflection.
 ''' </summary>
 Public Module FormHelper
+    ''' <summary>The tests keep the program's app-data folder in a folder of their own.</summary>
+    Sub New()
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", NewDir())
+    End Sub
+
     Public Function NewDir() As String
         Dim dir As String = Path.Combine(Path.GetTempPath(), "pelnevel-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
