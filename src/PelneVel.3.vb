@@ -43,6 +43,8 @@ Partial Public Class PelneVel
         Dim dlgDialogResult As DialogResult = SaveFileDialog1.ShowDialog()
         If dlgDialogResult = DialogResult.OK AndAlso SaveFileDialog1.FileName <> String.Empty Then
             opXML.strXMLFile = SaveFileDialog1.FileName
+            ' Marked modified so that the setup is written under its new name.
+            opXML.isModified = True
             refreshSetupFileName()
             setHKEYValueString(rm.GetString("REGKEY_XML_SETUP_LAST_LOCATION"), IO.Path.GetDirectoryName(SaveFileDialog1.FileName))
         End If
@@ -274,6 +276,7 @@ Partial Public Class PelneVel
         End If
 
         refreshSetupDirectories()
+        refreshSetupFileName()
 
         Try
             ' The restore log is read from the backup destination. A missing, unreadable or
@@ -388,6 +391,7 @@ Partial Public Class PelneVel
         opXML = New backupXML()
         opXML.isModified = False
         refreshSetupDirectories()
+        refreshSetupFileName()
     End Sub
     Private Sub btnAddDirectory_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_AddDir.Click
         ' The directory list cannot change while the scan timer runs.

@@ -164,6 +164,7 @@ Partial Public Class PelneVel
         ' This call is required by the designer.
         InitializeComponent()
         SettingsFile = New Settings(getAppdataDir() & "\Settings.xml")
+        loadOptionsFromSettings()
 
     End Sub
 #End Region

@@ -305,6 +305,22 @@ Partial Public Class PelneVel
         SettingsFile.setKeyValueBoolean("EnableCloning", Me.LowPriority_CheckBox.Checked)
     End Sub
 
+    ''' <summary>Puts the options that the handlers above saved back into their controls.</summary>
+    Private Sub loadOptionsFromSettings()
+        LogScanned_CheckBox.Checked = SettingsFile.getKeyValueString("LogCheckedFiles") = Boolean.TrueString
+        LogCopied_CheckBox.Checked = SettingsFile.getKeyValueString("LogCopyingFiles") = Boolean.TrueString
+        LogSkipped_CheckBox.Checked = SettingsFile.getKeyValueString("LogAlreadyCopiedFiles") = Boolean.TrueString
+        LogErrors_CheckBox.Checked = SettingsFile.getKeyValueString("LogErrors") = Boolean.TrueString
+        LogToFile_CheckBox.Checked = SettingsFile.getKeyValueString("LogExtended") = Boolean.TrueString
+        LowPriority_CheckBox.Checked = SettingsFile.getKeyValueString("EnableCloning") = Boolean.TrueString
+        CheckBox_ContinuouslyBackup.Checked = SettingsFile.getKeyValueString("StartRunningTask_Watcher") = Boolean.TrueString
+        CheckBox_RunAtStartup.Checked = SettingsFile.getKeyValueString("StartRunningTask_Timer") = Boolean.TrueString
+        CheckBox_Shutdown.Checked = SettingsFile.getKeyValueString("StartRunningTask_Shutdown") = Boolean.TrueString
+        CheckBox_ExitWhenDone.Enabled = Not CheckBox_Shutdown.Checked
+        RadioButton_Minutes.Checked = SettingsFile.getKeyValueString("StartRunningTask") = Boolean.TrueString
+        If SettingsFile.getKeyValueString("minTimer") <> String.Empty Then NumericUpDown_RunEveryMinutes.Value = SettingsFile.getKeyValueString("minTimer")
+    End Sub
+
     Private Sub setRountineBackupDir(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSetBackupServer.Click
 
         Options.ShowDialog(Me)
@@ -328,7 +344,7 @@ Partial Public Class PelneVel
                 flagSupport = True
             End If
         End If
-        Me.cmdSetBackupServer.Text = " (Click to change)"
+        Me.cmdSetBackupServer.Text &= " (Click to change)"
     End Sub
 
 

@@ -51,4 +51,35 @@ Public Module FormHelper
         Invoke(form, "formSetup_load", form, EventArgs.Empty)
         Return form
     End Function
+
+    ''' <summary>
+    ''' Answers the next modal dialog of type T that opens on this thread: a timer, which ticks
+    ''' inside the dialog's own message loop, hands it to answer.
+    ''' </summary>
+    Public Sub AnswerNextDialog(Of T As Form)(ByVal answer As Action(Of T))
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog = Application.OpenForms.OfType(Of T)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                                   If dialog Is Nothing Then Return
+                                   timer.Dispose()
+                                   answer(dialog)
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>Types a folder into the next SelectDirectory dialog and presses OK.</summary>
+    Public Sub AnswerFolder(ByVal folder As String)
+        AnswerNextDialog(Of SelectDirectory)(Sub(dialog)
+                                                 dialog.TextBox_Directory.Text = folder
+                                                 dialog.OK_Button.PerformClick()
+                                             End Sub)
+    End Sub
+
+    ''' <summary>Types a file name into the next open or save dialog (Mono's own) and accepts it.</summary>
+    Public Sub AnswerFile(ByVal file As String)
+        AnswerNextDialog(Of Form)(Sub(dialog)
+                                      dialog.Controls.OfType(Of ComboBox)()(1).Text = file
+                                      dialog.AcceptButton.PerformClick()
+                                  End Sub)
+    End Sub
 End Module
