@@ -297,7 +297,7 @@ Partial Public Class PelneVel
     Private Sub showUpdate()
         Dim strUpdateString As String = My.Computer.FileSystem.ReadAllText(getAppdataDir() & rm.GetString("FILE_PELNEVEL_UPDATE_VERSION"))
         If MessageBox.Show(strUpdateString, rm.GetString("UPDATE_CHECK_DISPLAY_TITLE"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-            System.Diagnostics.Process.Start(rm.GetString("PELNEVEL_UPDATE_DOWNLOAD_WEBPAGE"))
+            openLink(rm.GetString("PELNEVEL_UPDATE_DOWNLOAD_WEBPAGE"))
         End If
     End Sub
 

@@ -350,9 +350,9 @@ Partial Public Class PelneVel
 
     Private Sub cmdOpenRoutineBackupDir_LinkClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles cmdOpenRoutineBackupDir.LinkClicked
         If flagSupport = False Then
-            System.Diagnostics.Process.Start("W:")
+            openLink("W:")
         Else
-            System.Diagnostics.Process.Start("U:")
+            openLink("U:")
         End If
     End Sub
 
@@ -548,13 +548,31 @@ Partial Public Class PelneVel
 #End Region
 
 #Region "TextBox AddressBar"
-    Private Sub lblInfo_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblInfo.LinkClicked
-        System.Diagnostics.Process.Start("http://forum.example")
-    End Sub
-    Private Sub tbAddressBar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn_logo.Click
-        System.Diagnostics.Process.Start("http://forum.example")
+    ''' <summary>
+    ''' Opens a web address or a drive as the desktop does: off Windows through xdg-open, which
+    ''' Mono's Process.Start does not reach here.
+    ''' </summary>
+    Public Shared Sub openLink(ByVal target As String)
+        If Environment.OSVersion.Platform = PlatformID.Win32NT Then
+            System.Diagnostics.Process.Start(target)
+        Else
+            System.Diagnostics.Process.Start("xdg-open", target)
+        End If
     End Sub
 
+    Private Sub lblInfo_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblInfo.LinkClicked
+        openLink("http://forum.example")
+    End Sub
+    Private Sub tbAddressBar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn_logo.Click
+        openLink("http://forum.example")
+    End Sub
+
+
+    Private Sub RegisterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RegisterToolStripMenuItem.Click
+        Dim my_new_registration As New Registration
+        my_new_registration.ShowDialog(Me)
+        my_new_registration.Dispose()
+    End Sub
 
     Private Sub cmdHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EmailSupportToolStripMenuItem.Click
         Dim my_new_help As New Help

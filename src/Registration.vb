@@ -80,7 +80,7 @@ Public Class Registration
     End Sub
 
     Private Sub LinkLabel_Register_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_Register.LinkClicked
-        System.Diagnostics.Process.Start("http://www.software-vendor.example/")
+        PelneVel.openLink("http://www.software-vendor.example/")
     End Sub
 
 End Class

@@ -14,7 +14,12 @@ Public Class Settings
         SaveFile()
     End Sub
 
+    ''' <summary>
+    ''' Saves only a changed value: the main timer stores the interval every second, and the file
+    ''' must stay readable meanwhile (the support mail attaches it).
+    ''' </summary>
     Public Sub setKeyValueInteger(ByVal key As String, ByVal value As Integer)
+        If getKeyValueString(key) = CStr(value) Then Return
         strFilePutValueInXML(key, value)
         SaveFile()
     End Sub

@@ -136,4 +136,19 @@ Public Class BackupTests
         Assert.Equal("shutdown.exe /s /t 0", File.ReadAllText(calls).Trim())
         Assert.False(form.Timer_ShutDown.Enabled)
     End Sub
+
+    <Fact>
+    Public Sub TheTrayMenuStartsABackupAndExits()
+        Assert.Same(form.ContextMenuStrip_TrayIcon, form.TSRnotifyIcon.ContextMenuStrip)
+        form.ContextMenuStrip_TrayIcon.Items(0).PerformClick()
+        Assert.Equal("alpha", File.ReadAllText(Mirror("a.txt")))
+
+        ' A click on the status picture logs the short statistics again.
+        form.ListBox_Log.Items.Clear()
+        Invoke(form.pctStatus, "OnClick", EventArgs.Empty)
+        Assert.Contains("Already copied Files: 2/", form.ListBox_Log.Items.Cast(Of String)())
+
+        form.ContextMenuStrip_TrayIcon.Items(1).PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
 End Class

@@ -53,19 +53,44 @@ Public Module FormHelper
     End Function
 
     ''' <summary>
-    ''' Answers the next modal dialog of type T that opens on this thread: a timer, which ticks
-    ''' inside the dialog's own message loop, hands it to answer.
+    ''' Answers the next modal dialog of type T (that only accepts) which opens on this thread: a
+    ''' timer, which ticks inside the dialog's own message loop, hands it to answer. Disposing the
+    ''' timer withdraws the answer.
     ''' </summary>
-    Public Sub AnswerNextDialog(Of T As Form)(ByVal answer As Action(Of T))
+    Public Function AnswerNextDialog(Of T As Form)(ByVal answer As Action(Of T), Optional ByVal only As Func(Of T, Boolean) = Nothing) As Timer
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   Dim dialog = Application.OpenForms.OfType(Of T)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                                   Dim dialog = Application.OpenForms.OfType(Of T)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso (only Is Nothing OrElse only(f)))
                                    If dialog Is Nothing Then Return
                                    timer.Dispose()
                                    answer(dialog)
                                End Sub
         timer.Start()
-    End Sub
+        Return timer
+    End Function
+
+    ''' <summary>
+    ''' Answers the next message boxes (Mono's own form) in turn with results, and adds the caption
+    ''' and text of each to said.
+    ''' </summary>
+    Public Function AnswerMessageBoxes(ByVal results() As DialogResult, Optional ByVal said As List(Of String) = Nothing) As Timer
+        Dim answered As New List(Of Form)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim box = Application.OpenForms.OfType(Of Form)().LastOrDefault(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso Not answered.Contains(f))
+                                   If box Is Nothing Then Return
+                                   answered.Add(box)
+                                   If answered.Count = results.Length Then timer.Dispose()
+                                   If said IsNot Nothing Then said.AddRange({box.Text, box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)})
+                                   box.DialogResult = results(answered.Count - 1)
+                               End Sub
+        timer.Start()
+        Return timer
+    End Function
+
+    Public Function AnswerMessageBox(ByVal result As DialogResult, Optional ByVal said As List(Of String) = Nothing) As Timer
+        Return AnswerMessageBoxes({result}, said)
+    End Function
 
     ''' <summary>Types a folder into the next SelectDirectory dialog and presses OK.</summary>
     Public Sub AnswerFolder(ByVal folder As String)
@@ -80,6 +105,6 @@ Public Module FormHelper
         AnswerNextDialog(Of Form)(Sub(dialog)
                                       dialog.Controls.OfType(Of ComboBox)()(1).Text = file
                                       dialog.AcceptButton.PerformClick()
-                                  End Sub)
+                                  End Sub, Function(f) f.GetType().Name = "DialogForm")
     End Sub
 End Module

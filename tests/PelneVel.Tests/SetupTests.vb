@@ -22,7 +22,7 @@ Public Class SetupTests
         End Using
 
         ' A setup begun with New has no destination checked yet: the start says so once more.
-        AnswerNextDialog(Of Form)(Sub(box) box.DialogResult = DialogResult.OK)
+        AnswerMessageBox(DialogResult.OK)
         Using form = LoadedForm()
             Assert.Equal({src}, form.ListBox_DirectoriesToBackup.Items.Cast(Of String)())
             Assert.Equal({excluded}, form.ListBox_ExcludedDirs.Items.Cast(Of String)())
