@@ -72,6 +72,14 @@ Public Class Help
 
     End Sub
     ''' <summary>
+    ''' The attached files stay open until their attachments are disposed, sent or not (Mono's
+    ''' MailMessage.Dispose leaves them open), and the program goes on writing its settings file.
+    ''' </summary>
+    Private Sub Help_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        ObjHelp.Attachments.Dispose()
+    End Sub
+
+    ''' <summary>
     ''' Empty or missing paths are skipped silently. Each attached path goes on its own line of
     ''' strFiles, which the confirmation lists.
     ''' </summary>

@@ -117,6 +117,8 @@ Public Class OutsideTests
                                               help.Button_HelpSendEmail.PerformClick()
                                           End Sub)
                 Click(form, "cmdHelp_Click")
+                ' The attached settings file is free again: an option can be saved.
+                Click(form, "cbxLogErrors_Click")
             End Using
 
             Assert.Equal({"Missing info", "Send mail?", "Email successful"}, {said(0), said(2), said(4)})
