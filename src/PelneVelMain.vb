@@ -527,7 +527,7 @@ Partial Public Class PelneVel
 
     Private Sub tmrMainTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
-        ' The interval is persisted on every tick, not only when it changes.
+        ' The interval is handed on every tick; SettingsFile writes it only when it has changed.
         SettingsFile.setKeyValueInteger("minTimer", Convert.ToInt32(Me.NumericUpDown_RunEveryMinutes.Value))
     End Sub
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click, ToolStripMenuItem_ExitProgram.Click
