@@ -40,6 +40,7 @@ Public Class Help
                 objSMTPmail.Host = "mail.gawab.com"
                 objSMTPmail.Port = 25
                 ObjHelp.From = mailFrom
+                ObjHelp.To.Clear()
                 ObjHelp.To.Add("help@support.example")
                 ' GetSetting returns an empty string when no destination path has been saved.
                 ObjHelp.Body = TextBoxHelpProblem.Text & vbCrLf & vbCrLf & "My database: " _

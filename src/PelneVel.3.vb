@@ -140,7 +140,7 @@ Partial Public Class PelneVel
             End Select
         End If
 
-        lblStatus.Text = rm.GetString("NO_ACTIVITY")
+        If Not blnAutorunCheckforSetup Then lblStatus.Text = rm.GetString("NO_ACTIVITY")
 
         backupThreadsList = New ArrayList
         ' Adding the icon to components means it is disposed with the form.
@@ -150,7 +150,7 @@ Partial Public Class PelneVel
         TSRnotifyIcon.Visible = True
         TSRnotifyIcon.ContextMenuStrip = ContextMenuStrip_TrayIcon
 
-        ' The timer starts only if loadSetup checked chkMasterRunEnable from the setup file.
+        ' The timer starts only if chkMasterRunEnable is checked; loadSetup leaves it as it is.
         If chkMasterRunEnable.Checked = True Then
             tmrScanAndask.Enabled = True
             tmrScanAndask.Start()
@@ -225,9 +225,9 @@ Partial Public Class PelneVel
 
         chkEncryption.Checked = False
         If opXML.strFileGetValueFromXML(rm.GetString("OPTION_ENCRYPTION")) = rm.GetString("STRING_YES") Then
-            chkMasterRunEnable.Checked = True
+            chkEncryption.Checked = True
         Else
-            chkMasterRunEnable.Checked = False
+            chkEncryption.Checked = False
         End If
 
         If opXML.strFileGetValueFromXML(rm.GetString("OPTION_OVERRIDE_PROGRESS")) = rm.GetString("STRING_YES") Then

@@ -125,7 +125,7 @@ Partial Public Class PelneVel
     ''' the result. With bFailIfExists False an existing target file is overwritten.
     ''' </summary>
     Declare Unicode Function CopyFile Lib "kernel32.dll" Alias "CopyFile" (ByVal lpExistingFileName As String, ByVal lpNewFileName As String, ByVal bFailIfExists As Boolean) As Boolean
-    Declare Auto Function CreateDirectoryK32 Lib "kernel32.dll" Alias "CreateDirectoryK32" (ByVal lpPathName As String, ByVal lpSecurityAttributes As SECURITY_ATTRIBUTES) As Boolean
+    Declare Auto Function CreateDirectoryK32 Lib "kernel32.dll" Alias "CreateDirectory" (ByVal lpPathName As String, ByRef lpSecurityAttributes As SECURITY_ATTRIBUTES) As Boolean
 
     Private isfreerun As Boolean = False
 

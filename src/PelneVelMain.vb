@@ -20,10 +20,12 @@ Partial Public Class PelneVel
     Private Shared _threadRunning As Boolean
     Private Shared m_LastLabelUpdate As DateTime
     ''' <summary>
-    ''' This is the queue of changed paths filled by the watcher handlers. Each path appears at most
-    ''' once until a tick processes it.
+    ''' This is the queue of changed paths filled by the watcher handlers. A handler skips a path
+    ''' that is already queued, though two events for one path on two threads at once can both
+    ''' queue it. The handlers add on worker threads while a tick drains it on the UI thread, so it
+    ''' is a synchronized list.
     ''' </summary>
-    Private Shared my_files_to_backup As New ArrayList
+    Private Shared my_files_to_backup As ArrayList = ArrayList.Synchronized(New ArrayList)
     ''' <summary>
     ''' The hash store holds one element per source file, named by convertMD5toXmlSavableString,
     ''' whose text is the MD5 of the file contents. It must have a document element before any
@@ -77,6 +79,8 @@ Partial Public Class PelneVel
 
                 runBackup()
                 writeShortLogStatistics()
+                ' A run stopped by that click ends here: no watching, no shutdown, no exit.
+                If _threadRunning = False Then Exit Sub
 
 
                 Dim daWatched As Boolean
@@ -745,14 +749,14 @@ Partial Public Class PelneVel
 
     ''' <summary>
     ''' Examples: "C:\a\b.txt" becomes "\\?\C:\a\b.txt", and "\\srv\share\b.txt" becomes
-    ''' "UNC\srv\share\b.txt". getMD5HashOfFile and saveFileHashIntoSetup undo both forms.
+    ''' "\\?\UNC\srv\share\b.txt". getMD5HashOfFile and saveFileHashIntoSetup undo both forms.
     ''' </summary>
     Private Function fixFilePath(ByVal fileNamePath As String) As String
         Dim fixedFileNamePath As String
 
         'First, try to convert fileNamePath if invalid
         If fileNamePath.StartsWith("\\") Then
-            fixedFileNamePath = "UNC\" & fileNamePath.Substring(2, fileNamePath.Length - 2)
+            fixedFileNamePath = "\\?\UNC\" & fileNamePath.Substring(2, fileNamePath.Length - 2)
         Else
             fixedFileNamePath = "\\?\" & fileNamePath
         End If
@@ -807,9 +811,10 @@ Partial Public Class PelneVel
             End If
             result = False
         End Try
-        ' This runs after both success and failure. If hashing throws here, the exception reaches
-        ' doFileBackup's handler and is written to the log file, not counted as a copy error.
-        saveFileHashIntoSetup(fromFileName)
+        ' The hash is stored only after a copy that succeeded, so a failed one is tried again in the
+        ' next run. If hashing throws here, the exception reaches doFileBackup's handler and is
+        ' written to the log file, not counted as a copy error.
+        If result Then saveFileHashIntoSetup(fromFileName)
 
         Return result
     End Function
@@ -817,7 +822,7 @@ Partial Public Class PelneVel
 
     Public Shared Function DateRound(ByVal indate As DateTime, ByVal span As TimeSpan) As DateTime
         Dim pkrnd As Long
-        pkrnd = Math.Round((indate.Ticks + (span.Ticks / 2) + 1) / span.Ticks)
+        pkrnd = (indate.Ticks + span.Ticks \ 2) \ span.Ticks
         Dim pvl As New DateTime(pkrnd * span.Ticks)
         Return pvl
     End Function

@@ -81,6 +81,12 @@ Public Class BackupTests
         Assert.Contains("Files with errors: 1/", log)
         Assert.Contains(log, Function(line) line.EndsWith("Error in copying file: Access to the file was denied. (0x5)"))
         Assert.Equal("beta", File.ReadAllText(Mirror("sub", "b.tar.gz")))
+
+        ' An old copy of the same size stands where the copy failed: the next run still copies.
+        Directory.Delete(Mirror("a.txt"))
+        File.WriteAllText(Mirror("a.txt"), "ALPHA")
+        RunBackup()
+        Assert.Equal("alpha", File.ReadAllText(Mirror("a.txt")))
     End Sub
 
     <Fact>
@@ -134,6 +140,22 @@ Public Class BackupTests
             Threading.Thread.Sleep(50)
         Loop
         Assert.Equal("shutdown.exe /s /t 0", File.ReadAllText(calls).Trim())
+        Assert.False(form.Timer_ShutDown.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub ARunStoppedByASecondClickDoesNotShutDown()
+        form.CheckBox_Shutdown.Checked = True
+        Dim stopped As Boolean
+        AddHandler form.ListBox_Log.SelectedIndexChanged, Sub()
+                                                              If stopped OrElse Not form.ListBox_Log.SelectedItem.ToString().StartsWith("Copying File") Then Return
+                                                              stopped = True
+                                                              Click(form, "cmdBackup_Click")
+                                                          End Sub
+        RunBackup()
+
+        Assert.True(stopped)
+        Assert.False(File.Exists(Mirror("sub", "b.tar.gz")))
         Assert.False(form.Timer_ShutDown.Enabled)
     End Sub
 
