@@ -36,7 +36,7 @@ Partial Public Class PelneVel
         My.Forms.Options.ShowDialog()
     End Sub
 
-    Private Sub btnOpenSetupXML_click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
+    Private Sub btnSaveSetupXMLAs_click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
         SaveFileDialog1.Filter = rm.GetString("DIALOG_SELECT_XML")
         SaveFileDialog1.InitialDirectory = CheckRoutineBackupDir(getHKEYValueString(rm.GetString("REGKEY_XML_SETUP_LAST_LOCATION")))
 
@@ -49,7 +49,7 @@ Partial Public Class PelneVel
             setHKEYValueString(rm.GetString("REGKEY_XML_SETUP_LAST_LOCATION"), IO.Path.GetDirectoryName(SaveFileDialog1.FileName))
         End If
     End Sub
-    Private Sub btnCLOSE_click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub formSetup_closing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Closing runs in this order: stop input, let pending messages run, wait 200 ms, stop the
         ' worker thread, save the setup, then remember its path.
         isBusyLoading = False
@@ -360,7 +360,7 @@ Partial Public Class PelneVel
         optRegistry = Nothing
     End Sub
 
-    Private Sub btnClearCurrent_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
+    Private Sub btnSaveSetupXML_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
         opXML.SaveFile()
         refreshSetupFileName()
     End Sub

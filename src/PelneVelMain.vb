@@ -325,7 +325,7 @@ Partial Public Class PelneVel
         If SettingsFile.getKeyValueString("minTimer") <> String.Empty Then NumericUpDown_RunEveryMinutes.Value = SettingsFile.getKeyValueString("minTimer")
     End Sub
 
-    Private Sub setRountineBackupDir(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSetBackupServer.Click
+    Private Sub setRoutineBackupDir(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSetBackupServer.Click
 
         Options.ShowDialog(Me)
         ' GetSetting reads the Visual Basic per-user application settings in the registry, not
@@ -408,9 +408,9 @@ Partial Public Class PelneVel
             ' filtered here, so changes under them are queued too.
             fsw.Filter = String.Empty
             fsw.IncludeSubdirectories = True
-            AddHandler fsw.Changed, AddressOf Changeds
-            AddHandler fsw.Created, AddressOf Createads
-            AddHandler fsw.Renamed, AddressOf Renameds
+            AddHandler fsw.Changed, AddressOf fsw_Changed
+            AddHandler fsw.Created, AddressOf fsw_Created
+            AddHandler fsw.Renamed, AddressOf fsw_Renamed
             fsw.EnableRaisingEvents = True
             started_watcher.Add(fsw)
         Next i
@@ -448,7 +448,7 @@ Partial Public Class PelneVel
         End If
     End Sub
 
-    Private Sub Changeds(ByVal sender As Object, ByVal e As FileSystemEventArgs)
+    Private Sub fsw_Changed(ByVal sender As Object, ByVal e As FileSystemEventArgs)
         ' Changed also fires for folders, and the file check keeps those out of the queue.
         If My.Computer.FileSystem.FileExists(e.FullPath) Then
             If my_files_to_backup.IndexOf(e.FullPath) < 0 Then
@@ -459,14 +459,14 @@ Partial Public Class PelneVel
     End Sub
 
 
-    Private Sub Createads(ByVal sender As Object, ByVal e As FileSystemEventArgs)
+    Private Sub fsw_Created(ByVal sender As Object, ByVal e As FileSystemEventArgs)
         If my_files_to_backup.IndexOf(e.FullPath) < 0 Then
             my_files_to_backup.Add(e.FullPath)
             log("New File: " & e.FullPath)
         End If
     End Sub
 
-    Private Sub Renameds(ByVal sender As Object, ByVal e As RenamedEventArgs)
+    Private Sub fsw_Renamed(ByVal sender As Object, ByVal e As RenamedEventArgs)
         ' Only the new name is queued, and the old path is left alone.
         If my_files_to_backup.IndexOf(e.FullPath) < 0 Then
             my_files_to_backup.Add(e.FullPath)
@@ -551,7 +551,7 @@ Partial Public Class PelneVel
 
 #End Region
 
-#Region "TextBox AddressBar"
+#Region "Links, registration and support"
     ''' <summary>
     ''' Opens a web address or a drive as the desktop does: off Windows through xdg-open, which
     ''' Mono's Process.Start does not reach here.
@@ -567,7 +567,7 @@ Partial Public Class PelneVel
     Private Sub lblInfo_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblInfo.LinkClicked
         openLink("http://forum.example")
     End Sub
-    Private Sub tbAddressBar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn_logo.Click
+    Private Sub mn_logo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mn_logo.Click
         openLink("http://forum.example")
     End Sub
 
@@ -660,7 +660,7 @@ Partial Public Class PelneVel
 #End Region
 
 #Region "Save from Directories to backup"
-    Private Sub cmdAddDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_AddWindowsDefaultDirs.Click
+    Private Sub cmdAddDefaultDirs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_AddWindowsDefaultDirs.Click
 
         parseSpecForAddBackDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.ApplicationData))
         parseSpecForAddBackDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonApplicationData))
@@ -701,7 +701,7 @@ Partial Public Class PelneVel
         Me.ListBox_ExcludedDirs.Items.Add(specs)
     End Sub
 
-    Private Sub cmsAddExcludes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_AutoAddExcludedWindowsDirs.Click
+    Private Sub cmdAddDefaultExcludes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_AutoAddExcludedWindowsDirs.Click
 
         parseSpecForExcludedDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.History))
         parseSpecForExcludedDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.InternetCache))
@@ -718,7 +718,7 @@ Partial Public Class PelneVel
 #End Region
 
 #Region "cmddirectory add/delete functions"
-    Private Sub cmdBrowse2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_AddExcluded.Click
+    Private Sub cmdAddExcluded_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_AddExcluded.Click
         If Me.Animation_Timer.Enabled Then Exit Sub
         Dim bfolder As System.Windows.Forms.DialogResult
         Dim myDirDialog As New SelectDirectory
@@ -734,7 +734,7 @@ Partial Public Class PelneVel
         refreshSetupDirectories()
     End Sub
 
-    Private Sub cmdDeleteDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_RemoveExcluded.Click
+    Private Sub cmdRemoveExcluded_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_RemoveExcluded.Click
         ' A selection is required, because RemoveAt(-1) throws.
         Me.ListBox_ExcludedDirs.Items.RemoveAt(Me.ListBox_ExcludedDirs.SelectedIndex)
         SaveExcludedDirectoriesToSetup()
@@ -893,9 +893,9 @@ Partial Public Class PelneVel
     End Sub
 #End Region
 
-#Region "CloneNTFSMetadata"
+#Region "Watch interval"
 
-    Private Sub cbxCloneNTFSMetadata_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Minutes.CheckedChanged
+    Private Sub RadioButton_Minutes_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Minutes.CheckedChanged
         SettingsFile.setKeyValueBoolean("StartRunningTask", Me.RadioButton_Minutes.Checked)
     End Sub
 

@@ -12,11 +12,11 @@ Public Class SetupTests
             AnswerFolder(src)
             Click(form, "btnAddDirectory_click")
             AnswerFolder(excluded)
-            Click(form, "cmdBrowse2_Click")
+            Click(form, "cmdAddExcluded_Click")
             AnswerFolder(dest)
             Click(form, "btnBrowseDest_click")
             AnswerFile(file)
-            Click(form, "btnOpenSetupXML_click")
+            Click(form, "btnSaveSetupXMLAs_click")
             Assert.Equal(file, form.Label_Description.Text)
             form.Close()
         End Using
@@ -84,7 +84,7 @@ Public Class SetupTests
 
             form.ListBox_ExcludedDirs.SelectedIndex = 0
             Assert.True(form.Button_RemoveExcluded.Enabled)
-            Click(form, "cmdDeleteDir_Click")
+            Click(form, "cmdRemoveExcluded_Click")
             Assert.Empty(form.ListBox_ExcludedDirs.Items)
             Assert.False(form.Button_RemoveExcluded.Enabled)
         End Using
@@ -118,7 +118,7 @@ Public Class SetupTests
         SaveSetup({NewDir()}, {}, NewDir())
         Using form = LoadedForm()
             AnswerFolder(folder)
-            Click(form, "setRountineBackupDir")
+            Click(form, "setRoutineBackupDir")
             Assert.Equal(caption, form.cmdSetBackupServer.Text)
             Assert.Equal(folder, GetSetting("PelneVel", "Settings", "RoutineBackupDir"))
         End Using
