@@ -2,7 +2,7 @@ Imports System.Net.Mail
 
 Public Class Help
     Public strVersion As String = String.Empty
-    Private ObjHelp As New MailMessage
+    Private objHelpMessage As New MailMessage
     Private strFiles As String = String.Empty
 
     Private Sub Button_HelpSendEmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_HelpSendEmail.Click
@@ -39,13 +39,13 @@ Public Class Help
                 mailFrom = New MailAddress(TextBoxHelpEmail.Text, TextBoxHelpName.Text)
                 objSMTPmail.Host = "mail.gawab.com"
                 objSMTPmail.Port = 25
-                ObjHelp.From = mailFrom
-                ObjHelp.To.Clear()
-                ObjHelp.To.Add("help@support.example")
+                objHelpMessage.From = mailFrom
+                objHelpMessage.To.Clear()
+                objHelpMessage.To.Add("help@support.example")
                 ' GetSetting returns an empty string when no destination path has been saved.
-                ObjHelp.Body = TextBoxHelpProblem.Text & vbCrLf & vbCrLf & "My database: " _
+                objHelpMessage.Body = TextBoxHelpProblem.Text & vbCrLf & vbCrLf & "My database: " _
                                     & GetSetting("PelneVel", "Settings", "DestinationPath", String.Empty)
-                ObjHelp.Subject = "project_tracking_system_backup help file report (v." & strVersion
+                objHelpMessage.Subject = "project_tracking_system_backup help file report (v." & strVersion
 
                 ' Send blocks the UI thread, so pausing and pumping messages lets the disabled
                 ' fields and red label repaint first.
@@ -53,8 +53,8 @@ Public Class Help
                 Application.DoEvents()
                 Threading.Thread.Sleep(100)
 
-                objSMTPmail.Send(ObjHelp)
-                ObjHelp.Dispose()
+                objSMTPmail.Send(objHelpMessage)
+                objHelpMessage.Dispose()
                 MessageBox.Show("Email successfully sent", "Email successful", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Email failed", MessageBoxButtons.OK)
@@ -77,7 +77,7 @@ Public Class Help
     ''' MailMessage.Dispose leaves them open), and the program goes on writing its settings file.
     ''' </summary>
     Private Sub Help_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
-        ObjHelp.Attachments.Dispose()
+        objHelpMessage.Attachments.Dispose()
     End Sub
 
     ''' <summary>
@@ -87,7 +87,7 @@ Public Class Help
     Public Sub addFileToMessage(ByVal strFileName As String)
         If strFileName = String.Empty OrElse Not My.Computer.FileSystem.FileExists(strFileName) Then Return
         Dim attachmentFile As New Attachment(strFileName)
-        ObjHelp.Attachments.Add(attachmentFile)
+        objHelpMessage.Attachments.Add(attachmentFile)
         If strFiles <> String.Empty Then strFiles &= vbNewLine
         strFiles &= strFileName
     End Sub

@@ -25,7 +25,7 @@ Partial Public Class PelneVel
 
     Private rm As System.Resources.ResourceManager = My.Resources.ResourceManager
     Private opXML As backupXML
-    Private curbackupthread As Thread
+    Private updateCheckThread As Thread
     Private backupThreadsList As ArrayList
     Private isBusyLoading As Boolean
     Private blnAutorunCheckforSetup As Boolean
@@ -56,11 +56,10 @@ Partial Public Class PelneVel
         Me.Enabled = False
         Application.DoEvents()
         Thread.Sleep(200)
-        If curbackupthread IsNot Nothing Then
-            If curbackupthread.IsAlive = True Then
-                ' The update check at startup also runs on curbackupthread, so closing stops it
-                ' too.
-                curbackupthread.Abort()
+        If updateCheckThread IsNot Nothing Then
+            If updateCheckThread.IsAlive = True Then
+                ' The update check at startup runs on this thread, so closing stops it.
+                updateCheckThread.Abort()
             End If
         End If
 
@@ -351,8 +350,8 @@ Partial Public Class PelneVel
             End If
         End If
         If optRegistry.strFileGetValueFromXML(rm.GetString("START_WITH_CHECK_UPDATE")) = rm.GetString("STRING_YES") Then
-            curbackupthread = New Threading.Thread(AddressOf doUpdateCheckThreaded)
-            curbackupthread.Start()
+            updateCheckThread = New Threading.Thread(AddressOf doUpdateCheckThreaded)
+            updateCheckThread.Start()
         End If
 
         ' The file is saved even when the question was not asked.
@@ -518,7 +517,7 @@ Partial Public Class PelneVel
         Return SystemIcons.Warning
     End Function
 
-    Private Sub convertSettingsToLanguage(ByVal text As String)
+    Private Sub setStopButtonText(ByVal text As String)
         btnStop.Text = text
     End Sub
 
@@ -594,7 +593,7 @@ Partial Public Class PelneVel
 
 
         lblStatus.Text = rm.GetString("NO_ACTIVITY")
-        convertSettingsToLanguage(rm.GetString("BUTTON_STOP_SHOW_HISTORY"))
+        setStopButtonText(rm.GetString("BUTTON_STOP_SHOW_HISTORY"))
         Button_StartBackup.Text = rm.GetString("BUTTON_SETUP_IDLE")
         ContextMenuStrip_TrayIcon.Items.Item(0).Text = rm.GetString("CONTEXT_MENU_AUTOBACKUP_TASK")
         refreshSetupDirectories()

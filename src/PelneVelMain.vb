@@ -7,7 +7,7 @@ Partial Public Class PelneVel
     ''' The counters and queues below are Shared, so every instance of the form shares one run
     ''' state. setStarted resets the counters at the start of each run.
     ''' </summary>
-    Private flagSupport As Boolean
+    Private isRoutineBackupClient As Boolean
 
     Private SettingsFile As Settings
 
@@ -17,7 +17,7 @@ Partial Public Class PelneVel
     Private Shared m_NumCopiedFilesErrors As Long
     Private Shared m_CheckedDirs As Long
     Private Shared started_watcher As New ArrayList
-    Private Shared _threadRunning As Boolean
+    Private Shared _backupRunning As Boolean
     Private Shared m_LastLabelUpdate As DateTime
     ''' <summary>
     ''' This is the queue of changed paths filled by the watcher handlers. A handler skips a path
@@ -66,21 +66,21 @@ Partial Public Class PelneVel
 
         ' The same button starts and stops a run. A click during runBackup arrives through
         ' DoEvents and lands in this branch.
-        If _threadRunning = True Then
+        If _backupRunning = True Then
             clearWatcher()
             setStopped()
-            _threadRunning = False
+            _backupRunning = False
         Else
 
-            _threadRunning = True
-            If _threadRunning Then
+            _backupRunning = True
+            If _backupRunning Then
                 Me.Main_TabControl.SelectedTab = Me.Log_TabPage
                 setStarted()
 
                 runBackup()
                 writeShortLogStatistics()
                 ' A run stopped by that click ends here: no watching, no shutdown, no exit.
-                If _threadRunning = False Then Exit Sub
+                If _backupRunning = False Then Exit Sub
 
 
                 Dim daWatched As Boolean
@@ -89,7 +89,7 @@ Partial Public Class PelneVel
                     startWatcher()
                 Else
                     setStopped()
-                    _threadRunning = False
+                    _backupRunning = False
                     If Me.CheckBox_Shutdown.Checked Then
                         Timer_ShutDown.Interval = 30 * 1000
                         Timer_ShutDown.Enabled = True
@@ -117,12 +117,12 @@ Partial Public Class PelneVel
         For k = 0 To Me.ListBox_DirectoriesToBackup.Items.Count - 1
             ' Sources are backed up one after another, and a stop request ends the run before the
             ' next source starts.
-            If _threadRunning = False Then Exit Sub
+            If _backupRunning = False Then Exit Sub
             doBackup(Me.ListBox_DirectoriesToBackup.Items(k).ToString, Me.TextBox_DestinationDirectory.Text)
         Next
         ' The counters show the run's final totals, whatever the last refresh was.
         m_LastLabelUpdate = DateTime.MinValue
-        lngUpdateStatusOutput()
+        updateStatusOutput()
     End Sub
 
     Public Sub doBackup(ByVal strFromDirectory As String, ByVal strToDirectory As String)
@@ -135,7 +135,7 @@ Partial Public Class PelneVel
             ' subfolders are appended, and it is removed at the end of the pass. Every path in
             ' this body must refer to startDirs(0) until that RemoveAt.
             Do While startDirs.Count > 0
-                If _threadRunning = False Then Exit Sub
+                If _backupRunning = False Then Exit Sub
 
                 Dim Found As Boolean
                 Found = False
@@ -158,7 +158,7 @@ Partial Public Class PelneVel
                     Try
                         dirs = My.Computer.FileSystem.GetDirectories(startDirs.Item(0))
                         For Each dir As String In dirs
-                            If _threadRunning = False Then Exit Sub
+                            If _backupRunning = False Then Exit Sub
                             startDirs.Add(dir)
                         Next
                     Catch ex As Exception
@@ -174,7 +174,7 @@ Partial Public Class PelneVel
                             log("Scanning files in: " & startDirs.Item(0))
                         End If
                         ' This runs on the UI thread, so DoEvents is what lets a second click on
-                        ' the backup button get through. That click sets _threadRunning to False,
+                        ' the backup button get through. That click sets _backupRunning to False,
                         ' which the loop checks to stop.
                         System.Windows.Forms.Application.DoEvents()
                         m_CheckedDirs = m_CheckedDirs + 1
@@ -187,7 +187,7 @@ Partial Public Class PelneVel
                         System.Windows.Forms.Application.DoEvents()
                         For i As Integer = 0 To myFiles.Count - 1
                             m_CheckedFiles = m_CheckedFiles + 1
-                            If _threadRunning = False Then Exit Sub
+                            If _backupRunning = False Then Exit Sub
                             doFileBackup(myFiles.Item(i))
                             System.Windows.Forms.Application.DoEvents()
                         Next i
@@ -198,7 +198,7 @@ Partial Public Class PelneVel
                     End Try
                     myFiles = Nothing
                 End If
-                lngUpdateStatusOutput()
+                updateStatusOutput()
                 startDirs.RemoveAt(0)
                 System.GC.Collect()
             Loop
@@ -255,7 +255,7 @@ Partial Public Class PelneVel
                 End If
                 m_NumCopiedFiles = m_NumCopiedFiles + 1
             End If
-            lngUpdateStatusOutput()
+            updateStatusOutput()
 
             If result = False Then
                 If Me.LogSkipped_CheckBox.Checked Then log("File already exists, passing " & fromFileName)
@@ -267,7 +267,7 @@ Partial Public Class PelneVel
         End Try
     End Sub
 
-    Private Sub lngUpdateStatusOutput()
+    Private Sub updateStatusOutput()
         ' At most one label refresh per 500 ms keeps the UI cost low on large trees, while
         ' DoEvents still runs on every call. m_LastLabelUpdate starts at DateTime.MinValue, so the
         ' first call always refreshes.
@@ -331,7 +331,7 @@ Partial Public Class PelneVel
         ' GetSetting reads the Visual Basic per-user application settings in the registry, not
         ' SettingsFile.
         Dim rootdir As String = GetSetting("PelneVel", "Settings", "RoutineBackupDir", String.Empty)
-        flagSupport = False
+        isRoutineBackupClient = False
         Me.cmdSetBackupServer.Text = "Server"
         Me.cmdOpenRoutineBackupDir.Enabled = False
 
@@ -342,10 +342,10 @@ Partial Public Class PelneVel
             prefix = rootdir.Substring(0, 2)
             If prefix = "U:" Then
                 Me.cmdSetBackupServer.Text = "Client (running)"
-                flagSupport = True
+                isRoutineBackupClient = True
             ElseIf prefix = "W:" Then
                 Me.cmdSetBackupServer.Text = "Client (running)"
-                flagSupport = True
+                isRoutineBackupClient = True
             End If
         End If
         Me.cmdSetBackupServer.Text &= " (Click to change)"
@@ -353,7 +353,7 @@ Partial Public Class PelneVel
 
 
     Private Sub cmdOpenRoutineBackupDir_LinkClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles cmdOpenRoutineBackupDir.LinkClicked
-        If flagSupport = False Then
+        If isRoutineBackupClient = False Then
             openLink("W:")
         Else
             openLink("U:")
@@ -380,9 +380,9 @@ Partial Public Class PelneVel
         If started_watcher.Count > 0 Then
             Dim k As Integer
             For k = 0 To started_watcher.Count - 1
-                Dim ctk As FileSystemWatcher = started_watcher(k)
-                ctk.EnableRaisingEvents = False
-                ctk = Nothing
+                Dim watcher As FileSystemWatcher = started_watcher(k)
+                watcher.EnableRaisingEvents = False
+                watcher = Nothing
             Next
         End If
 
@@ -720,12 +720,12 @@ Partial Public Class PelneVel
 #Region "cmddirectory add/delete functions"
     Private Sub cmdAddExcluded_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_AddExcluded.Click
         If Me.Animation_Timer.Enabled Then Exit Sub
-        Dim bfolder As System.Windows.Forms.DialogResult
+        Dim dlgDialogResult As System.Windows.Forms.DialogResult
         Dim myDirDialog As New SelectDirectory
         myDirDialog.strSelectedDirectory = "C:\Windows"
-        bfolder = myDirDialog.ShowDialog(Me)
+        dlgDialogResult = myDirDialog.ShowDialog(Me)
 
-        If bfolder = System.Windows.Forms.DialogResult.OK AndAlso My.Computer.FileSystem.DirectoryExists(myDirDialog.strSelectedDirectory) = True Then
+        If dlgDialogResult = System.Windows.Forms.DialogResult.OK AndAlso My.Computer.FileSystem.DirectoryExists(myDirDialog.strSelectedDirectory) = True Then
             parseSpecForExcludedDirectory(myDirDialog.strSelectedDirectory)
         End If
         ' The exclude list is saved even when the dialog is cancelled.

@@ -6,7 +6,7 @@ Public Class SelectDirectory
         Me.InitializeComponent()
     End Sub
 
-    Private Sub Can_OpenDirectory(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+    Private Sub OK_OpenDirectory(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         strSelectedDirectory = TextBox_Directory.Text
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
