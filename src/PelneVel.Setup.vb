@@ -595,7 +595,7 @@ Partial Public Class PelneVel
         lblStatus.Text = rm.GetString("NO_ACTIVITY")
         setStopButtonText(rm.GetString("BUTTON_STOP_SHOW_HISTORY"))
         Button_StartBackup.Text = rm.GetString("BUTTON_SETUP_IDLE")
-        ContextMenuStrip_TrayIcon.Items.Item(0).Text = rm.GetString("CONTEXT_MENU_AUTOBACKUP_TASK")
+        ToolStripMenuItem_StartStop.Text = rm.GetString("CONTEXT_MENU_AUTOBACKUP_TASK")
         refreshSetupDirectories()
         checkAddRemoveButtonStatus()
     End Sub

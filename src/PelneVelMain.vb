@@ -37,7 +37,7 @@ Partial Public Class PelneVel
     Public Sub setStarted()
         Me.ListBox_Log.Items.Clear()
         log("Started...")
-        Me.ContextMenuStrip_TrayIcon.Items(0).Text = ".Invisible View."
+        Me.ToolStripMenuItem_StartStop.Text = ".Invisible View."
         Me.Button_ChangeDestination.Enabled = False
         Me.lblBackupDir.Enabled = False
         Me.Label2.Enabled = False
@@ -83,9 +83,7 @@ Partial Public Class PelneVel
                 If _backupRunning = False Then Exit Sub
 
 
-                Dim daWatched As Boolean
-                daWatched = True
-                If daWatched And Me.CheckBox_ContinuouslyBackup.Checked Then
+                If Me.CheckBox_ContinuouslyBackup.Checked Then
                     startWatcher()
                 Else
                     setStopped()
@@ -382,7 +380,6 @@ Partial Public Class PelneVel
             For k = 0 To started_watcher.Count - 1
                 Dim watcher As FileSystemWatcher = started_watcher(k)
                 watcher.EnableRaisingEvents = False
-                watcher = Nothing
             Next
         End If
 
@@ -775,9 +772,7 @@ Partial Public Class PelneVel
             toFileName = fixFilePath(toFileName)
 
             Dim tempResult As Boolean = False
-            If (CopyFile(fromFileName, toFileName, False)) = False Then
-                fromFileName = fromFileName
-            End If
+            CopyFile(fromFileName, toFileName, False)
 
             ' Only a nonzero code is handled. Code 80 falls back to a managed copy that
             ' overwrites. Any other code throws and is counted by the handler below as a copy
@@ -821,10 +816,9 @@ Partial Public Class PelneVel
 
 
     Public Shared Function DateRound(ByVal indate As DateTime, ByVal span As TimeSpan) As DateTime
-        Dim pkrnd As Long
-        pkrnd = (indate.Ticks + span.Ticks \ 2) \ span.Ticks
-        Dim pvl As New DateTime(pkrnd * span.Ticks)
-        Return pvl
+        Dim roundedSpans As Long
+        roundedSpans = (indate.Ticks + span.Ticks \ 2) \ span.Ticks
+        Return New DateTime(roundedSpans * span.Ticks)
     End Function
 
 #Region "Add file's MD5 hashes to the Xml Setup"

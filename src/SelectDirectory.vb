@@ -25,8 +25,7 @@ Public Class SelectDirectory
             End If
         End If
 
-        Dim Shows = FolderBrowserDialog.ShowDialog(Me)
-        If Shows = System.Windows.Forms.DialogResult.OK Then
+        If FolderBrowserDialog.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
             ' Selected Directory
             TextBox_Directory.Text = FolderBrowserDialog.SelectedPath
         End If
